@@ -1,0 +1,146 @@
+Imports System.IO
+Imports IntraSell_DLL.ModuleLog
+Imports System.Net
+Imports System.Text
+Imports System.Runtime.CompilerServices
+
+Public Class BradavikPOSAPIClient
+
+    Public Sub New()
+
+    End Sub
+
+    Function GebradaVikionSettings(ByVal sandbox As Boolean, ByVal InstanzNr As String) As TakeawaySettings
+        Dim settings As IntraSell_DLL.ClassSettings = New IntraSell_DLL.ClassSettings
+        Dim takeawaySettings = New TakeawaySettings
+        If sandbox Then
+            takeawaySettings.OrdersUrl = "https://sandbox-pull-posapi.takeaway.com/1.0/orders/1234567"
+            takeawaySettings.StatusUrl = "https://sandbox-pull-posapi.takeaway.com/1.0/status"
+            takeawaySettings.API_KEY = "abc123"
+            takeawaySettings.restaurantid = "test-username-123"
+            takeawaySettings.username = "test-username-123"
+            takeawaySettings.password = "test-password-123"
+        Else
+            takeawaySettings.OrdersUrl = settings.Read("bradavik_POSAPI_api_url" & InstanzNr)
+            takeawaySettings.StatusUrl = "https://posapi.takeaway.com/1.0/status"
+            takeawaySettings.API_KEY = settings.Read("bradavik_POSAPI_api_key" & InstanzNr)
+            takeawaySettings.restaurantid = settings.Read("bradavik_POSAPI_restaurant_id" & InstanzNr)
+            takeawaySettings.username = settings.Read("bradavik_POSAPI_restaurant_username" & InstanzNr)
+            takeawaySettings.password = settings.Read("bradavik_POSAPI_restaurant_password" & InstanzNr)
+        End If
+        Return takeawaySettings
+
+    End Function
+
+
+    Function GetWebClient(ByVal settings As TakeawaySettings) As WebClient
+
+        Dim API_KEY As String = settings.API_KEY
+        Dim orderUrl As String = settings.OrdersUrl
+        orderUrl = orderUrl.Replace("<RestaurantId>", settings.restaurantid)
+
+        ' Force TLS 1.2, otherwise a SecurityProtocolException will be thrown
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
+
+        ' Create web client
+        Dim webClient As WebClient = New WebClient()
+
+        ' Send request along with authentication & API key headers
+        webClient.Headers.Add("Apikey:" & settings.API_KEY)
+        webClient.Encoding = Encoding.UTF8
+
+        Dim username As String = settings.username
+        Dim password As String = settings.password
+        Dim auth = Convert.ToBase64String(Encoding.ASCII.GetBytes(username & ":" & password))
+        webClient.Headers(HttpRequestHeader.Authorization) = "Basic " & auth
+
+        Return webClient
+
+    End Function
+
+
+    Private Function BuildStatusMsg(orderStatus As BradaVikOrderStatusMessage)
+        Dim statusMsg =
+            "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text""}"
+        If orderStatus.status = "confirmed_change_delivery_time" Then
+            statusMsg =
+                "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text"", ""changedDeliveryTime"":""@changedDeliveryTime""}"
+        End If
+        statusMsg = statusMsg.Replace("@id", orderStatus.id)
+        statusMsg = statusMsg.Replace("@status", orderStatus.status)
+        statusMsg = statusMsg.Replace("@key", orderStatus.key)
+        statusMsg = statusMsg.Replace("@text", orderStatus.text)
+        statusMsg = statusMsg.Replace("@changedDeliveryTime", orderStatus.changedDeliveryTime)
+
+        Return statusMsg
+    End Function
+
+
+    Function SetOrderStatus(ByVal sandbox As Boolean, ByVal instanzNr As String, ByVal order As BradaVikOrderStatusMessage) As String
+        Dim settings As TakeawaySettings = GebradaVikionSettings(sandbox, instanzNr)
+        Return SetOrderStatus(settings, order)
+    End Function
+
+    Private Function SetOrderStatus(ByVal settings As TakeawaySettings, ByVal orderStatus As BradaVikOrderStatusMessage) As String
+        Try
+            WriteLog("Lieferservice POSAPI SetOrderStatus")
+
+            'status to string message
+            Dim statusMsg = BuildStatusMsg(orderStatus)
+            WriteLog(statusMsg)
+            Debug.Print("Send status ")
+            Debug.Print(statusMsg)
+            ' Create web client
+            Dim webClient As WebClient = GetWebClient(settings)
+
+            ' Send request along with authentication & API key headers
+            webClient.Headers.Add(HttpRequestHeader.ContentType, "application/json;charset=UTF-8")
+
+            WriteLog("Lieferservice POSAPI call " & settings.StatusUrl)
+
+            ' Send post and get the posted text
+            Dim outstream As IO.Stream = webClient.OpenWrite(settings.StatusUrl)
+            Dim data = Encoding.ASCII.GetBytes(statusMsg)
+            outstream.Write(data, 0, data.Length)
+            outstream.Close()
+
+            Return "Lieferservice POSAPI SetOrderStatus OK"
+
+        Catch ex As Exception
+            Return "Lieferservice POSAPI SetOrderStatus FAILED " & ex.Message
+        End Try
+
+    End Function
+
+
+    Private Async Function GetOrdersAsync(ByVal settings As TakeawaySettings) As Task(Of String)
+        ' Create web client
+        Dim webClient As WebClient = GetWebClient(settings)
+
+        Dim orderUrl As String = settings.OrdersUrl
+        orderUrl = orderUrl.Replace("<RestaurantId>", settings.username)
+
+        WriteLog("Lieferservice POSAPI call " & orderUrl)
+
+        Return Await webClient.DownloadStringTaskAsync(orderUrl)
+
+    End Function
+
+    Async Function GetOrderAsFileAsync(ByVal sandbox As Boolean, ByVal instanzNr As String) As Task(Of String)
+
+        Dim settings As TakeawaySettings = GebradaVikionSettings(sandbox, instanzNr)
+        Dim JSON As String = Await GetOrdersAsync(settings)
+        If JSON.Contains("") Then
+
+            File.WriteAllText("bradavik_tmp.json", JSON)
+
+            'delivered API gets order as the file
+            Return "bradavik_tmp.json"
+        End If
+
+        'delivery API mus be worked with
+        Return Nothing
+    End Function
+
+
+End Class

@@ -1,0 +1,2 @@
+Friend Class NewDataSet
+End Class
