@@ -1,0 +1,166 @@
+-- Tables and columns of the IntraSell order database that the programs read and write.
+CREATE TABLE IF NOT EXISTS ofVars (
+  Name VARCHAR(100) NOT NULL PRIMARY KEY,
+  Wert TEXT NULL
+);
+
+CREATE TABLE IF NOT EXISTS ofAdressen (
+  IDNR INT NOT NULL PRIMARY KEY,
+  Status VARCHAR(50) NULL,
+  Firma VARCHAR(255) NULL,
+  Name VARCHAR(50) NULL,
+  Vorname VARCHAR(50) NULL,
+  Tel VARCHAR(50) NULL,
+  Email VARCHAR(50) NULL,
+  Adresse VARCHAR(255) NULL,
+  PLZ VARCHAR(20) NULL,
+  Ort VARCHAR(50) NULL,
+  AngelegtAn DATETIME NULL,
+  BHReferenz VARCHAR(50) NULL,
+  Mandant INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `ofAdressen-Settings` (
+  IDNR INT NOT NULL PRIMARY KEY,
+  Kundengruppe VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS `ofAdressen-KundenGruppen` (
+  Gruppe VARCHAR(50) NOT NULL PRIMARY KEY,
+  RechungenMitMWST TINYINT(1) NOT NULL DEFAULT 1,
+  KundenNrKreisVon INT NULL,
+  KundenNrKreisBis INT NULL,
+  VorgangNrKreisVon INT NULL,
+  VorgangNrKreisBis INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `ofAdressen-weitere` (
+  ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  IDNR INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS grLand (
+  IDNR INT NOT NULL PRIMARY KEY,
+  PLZPraefix VARCHAR(10) NULL
+);
+
+-- IDNR is built by the program ("A 1010") unless PLZ_IDNR_AUTONUMBER is set; then the
+-- database numbers the rows.
+CREATE TABLE IF NOT EXISTS grPLZ (
+  IDNR VARCHAR(50) NOT NULL PRIMARY KEY,
+  PLZ VARCHAR(16) NOT NULL,
+  Ort VARCHAR(100) NOT NULL,
+  Land INT NOT NULL
+);
+CREATE TRIGGER IF NOT EXISTS grPLZ_Autonumber BEFORE INSERT ON grPLZ FOR EACH ROW
+  SET NEW.IDNR = IFNULL(NULLIF(NEW.IDNR, ''), (SELECT IFNULL(MAX(CAST(IDNR AS UNSIGNED)), 0) + 1 FROM grPLZ));
+
+CREATE TABLE IF NOT EXISTS buchVorgangTyp (
+  Typ VARCHAR(3) NOT NULL PRIMARY KEY,
+  Druckbezeichnung VARCHAR(100) NULL
+);
+
+CREATE TABLE IF NOT EXISTS buchVorgang (
+  Nummer INT NOT NULL,
+  Typ VARCHAR(3) NOT NULL,
+  KundNr INT NULL,
+  KundNr2 INT NULL,
+  Datum DATETIME NULL,
+  MitarbeiterNr INT NULL,
+  LieferantNr INT NULL,
+  Notiz VARCHAR(2000) NULL,
+  Summe DECIMAL(18,4) NULL,
+  SummeMWST DECIMAL(18,4) NULL,
+  SummeBrutto DECIMAL(18,4) NULL,
+  Bezahlt TINYINT(1) NOT NULL DEFAULT 0,
+  Ausgedruckt TINYINT(1) NOT NULL DEFAULT 0,
+  Abgeschlossen TINYINT(1) NOT NULL DEFAULT 0,
+  ZahlungsBedingung VARCHAR(250) NULL,
+  TransportMethode VARCHAR(250) NULL,
+  ZahlungsMethode VARCHAR(250) NULL,
+  Woher VARCHAR(250) NULL,
+  Wohin VARCHAR(250) NULL,
+  Status VARCHAR(50) NULL,
+  System VARCHAR(50) NULL,
+  MandantNr INT NULL,
+  Zustellzeit VARCHAR(100) NULL,
+  ZustellzeitBestaetigt VARCHAR(100) NULL,
+  ErstelltAm DATETIME NULL,
+  PRIMARY KEY (Nummer, Typ)
+);
+
+CREATE TABLE IF NOT EXISTS `buchVorgang-Artikel` (
+  ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Nummer INT NOT NULL,
+  Typ VARCHAR(3) NOT NULL,
+  ArtNr INT NULL,
+  Bezeichnung VARCHAR(255) NULL,
+  Stk DECIMAL(18,4) NULL,
+  Preis_Netto DECIMAL(18,4) NULL,
+  Preis_Brutto DECIMAL(18,4) NULL,
+  MWST DECIMAL(18,4) NULL,
+  MWSTSatz DECIMAL(6,2) NULL,
+  EKpreis DECIMAL(18,4) NULL,
+  ArtikelIdentifikation VARCHAR(255) NULL,
+  LieferantNr INT NULL,
+  Packung VARCHAR(255) NULL,
+  Herkunft VARCHAR(255) NULL,
+  Incoterm VARCHAR(255) NULL,
+  Spezifikation VARCHAR(255) NULL,
+  ErstelltAm DATETIME NULL,
+  KEY IndexVorgang (Nummer, Typ)
+);
+
+CREATE TABLE IF NOT EXISTS buchVorgaengeEigenschaften (
+  VorgangTyp VARCHAR(3) NOT NULL,
+  Nummer INT NOT NULL,
+  Name VARCHAR(100) NOT NULL,
+  `Value` TEXT NULL,
+  KEY IndexVorgang (VorgangTyp, Nummer)
+);
+
+CREATE TABLE IF NOT EXISTS buchVorgaengeWaehrung (
+  ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  VorgangTyp VARCHAR(3) NOT NULL,
+  Nummer INT NOT NULL,
+  Wechselkurs DECIMAL(18,6) NULL,
+  Waehrung VARCHAR(3) NULL,
+  Summe DECIMAL(18,4) NULL,
+  SummeMWST DECIMAL(18,4) NULL,
+  SummeBrutto DECIMAL(18,4) NULL
+);
+
+CREATE TABLE IF NOT EXISTS buchRechnung (
+  Nummer INT NOT NULL PRIMARY KEY,
+  KundNr INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `buchRech-Artikel` (
+  ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Nummer INT NOT NULL,
+  PreisATS DECIMAL(18,4) NULL,
+  Stk DECIMAL(18,4) NULL
+);
+
+CREATE TABLE IF NOT EXISTS `grArtikel-Kategorien` (
+  ArtKatNr INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Name VARCHAR(255) NULL,
+  Stylesheet VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS grArtikel (
+  ArtNr INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  EAN VARCHAR(50) NULL,
+  ArtKatNr INT NULL,
+  Bezeichnung VARCHAR(255) NULL,
+  MWST INT NULL,
+  PreisATS DECIMAL(18,4) NULL,
+  PreisATS_Brutto DECIMAL(18,4) NULL,
+  Gewicht DECIMAL(18,4) NULL,
+  Style VARCHAR(50) NULL,
+  Picture VARCHAR(255) NULL,
+  ProduktAktivOnline TINYINT(1) NOT NULL DEFAULT 1
+);
+
+-- Postcode prefixes of the countries ImportAdressen and the postcode checks use.
+INSERT IGNORE INTO grLand (IDNR, PLZPraefix) VALUES (43, 'A'), (49, 'D');
