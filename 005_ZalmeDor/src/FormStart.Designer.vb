@@ -40,6 +40,12 @@ Partial Class FormStart
         Me.UcHungryLama1 = New ZalmeDor.ucHungryLama()
         Me.TabPageVIP = New System.Windows.Forms.TabPage()
         Me.UcVIP1 = New ZalmeDor.ucVIP()
+        Me.TabPageLieferservice = New System.Windows.Forms.TabPage()
+        Me.UcLieferservice1 = New ZalmeDor.ucLieferservice()
+        Me.TabPageEssenservice = New System.Windows.Forms.TabPage()
+        Me.UcEssenservice1 = New ZalmeDor.ucEssenservice()
+        Me.TabPageTalnorio = New System.Windows.Forms.TabPage()
+        Me.UcTalnorio1 = New ZalmeDor.ucTalnorio()
         Me.TabPageSettings = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -60,6 +66,9 @@ Partial Class FormStart
         Me.TabPageAppSmart.SuspendLayout()
         Me.TabPageHungryLama.SuspendLayout()
         Me.TabPageVIP.SuspendLayout()
+        Me.TabPageLieferservice.SuspendLayout()
+        Me.TabPageEssenservice.SuspendLayout()
+        Me.TabPageTalnorio.SuspendLayout()
         Me.TabPageSettings.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.TabPageLog.SuspendLayout()
@@ -89,6 +98,9 @@ Partial Class FormStart
         Me.TabControlPlugins.Controls.Add(Me.TabPageAppSmart)
         Me.TabControlPlugins.Controls.Add(Me.TabPageHungryLama)
         Me.TabControlPlugins.Controls.Add(Me.TabPageVIP)
+        Me.TabControlPlugins.Controls.Add(Me.TabPageLieferservice)
+        Me.TabControlPlugins.Controls.Add(Me.TabPageEssenservice)
+        Me.TabControlPlugins.Controls.Add(Me.TabPageTalnorio)
         Me.TabControlPlugins.Controls.Add(Me.TabPageSettings)
         Me.TabControlPlugins.Controls.Add(Me.TabPageLog)
         Me.TabControlPlugins.Dock = System.Windows.Forms.DockStyle.Fill
@@ -261,6 +273,72 @@ Partial Class FormStart
         Me.UcVIP1.Size = New System.Drawing.Size(1250, 648)
         Me.UcVIP1.TabIndex = 0
         '
+        'TabPageLieferservice
+        '
+        Me.TabPageLieferservice.Controls.Add(Me.UcLieferservice1)
+        Me.TabPageLieferservice.ImageIndex = 0
+        Me.TabPageLieferservice.Location = New System.Drawing.Point(4, 64)
+        Me.TabPageLieferservice.Name = "TabPageLieferservice"
+        Me.TabPageLieferservice.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPageLieferservice.Size = New System.Drawing.Size(1256, 654)
+        Me.TabPageLieferservice.TabIndex = 11
+        Me.TabPageLieferservice.UseVisualStyleBackColor = True
+        '
+        'UcLieferservice1
+        '
+        Me.UcLieferservice1.BackColor = System.Drawing.Color.FromArgb(CType(CType(225, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(232, Byte), Integer))
+        Me.UcLieferservice1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UcLieferservice1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UcLieferservice1.Location = New System.Drawing.Point(3, 3)
+        Me.UcLieferservice1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.UcLieferservice1.Name = "UcLieferservice1"
+        Me.UcLieferservice1.Size = New System.Drawing.Size(1250, 648)
+        Me.UcLieferservice1.TabIndex = 0
+        '
+        'TabPageEssenservice
+        '
+        Me.TabPageEssenservice.Controls.Add(Me.UcEssenservice1)
+        Me.TabPageEssenservice.ImageIndex = 3
+        Me.TabPageEssenservice.Location = New System.Drawing.Point(4, 64)
+        Me.TabPageEssenservice.Name = "TabPageEssenservice"
+        Me.TabPageEssenservice.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPageEssenservice.Size = New System.Drawing.Size(1256, 654)
+        Me.TabPageEssenservice.TabIndex = 12
+        Me.TabPageEssenservice.UseVisualStyleBackColor = True
+        '
+        'UcEssenservice1
+        '
+        Me.UcEssenservice1.BackColor = System.Drawing.Color.FromArgb(CType(CType(225, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(232, Byte), Integer))
+        Me.UcEssenservice1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UcEssenservice1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UcEssenservice1.Location = New System.Drawing.Point(3, 3)
+        Me.UcEssenservice1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.UcEssenservice1.Name = "UcEssenservice1"
+        Me.UcEssenservice1.Size = New System.Drawing.Size(1250, 648)
+        Me.UcEssenservice1.TabIndex = 0
+        '
+        'TabPageTalnorio
+        '
+        Me.TabPageTalnorio.Controls.Add(Me.UcTalnorio1)
+        Me.TabPageTalnorio.ImageIndex = 5
+        Me.TabPageTalnorio.Location = New System.Drawing.Point(4, 64)
+        Me.TabPageTalnorio.Name = "TabPageTalnorio"
+        Me.TabPageTalnorio.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPageTalnorio.Size = New System.Drawing.Size(1256, 654)
+        Me.TabPageTalnorio.TabIndex = 13
+        Me.TabPageTalnorio.UseVisualStyleBackColor = True
+        '
+        'UcTalnorio1
+        '
+        Me.UcTalnorio1.BackColor = System.Drawing.Color.FromArgb(CType(CType(225, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(232, Byte), Integer))
+        Me.UcTalnorio1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UcTalnorio1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UcTalnorio1.Location = New System.Drawing.Point(3, 3)
+        Me.UcTalnorio1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.UcTalnorio1.Name = "UcTalnorio1"
+        Me.UcTalnorio1.Size = New System.Drawing.Size(1250, 648)
+        Me.UcTalnorio1.TabIndex = 0
+        '
         'TabPageSettings
         '
         Me.TabPageSettings.Controls.Add(Me.TableLayoutPanel1)
@@ -419,6 +497,9 @@ Partial Class FormStart
         Me.TabPageAppSmart.ResumeLayout(False)
         Me.TabPageHungryLama.ResumeLayout(False)
         Me.TabPageVIP.ResumeLayout(False)
+        Me.TabPageLieferservice.ResumeLayout(False)
+        Me.TabPageEssenservice.ResumeLayout(False)
+        Me.TabPageTalnorio.ResumeLayout(False)
         Me.TabPageSettings.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
@@ -447,6 +528,12 @@ Partial Class FormStart
     Public WithEvents UcMjam1 As ucMjam
     Public WithEvents UcLieferservice_POSAPI1 As ucLieferservice_POSAPI
     Public WithEvents UcVIP1 As ucVIP
+    Friend WithEvents TabPageLieferservice As TabPage
+    Friend WithEvents UcLieferservice1 As ucLieferservice
+    Friend WithEvents TabPageEssenservice As TabPage
+    Friend WithEvents UcEssenservice1 As ucEssenservice
+    Friend WithEvents TabPageTalnorio As TabPage
+    Friend WithEvents UcTalnorio1 As ucTalnorio
     Friend WithEvents TimerFileImport As Timer
     Friend WithEvents TabPageAppSmart As TabPage
     Public WithEvents UcAppSmart1 As ucAppSmart

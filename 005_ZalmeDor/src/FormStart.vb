@@ -164,6 +164,9 @@ Public Class FormStart
         LadePlugin(UcVIP1, TabPageVIP, IsMjamStandAlone)
         LadePlugin(UcAppSmart1, TabPageAppSmart, IsMjamStandAlone)
         LadePlugin(UcHungryLama1, TabPageHungryLama, IsMjamStandAlone)
+        LadePlugin(UcLieferservice1, TabPageLieferservice, IsMjamStandAlone)
+        LadePlugin(UcEssenservice1, TabPageEssenservice, IsMjamStandAlone)
+        LadePlugin(UcTalnorio1, TabPageTalnorio, IsMjamStandAlone)
 
         ' Mjam is loaded in both modes, outside LadePlugin, so its tab is never removed.
         Try

@@ -222,7 +222,7 @@ Public Class ImportVorgang
                 End If
                 ' The hash covers id, name and category, so a change to any of them yields a
                 ' different external id and article.
-                Dim ExternalId = IntraSell_Net_Base.ImportArtikel.MD5StringHash(prodRow("productid") & ProduktText & Kategorie)
+                Dim ExternalId = IntraSell_DLL.ModuleArtikel.MD5StringHash(prodRow("productid") & ProduktText & Kategorie)
                 bvpos.ArtNr = IntraSell_Net_Base.ImportArtikel.ImportArtikel(ExtSystem, ExternalId, ProduktText, Kategorie, NettoPrice, BruttoPrice, MWSTSatz, "", "", False, True, "", True)
 
                 bvpos.Bezeichnung = ProduktText

@@ -1,6 +1,6 @@
 Imports IntraSell_DLL
 Imports IntraSell_Net_Base
-Imports IntraSell_Net_Web_Data
+Imports IntraSell_Net_Web_Data_DLL
 
 Public Class IntraSellCommandListener
     Private vorgang As New IntraSellVorgang

@@ -14,7 +14,7 @@ Public Class ucMjamStart
     Private MJAM_ORDER_URL As String = "https://pos.9cookies.com/api/v1/delivery/?filter=&from=2018-02-01&to=2018-02-10"
     Private CHECK_DAYS As Int16 = 1
 
-    Private converter As New ClassMjamToLieferservice
+    Private converter As New ClassFoodoraPortalToLieferservice
 
 
     Public Property InstanzNr As String

@@ -190,7 +190,7 @@ Public Class ucVIP
     End Sub
 
     Private Sub ButtonConfirm_Click(sender As Object, e As EventArgs) Handles ButtonConfirm.Click
-        TestSendOrderStatus()
+        VIPClient.TestSendOrderStatus()
     End Sub
 
     Public Sub FileNOKCheck() Implements InterfaceSchnittstelle.FileNOKCheck
