@@ -473,40 +473,28 @@ Partial Public Class dsOrder
         fkc.DeleteRule = Global.System.Data.Rule.Cascade
         fkc.UpdateRule = Global.System.Data.Rule.Cascade
         Me.relationorder_restaurant = New Global.System.Data.DataRelation("order_restaurant", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tablerestaurant.order_IdColumn}, false)
-        Me.relationorder_restaurant.Nested = true
         Me.Relations.Add(Me.relationorder_restaurant)
         Me.relationorder_customer = New Global.System.Data.DataRelation("order_customer", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tablecustomer.order_IdColumn}, false)
-        Me.relationorder_customer.Nested = true
         Me.Relations.Add(Me.relationorder_customer)
         Me.relationorder_deliveryaddress = New Global.System.Data.DataRelation("order_deliveryaddress", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tabledeliveryaddress.order_IdColumn}, false)
-        Me.relationorder_deliveryaddress.Nested = true
         Me.Relations.Add(Me.relationorder_deliveryaddress)
         Me.relationorder_paydetails = New Global.System.Data.DataRelation("order_paydetails", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tablepaydetails.order_IdColumn}, false)
-        Me.relationorder_paydetails.Nested = true
         Me.Relations.Add(Me.relationorder_paydetails)
         Me.relationpaydetails_paymentmethod = New Global.System.Data.DataRelation("paydetails_paymentmethod", New Global.System.Data.DataColumn() {Me.tablepaydetails.paydetails_IdColumn}, New Global.System.Data.DataColumn() {Me.tablepaymentmethod.paydetails_IdColumn}, false)
-        Me.relationpaydetails_paymentmethod.Nested = true
         Me.Relations.Add(Me.relationpaydetails_paymentmethod)
         Me.relationorder_products = New Global.System.Data.DataRelation("order_products", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tableproducts.order_IdColumn}, false)
-        Me.relationorder_products.Nested = true
         Me.Relations.Add(Me.relationorder_products)
         Me.relationproducts_product = New Global.System.Data.DataRelation("products_product", New Global.System.Data.DataColumn() {Me.tableproducts.products_IdColumn}, New Global.System.Data.DataColumn() {Me.tableproduct.products_IdColumn}, false)
-        Me.relationproducts_product.Nested = true
         Me.Relations.Add(Me.relationproducts_product)
         Me.relationproduct_sidedishes = New Global.System.Data.DataRelation("product_sidedishes", New Global.System.Data.DataColumn() {Me.tableproduct.product_IdColumn}, New Global.System.Data.DataColumn() {Me.tablesidedishes.product_IdColumn}, false)
-        Me.relationproduct_sidedishes.Nested = true
         Me.Relations.Add(Me.relationproduct_sidedishes)
         Me.relationsidedishes_sidedishid = New Global.System.Data.DataRelation("sidedishes_sidedishid", New Global.System.Data.DataColumn() {Me.tablesidedishes.sidedishes_IdColumn}, New Global.System.Data.DataColumn() {Me.tablesidedishid.sidedishes_IdColumn}, false)
-        Me.relationsidedishes_sidedishid.Nested = true
         Me.Relations.Add(Me.relationsidedishes_sidedishid)
         Me.relationorder_discounts = New Global.System.Data.DataRelation("order_discounts", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tablediscounts.order_IdColumn}, false)
-        Me.relationorder_discounts.Nested = true
         Me.Relations.Add(Me.relationorder_discounts)
         Me.relationdiscounts_discount = New Global.System.Data.DataRelation("discounts_discount", New Global.System.Data.DataColumn() {Me.tablediscounts.discounts_IdColumn}, New Global.System.Data.DataColumn() {Me.tablediscount.discounts_IdColumn}, false)
-        Me.relationdiscounts_discount.Nested = true
         Me.Relations.Add(Me.relationdiscounts_discount)
         Me.relationorder_amounts = New Global.System.Data.DataRelation("order_amounts", New Global.System.Data.DataColumn() {Me.tableorder.order_IdColumn}, New Global.System.Data.DataColumn() {Me.tableamounts.order_IdColumn}, false)
-        Me.relationorder_amounts.Nested = true
         Me.Relations.Add(Me.relationorder_amounts)
     End Sub
     
