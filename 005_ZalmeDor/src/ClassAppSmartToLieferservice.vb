@@ -30,7 +30,7 @@ Public Class ClassAppSmartToLieferservice
                 'Lieferservice template
                 Dim big_template = File.ReadAllText("empty_lieferservice_template.xml")
                 Dim orderid = order.Item("id").InnerText
-                Dim filename = targetFolder & "\" & orderid & ".xml"
+                Dim filename = targetFolder & FolderUtil.Pfad("\") & orderid & ".xml"
                 ' Ids that resolve outside targetFolder, such as "..\x", are skipped.
                 If Not IsInsideFolder(targetFolder, filename) Then
                     WriteLog("AppSmart ungueltige Bestellnummer " & orderid)

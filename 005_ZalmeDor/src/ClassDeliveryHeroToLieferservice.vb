@@ -29,7 +29,7 @@ Public Class ClassDeliveryHeroToLieferservice
             Dim xmlString As String = System.IO.File.ReadAllText("empty_lieferservice_template.xml")
 
             Dim orderid As String = CType(jsonObject("token"), String)
-            Dim xmlfileName As String = targetFolder & "\" & orderid & ".xml"
+            Dim xmlfileName As String = targetFolder & FolderUtil.Pfad("\") & orderid & ".xml"
             ' The token becomes part of a path. A token such as "..\x" would resolve outside
             ' targetFolder and is rejected here.
             If Not IsInsideFolder(targetFolder, xmlfileName) Then
@@ -256,13 +256,13 @@ Public Class ClassDeliveryHeroToLieferservice
     Private Shared Function IsInsideFolder(folder As String, fileName As String) As Boolean
         ' The trailing separator and TrimEnd make "C:\out" and "C:\out\" compare equal. The
         ' comparison ignores case, as Windows paths do.
-        Dim basePath As String = System.IO.Path.GetFullPath(folder & "\")
+        Dim basePath As String = System.IO.Path.GetFullPath(folder & FolderUtil.Pfad("\"))
         Dim fileDirectory As String = System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(fileName))
         ' GetDirectoryName returns Nothing for a root path.
         If fileDirectory Is Nothing Then
             Return False
         End If
-        Return String.Equals(fileDirectory.TrimEnd("\"c) & "\", basePath.TrimEnd("\"c) & "\", StringComparison.OrdinalIgnoreCase)
+        Return String.Equals(fileDirectory.TrimEnd(FolderUtil.Pfad("\")) & FolderUtil.Pfad("\"), basePath.TrimEnd(FolderUtil.Pfad("\")) & FolderUtil.Pfad("\"), StringComparison.OrdinalIgnoreCase)
     End Function
 
 End Class

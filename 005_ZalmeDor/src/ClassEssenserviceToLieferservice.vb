@@ -15,7 +15,7 @@ Public Class ClassEssenserviceToLieferservice
 
 
                 Dim auftragsNr As String = orderItem("orderKey")
-                Dim fileName As String = targetFolder & "\" & auftragsNr & ".xml"
+                Dim fileName As String = targetFolder & FolderUtil.Pfad("\") & auftragsNr & ".xml"
 
                 If Not IsInsideFolder(targetFolder, fileName) Then
                     WriteLog("Mjam ungueltiger orderKey " & auftragsNr)
@@ -196,7 +196,7 @@ Public Class ClassEssenserviceToLieferservice
     End Function
 
     Private Shared Function IsInsideFolder(folder As String, filePath As String) As Boolean
-        Dim basePath As String = IO.Path.GetFullPath(folder & "\")
+        Dim basePath As String = IO.Path.GetFullPath(folder & FolderUtil.Pfad("\"))
         If Not basePath.EndsWith(IO.Path.DirectorySeparatorChar) Then
             basePath &= IO.Path.DirectorySeparatorChar
         End If

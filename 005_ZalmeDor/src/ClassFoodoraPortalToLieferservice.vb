@@ -28,7 +28,7 @@ Public Class ClassFoodoraPortalToLieferservice
             jsonObject = CType(jsonObject("data")("orders")("order")("order"), JObject)
 
             Dim orderid As String = CType(jsonObject("orderId"), String)
-            Dim xmlfileName As String = targetFolder & "\" & orderid & ".xml"
+            Dim xmlfileName As String = targetFolder & FolderUtil.Pfad("\") & orderid & ".xml"
             ' The orderId becomes part of a path; values resolving outside targetFolder are
             ' rejected.
             If Not IsInsideFolder(targetFolder, xmlfileName) Then
@@ -200,12 +200,12 @@ Public Class ClassFoodoraPortalToLieferservice
     End Function
 
     Private Shared Function IsInsideFolder(folder As String, fileName As String) As Boolean
-        Dim basePath As String = System.IO.Path.GetFullPath(folder & "\")
+        Dim basePath As String = System.IO.Path.GetFullPath(folder & FolderUtil.Pfad("\"))
         Dim fileDirectory As String = System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(fileName))
         If fileDirectory Is Nothing Then
             Return False
         End If
-        Return String.Equals(fileDirectory.TrimEnd("\"c) & "\", basePath.TrimEnd("\"c) & "\", StringComparison.OrdinalIgnoreCase)
+        Return String.Equals(fileDirectory.TrimEnd(FolderUtil.Pfad("\")) & FolderUtil.Pfad("\"), basePath.TrimEnd(FolderUtil.Pfad("\")) & FolderUtil.Pfad("\"), StringComparison.OrdinalIgnoreCase)
     End Function
 
 End Class

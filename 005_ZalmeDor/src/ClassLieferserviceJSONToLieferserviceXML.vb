@@ -65,8 +65,8 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
             WriteLog($"{system} convert JSON to file in {targetFolder}")
 
             'avoid th elast slash being present as if a file name is to be appended, it ist just done with casting the name.
-            If Not targetFolder.EndsWith("\") Then
-                targetFolder = targetFolder + "\"
+            If Not targetFolder.EndsWith(FolderUtil.Pfad("\")) Then
+                targetFolder = targetFolder + FolderUtil.Pfad("\")
             End If
 
             Dim orderId As String = order("id")

@@ -49,19 +49,19 @@ Public Class ExtractVorgangBradaVik
             ModuleLog.WriteLog(system & "-> Lade Datei " & filename)
             ' The "ok" and "nok" targets are derived by replacing the "\in\" segment, so any other
             ' path is rejected.
-            If Not filename.Contains("\in\") Then
+            If Not filename.Contains(FolderUtil.Pfad("\in\")) Then
                 Throw New Exception(String.Format("Die Datei {0} ist nicht im Verzeichnis 'in'!", filename))
             End If
             ' A name seen before by this instance is not imported again; the source is only
             ' deleted when a result already exists in "ok" or "nok".
             If geladeneDataien.Contains(filename) Then
                 Dim aktFile As String
-                aktFile = filename.Replace("\in\", "\ok\")
+                aktFile = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\ok\"))
                 If IO.File.Exists(aktFile) Then
                     ModuleLog.WriteLog(system & "-> Lösche Datei " & filename & ", weil bereits in OK.")
                     IO.File.Delete(filename)
                 End If
-                aktFile = filename.Replace("\in\", "\nok\")
+                aktFile = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\nok\"))
                 If IO.File.Exists(aktFile) Then
                     ModuleLog.WriteLog(system & "-> Lösche Datei " & filename & ", weil bereits in NOK.")
                     IO.File.Delete(filename)
@@ -102,7 +102,7 @@ Public Class ExtractVorgangBradaVik
             End If
 
             ModuleLog.WriteLog(system & "-> OK " & filename)
-            Dim nFn As String = filename.Replace("\in\", "\ok\")
+            Dim nFn As String = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\ok\"))
 
             ' Any earlier result of the same name in "ok" is overwritten.
             If IO.File.Exists(nFn) Then IO.File.Delete(nFn)
@@ -131,7 +131,7 @@ Public Class ExtractVorgangBradaVik
             End Try
             Try
                 ModuleLog.WriteLog(system & "-> NOK " & filename)
-                IO.File.Move(filename, filename.Replace("\in\", "\nok\"))
+                IO.File.Move(filename, filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\nok\")))
                 IO.File.Delete(filename)
             Catch ex3 As Exception
                 ModuleLog.WriteLog(system & "-> ERROR:" & ex3.Message)
@@ -147,9 +147,9 @@ Public Class ExtractVorgangBradaVik
     Private Sub CreateSourceMoveDirectories(ByVal path As String)
         Dim sourceDirectory As String = IO.Path.GetDirectoryName(path)
         ' The "ok" and "nok" folders are siblings of the "in" folder.
-        Dim directoryOK As String = sourceDirectory.Replace("\in", "\ok")
+        Dim directoryOK As String = sourceDirectory.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\ok"))
         If Not Directory.Exists(directoryOK) Then Directory.CreateDirectory(directoryOK)
-        Dim directoryNOK As String = sourceDirectory.Replace("\in", "\nok")
+        Dim directoryNOK As String = sourceDirectory.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
         If Not Directory.Exists(directoryNOK) Then Directory.CreateDirectory(directoryNOK)
     End Sub
 

@@ -100,7 +100,7 @@ Module LieferserviceConfirm
             ' "C:\tc\in\" with order 4711 gives "C:\tc\out\4711.xml".
             Dim fileName = settings.Read("bradavik_in")
             ' Every "\in" in the path is replaced, not just the last folder.
-            fileName = fileName.Replace("\in", "\out")
+            fileName = fileName.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\out"))
             fileName = fileName & orderID & ".xml"
             File.WriteAllText(fileName, content)
             ' This second copy sits in the current directory, so a failure in the first write

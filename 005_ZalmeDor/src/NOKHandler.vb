@@ -14,7 +14,7 @@ Public Class NOKHandler
         NOKFolder = inFolder
         ' Derives the failed-files folder by text, so C:\sync\in becomes C:\sync\nok; every "\in"
         ' in the path is replaced.
-        NOKFolder = NOKFolder.Replace("\in", "\nok")
+        NOKFolder = NOKFolder.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
 
         If Not Directory.Exists(NOKFolder) Then Exit Sub
 
@@ -36,7 +36,7 @@ Public Class NOKHandler
     Private Function NOKFilesReprocess() As Object
         Dim NOKFolder As String
         NOKFolder = inFolder
-        NOKFolder = NOKFolder.Replace("\in", "\nok")
+        NOKFolder = NOKFolder.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
 
         ' Listed again on confirmation, so the count may differ from the message.
         Dim FileList = ModuleDOS.ListFilesInFolder(NOKFolder, False, "xml")
@@ -45,7 +45,7 @@ Public Class NOKHandler
                 Dim newFile As String
                 ' File.Move throws if the incoming folder already holds that name, which ends the
                 ' loop.
-                newFile = File.Replace("\nok", "\in")
+                newFile = File.Replace(FolderUtil.Pfad("\nok"), FolderUtil.Pfad("\in"))
                 IO.File.Move(File, newFile)
             Next
         End If
