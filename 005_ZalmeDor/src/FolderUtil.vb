@@ -12,11 +12,11 @@ Public Class FolderUtil
     End Sub
 
     ''' <summary>
-    ''' A path part written with Windows separators, such as \in\, with the separator of the
+    ''' A path part written with Windows separators, such as "\in\", with the separator of the
     ''' system the program runs on.
     ''' </summary>
     Public Shared Function Pfad(ByVal windowsPfad As String) As String
-        Return windowsPfad.Replace(\c, IO.Path.DirectorySeparatorChar)
+        Return windowsPfad.Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Function
 
 End Class
