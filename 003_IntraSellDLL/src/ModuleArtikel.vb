@@ -152,8 +152,8 @@ Public Module ModuleArtikel
     Public Function GetARTIKEL_BILDER_VERZEICHNIS() As String
         Dim dir As String = VarValue_Default("ARTIKEL_BILDER_VERZEICHNIS", ClassSettings.GetDataPath() & "produktbilder")
         ' The trailing backslash lets callers append the file name directly.
-        If Not dir.EndsWith("\") Then
-            dir += "\"
+        If Not dir.EndsWith(IO.Path.DirectorySeparatorChar) Then
+            dir += IO.Path.DirectorySeparatorChar
         End If
         Return dir
     End Function
