@@ -41,6 +41,11 @@ Public Class ArtikelTests
     End Sub
 
     <Fact>
+    Public Sub Md5HashIsUpperCaseHex()
+        Assert.Equal("900150983CD24FB0D6963F7D28E17F72", MD5StringHash("abc"))
+    End Sub
+
+    <Fact>
     Public Sub TableCacheKeysOnTextAndParameters()
         Dim cmd = Function(nr As Integer)
                       Dim c As New MySqlCommand("select Bezeichnung from grArtikel where ArtKatNr = @Kat")
@@ -86,7 +91,7 @@ Public Class ArtikelTests
         Assert.True(IO.File.Exists(pfad))
         Assert.Equal(pfad, TestDatabase.Scalar("select Picture from grArtikel where ArtNr = 101"))
 
-        Dim gefunden As New PictureBox
+        Dim gefunden As Control = New PictureBox
         ArtikelBild(101, gefunden)
         Assert.Equal(2, gefunden.BackgroundImage.Width)
         ArtikelBild(102, gefunden)

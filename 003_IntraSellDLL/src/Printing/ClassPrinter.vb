@@ -54,8 +54,8 @@ Public Class ClassPrinter
     End Function
 
     ''' <summary>
-    ''' Writes the image as an ESC/POS raster (GS v 0; dark pixels are printed, transparent ones not) to PRINTFOLDER and
-    ''' sends it to the printer when print is True.
+    ''' Writes the image as an ESC/POS raster (GS v 0; dark pixels are printed, transparent ones
+    ''' not) to PRINTFOLDER and sends it to the printer when print is True.
     ''' </summary>
     Public Sub LoadImageToPOSPrinter(img As Image, print As Boolean, fileName As String)
         If img Is Nothing Then Exit Sub
