@@ -40,6 +40,14 @@ Public Module FunctionsDB
         End Using
     End Function
 
+    ''' <summary>
+    ''' Sets the string GetConnString returns and, while it is closed, the string of CurrentDB.
+    ''' </summary>
+    Public Sub SetConnString(ByVal conn As String)
+        connString = conn
+        If CurrentDB.State <> ConnectionState.Open Then CurrentDB.ConnectionString = conn
+    End Sub
+
     Public Function IsNull(ByVal o As Object) As Boolean
         Return o Is Nothing OrElse IsDBNull(o)
     End Function

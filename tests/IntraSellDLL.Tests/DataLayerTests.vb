@@ -54,7 +54,7 @@ Public Class DataLayerTests
         ConnClose()
         Assert.Equal(1, OpenRecordsetInMemory("select 1 as x").Rows.Count)
         Dim separate As DataTable = OpenRecordsetInMemoryWithNewConnection(New MySqlCommand("select database() as db"))
-        Assert.Equal("intrasell_test", separate.Rows(0)("db"))
+        Assert.Equal(New MySqlConnectionStringBuilder(TestDatabase.ConnectionString).Database, separate.Rows(0)("db"))
     End Sub
 
     <Fact>
