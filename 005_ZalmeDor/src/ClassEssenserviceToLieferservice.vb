@@ -26,29 +26,29 @@ Public Class ClassEssenserviceToLieferservice
                     geladeneDataien.Add(fileName)
                     Dim json_order = orderItem
 
-                    xmlLW = xmlLW.Replace("@restaurantid", orderItem("restaurantId"))
+                    xmlLW = xmlLW.Replace("@restaurantid", CStr(orderItem("restaurantId")))
                     xmlLW = xmlLW.Replace("@newcustomer", "true")
-                    xmlLW = xmlLW.Replace("@source", orderItem("platform"))
+                    xmlLW = xmlLW.Replace("@source", CStr(orderItem("platform")))
                     xmlLW = xmlLW.Replace("@paymentreference", "")
-                    xmlLW = xmlLW.Replace("@paymentmethod", orderItem("paymentMethod"))
+                    xmlLW = xmlLW.Replace("@paymentmethod", CStr(orderItem("paymentMethod")))
                     xmlLW = xmlLW.Replace("@paysexact", "true")
                     xmlLW = xmlLW.Replace("@alternativeamount", "0")
                     xmlLW = xmlLW.Replace("@electronicallypaid", CStr(orderItem("paymentMethod")).Contains("Online"))
 
-                    xmlLW = xmlLW.Replace("@customerbusinessname", orderItem("customer")("company"))
-                    xmlLW = xmlLW.Replace("@customername", orderItem("customer")("name"))
+                    xmlLW = xmlLW.Replace("@customerbusinessname", CStr(orderItem("customer")("company")))
+                    xmlLW = xmlLW.Replace("@customername", CStr(orderItem("customer")("name")))
                     xmlLW = xmlLW.Replace("@firstname", "")
                     xmlLW = xmlLW.Replace("@lastname", "")
-                    xmlLW = xmlLW.Replace("@customertelephone", orderItem("customer")("phoneNumber"))
-                    xmlLW = xmlLW.Replace("@deliveryarea", orderItem("customer")("extraAddressInfo"))
-                    xmlLW = xmlLW.Replace("@postcode", orderItem("customer")("postalCode"))
-                    xmlLW = xmlLW.Replace("@city", orderItem("customer")("city"))
-                    xmlLW = xmlLW.Replace("@street", orderItem("customer")("street"))
-                    xmlLW = xmlLW.Replace("@housenumber", orderItem("customer")("streetNumber"))
-                    xmlLW = xmlLW.Replace("@entrance", orderItem("customer")("building"))
-                    xmlLW = xmlLW.Replace("@stock", orderItem("customer")("floor"))
-                    xmlLW = xmlLW.Replace("@door", orderItem("customer")("door"))
-                    xmlLW = xmlLW.Replace("@customerremarks", orderItem("remark"))
+                    xmlLW = xmlLW.Replace("@customertelephone", CStr(orderItem("customer")("phoneNumber")))
+                    xmlLW = xmlLW.Replace("@deliveryarea", CStr(orderItem("customer")("extraAddressInfo")))
+                    xmlLW = xmlLW.Replace("@postcode", CStr(orderItem("customer")("postalCode")))
+                    xmlLW = xmlLW.Replace("@city", CStr(orderItem("customer")("city")))
+                    xmlLW = xmlLW.Replace("@street", CStr(orderItem("customer")("street")))
+                    xmlLW = xmlLW.Replace("@housenumber", CStr(orderItem("customer")("streetNumber")))
+                    xmlLW = xmlLW.Replace("@entrance", CStr(orderItem("customer")("building")))
+                    xmlLW = xmlLW.Replace("@stock", CStr(orderItem("customer")("floor")))
+                    xmlLW = xmlLW.Replace("@door", CStr(orderItem("customer")("door")))
+                    xmlLW = xmlLW.Replace("@customerremarks", CStr(orderItem("remark")))
 
                     Dim xmlProducts As String = ""
 
@@ -64,11 +64,11 @@ Public Class ClassEssenserviceToLieferservice
 </sidedishesinfo>
 </product>
 "
-                        xmlProduct = xmlProduct.Replace("@product_productid", prodItem("name"))
-                        xmlProduct = xmlProduct.Replace("@product_number", prodItem("count"))
-                        xmlProduct = xmlProduct.Replace("@product_name", prodItem("name"))
-                        xmlProduct = xmlProduct.Replace("@product_price", prodItem("price"))
-                        xmlProduct = xmlProduct.Replace("@product_categoryname", prodItem("category"))
+                        xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
+                        xmlProduct = xmlProduct.Replace("@product_number", CStr(prodItem("count")))
+                        xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                        xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("price")))
+                        xmlProduct = xmlProduct.Replace("@product_categoryname", CStr(prodItem("category")))
 
                         Dim xmlModifier As String = ""
                         If prodItem("modifiers") IsNot Nothing Then
@@ -78,8 +78,8 @@ Public Class ClassEssenserviceToLieferservice
     <name><![CDATA[@sidedish_name]]></name>
     <price>@sidedish_price</price>
   </sidedish>"
-                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_name", modifierItem("name"))
-                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_price", modifierItem("price"))
+                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_name", CStr(modifierItem("name")))
+                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_price", CStr(modifierItem("price")))
                                 xmlModifier &= xmlModifierItem
                             Next
                         End If
@@ -103,10 +103,10 @@ Public Class ClassEssenserviceToLieferservice
 <categoryname><![CDATA[@product_categoryname]]></categoryname>
 </product>
 "
-                            xmlProduct = xmlProduct.Replace("@product_productid", prodItem("name"))
+                            xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
                             xmlProduct = xmlProduct.Replace("@product_number", 1)
-                            xmlProduct = xmlProduct.Replace("@product_name", prodItem("name"))
-                            xmlProduct = xmlProduct.Replace("@product_price", prodItem("value"))
+                            xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                            xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
                             xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
                             xmlProducts &= xmlProduct
                         Next
@@ -127,10 +127,10 @@ Public Class ClassEssenserviceToLieferservice
 <categoryname><![CDATA[@product_categoryname]]></categoryname>
 </product>
 "
-                            xmlProduct = xmlProduct.Replace("@product_productid", prodItem("name"))
+                            xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
                             xmlProduct = xmlProduct.Replace("@product_number", 1)
-                            xmlProduct = xmlProduct.Replace("@product_name", prodItem("name"))
-                            xmlProduct = xmlProduct.Replace("@product_price", prodItem("value"))
+                            xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                            xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
                             xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
                             xmlProducts &= xmlProduct
                         Next
@@ -139,12 +139,12 @@ Public Class ClassEssenserviceToLieferservice
                     xmlLW = xmlLW.Replace("@products", xmlProducts)
 
 
-                    xmlLW = xmlLW.Replace("@subtotal", orderItem("totalPrice"))
+                    xmlLW = xmlLW.Replace("@subtotal", CStr(orderItem("totalPrice")))
                     xmlLW = xmlLW.Replace("@deliverycosts", 0)
 
 
-                    xmlLW = xmlLW.Replace("@totalDiscount", orderItem("totalDiscount"))
-                    xmlLW = xmlLW.Replace("@total", orderItem("totalPrice"))
+                    xmlLW = xmlLW.Replace("@totalDiscount", CStr(orderItem("totalDiscount")))
+                    xmlLW = xmlLW.Replace("@total", CStr(orderItem("totalPrice")))
 
                     Dim requestedDeliveryTimeIsAsap As JToken = orderItem("requestedDeliveryTime")
 
