@@ -31,7 +31,7 @@ Public Class FormStart
                 Try
                     ' A missing or unreadable delivery time is ignored and the pop-up shows only
                     ' the transport method.
-                    Zustellzeit = CStr(intrasell.vorgang.GetVorgangEigenschaft(intraSellOrder.Typ, intraSellOrder.Nummer, "Zustellzeit"))
+                    Zustellzeit = CStr(intraSellOrder.Zustellzeit)
                 Catch ex As Exception
                 End Try
                 shownPopUp = IntraSell_Net_Base.PopUp.ShowPopUp(woher, intraSellOrder.Woher, intraSellOrder.Typ, intraSellOrder.Nummer, intraSellOrder.TransportMethode & " " & Zustellzeit, icon)
