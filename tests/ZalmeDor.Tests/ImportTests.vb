@@ -1,0 +1,91 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports IntraSell_DLL
+Imports ZalmeDor
+
+''' <summary>
+''' Order files in a plugin's in-folder become AU documents, as FormStart's import timer runs them.
+''' </summary>
+Public Class ImportTests
+    Private ReadOnly folder As String
+
+    Public Sub New()
+        TestDatabase.Reset()
+        folder = Programm.InFolder("lieferservice")
+        Programm.Setting("bradavik_aktiv", "True")
+        Programm.Setting("bradavik_in", folder)
+    End Sub
+
+    Private Function Ok(name As String) As String
+        Return folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "ok" & Path.DirectorySeparatorChar) & name
+    End Function
+
+    <Fact>
+    Public Sub OrderFileBecomesAnOrderAndIsNotImportedTwice()
+        File.WriteAllText(folder & "4711.xml", Programm.OrderXml("Huber", "+43 (1) 555-0100", "2.00", "2.20", "25.20",
+                                                             "Pizza;2;9.90;Pizza|Oliven;1.10", "Cola;1;3.00;Getränke"))
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            f.FileImportChecks()
+
+            Dim kopf As DataRow = OpenRecordsetInMemory("select * from buchVorgang where Typ = 'AU'").Rows(0)
+            Assert.Equal("bradavik:orderid:4711", kopf("Woher"))
+            Assert.Equal("Zustellung", kopf("TransportMethode"))
+            Assert.Equal("Bar", kopf("ZahlungsMethode"))
+            Assert.Equal("18:30", kopf("Zustellzeit"))
+            Assert.Equal({22.5D, 2.7D, 25.2D}, {CDec(kopf("Summe")), CDec(kopf("SummeMWST")), CDec(kopf("SummeBrutto"))})
+            Dim zeilen As DataTable = OpenRecordsetInMemory("select Bezeichnung, Stk, Preis_Brutto, MWSTSatz from [buchVorgang-Artikel] order by ID")
+            Assert.Equal({"Pizza 2 9,9 10", "extra Oliven 2 1,1 10", "Cola 1 3 20", "Rabatt  Neukunde 1 -2 0", "Zustellgebühr 1 2,2 10"},
+                         zeilen.Rows.Cast(Of DataRow).Select(Function(r) String.Format("{0} {1:0.##} {2:0.##} {3:0.##}", r(0), r(1), r(2), r(3))).ToArray())
+            Dim kunde As DataRow = OpenRecordsetInMemory("select a.*, s.Kundengruppe from ofAdressen a join [ofadressen-settings] s on s.IDNR = a.IDNR").Rows(0)
+            Assert.Equal(kopf("KundNr"), kunde("IDNR"))
+            Assert.Equal({"Huber", "+43 1 5550100", "Hauptstraße 5, Stock: 2, Tür: 7", "Online"}, {kunde("Name"), kunde("Tel"), kunde("Adresse"), kunde("Kundengruppe")})
+            Assert.False(File.Exists(folder & "4711.xml"))
+            Assert.True(File.Exists(Ok("4711.xml")))
+            Assert.Single(f.ListPopUps)
+
+            ' The same order again, and a second order of the same customer.
+            File.Copy(Ok("4711.xml"), folder & "4711.xml")
+            File.WriteAllText(folder & "4712.xml", Programm.OrderXml("Huber", "+43 1 5550100", Nothing, "0", "9.90", "Pizza;1;9.90;Pizza"))
+            f.FileImportChecks()
+            Assert.Equal(2L, CLng(FirstRow("select count(*) from buchVorgang where Typ = 'AU'")))
+            Assert.Equal(1L, CLng(FirstRow("select count(distinct KundNr) from buchVorgang")))
+            Assert.Equal(1L, CLng(FirstRow("select count(*) from ofAdressen")))
+            Assert.Empty(Directory.GetFiles(folder))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VatRatesFollowCategorySwitchAndExistingArticle()
+        Dim datei As String = folder & "1.xml"
+        File.WriteAllText(datei, Programm.OrderXml("Maier", "1", Nothing, "2.10", "0", "Salat;1;8.80;Salate", "Wein;1;6.00;Getränke"))
+        IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(datei, "VIP")
+        Assert.Equal({10D, 20D, 10D}, OpenRecordsetInMemory("select MWSTSatz from [buchVorgang-Artikel] order by ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+
+        RunSQL("delete from [buchVorgang-Artikel]")
+        RunSQL("insert into grArtikel (Bezeichnung, MWST, PreisATS, PreisATS_Brutto) values ('Suppe', 20, 5, 6)")
+        SetVarValue("REG_KASSE_MWST_5_PROZENT_AKTIV", "True")
+        File.WriteAllText(folder & "2.xml", Programm.OrderXml("Maier", "1", Nothing, "2.10", "0", "Salat;1;8.80;Salate", "Suppe;1;6.00;Suppen"))
+        IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(folder & "2.xml", "VIP")
+        Assert.Equal({5D, 20D, 5D}, OpenRecordsetInMemory("select MWSTSatz from [buchVorgang-Artikel] order by ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+        Assert.Null(IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(folder & "2.xml", "VIP"))
+    End Sub
+
+    <Fact>
+    Public Sub FilesLeftInNokAreOfferedAndMovedBackForTheNextTick()
+        Dim nok As String = folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "nok" & Path.DirectorySeparatorChar)
+        Directory.CreateDirectory(nok)
+        File.WriteAllText(nok & "4713.xml", Programm.OrderXml("Berger", "2", Nothing, "0", "9.90", "Pizza;1;9.90;Pizza"))
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim achtung As Form = Application.OpenForms.OfType(Of Achtung)().Last()
+            Dim button As Button = CType(achtung.Controls.Find("ButtonAktion", True)(0), Button)
+            Assert.Equal("Noch einmal versuchen", button.Text)
+            button.PerformClick()
+            Assert.True(File.Exists(folder & "4713.xml"))
+            f.FileImportChecks()
+            Assert.Equal("bradavik:orderid:4713", FirstRow("select Woher from buchVorgang"))
+            Assert.True(File.Exists(Ok("4713.xml")))
+        End Using
+    End Sub
+End Class
