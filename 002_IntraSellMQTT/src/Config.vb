@@ -4,7 +4,7 @@ Imports IntraSell_DLL
 ''' Dialog for the three broker settings; CreateClient reads the saved values on its next call.
 ''' </summary>
 Public Class Config
-    Public settings As New ClassSettings
+    Public settings As ClassSettings = MQTT.settings
 
     Private Sub Config_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
