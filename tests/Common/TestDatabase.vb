@@ -35,10 +35,13 @@ Public Module TestDatabase
         Dim settingsFile As String = ClassSettings.GetFileName()
         Dim folder As String = IO.Path.GetDirectoryName(IO.Path.GetFullPath(settingsFile))
         IO.Directory.CreateDirectory(folder)
+        IO.File.Delete(settingsFile)
         Using settings As New ClassSettings
             settings.Write("intrasell_daten_2_ConnectionString", ConnectionString)
         End Using
         ConnOpen(ConnectionString)
+        ' The upgrade files lie beside the test assembly, as beside the program.
+        ModuleCommons.appPath = AppDomain.CurrentDomain.BaseDirectory
         ClassDBUpgrade.ProcessAllSQLFilesStatic()
         ModuleTableCache.InvalidateCache()
     End Sub

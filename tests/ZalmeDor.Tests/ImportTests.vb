@@ -48,6 +48,7 @@ Public Class ImportTests
             File.Copy(Ok("4711.xml"), folder & "4711.xml")
             File.WriteAllText(folder & "4712.xml", Programm.OrderXml("Huber", "+43 1 5550100", Nothing, "0", "9.90", "Pizza;1;9.90;Pizza"))
             f.FileImportChecks()
+            f.FileImportChecks()
             Assert.Equal(2L, CLng(FirstRow("select count(*) from buchVorgang where Typ = 'AU'")))
             Assert.Equal(1L, CLng(FirstRow("select count(distinct KundNr) from buchVorgang")))
             Assert.Equal(1L, CLng(FirstRow("select count(*) from ofAdressen")))
@@ -65,9 +66,9 @@ Public Class ImportTests
         RunSQL("delete from [buchVorgang-Artikel]")
         RunSQL("insert into grArtikel (Bezeichnung, MWST, PreisATS, PreisATS_Brutto) values ('Suppe', 20, 5, 6)")
         SetVarValue("REG_KASSE_MWST_5_PROZENT_AKTIV", "True")
-        File.WriteAllText(folder & "2.xml", Programm.OrderXml("Maier", "1", Nothing, "2.10", "0", "Salat;1;8.80;Salate", "Suppe;1;6.00;Suppen"))
+        File.WriteAllText(folder & "2.xml", Programm.OrderXml("Maier", "1", Nothing, "2.10", "0", "Salat;1;8.80;Salate", "Suppe;1;6.00;Suppen", "Nudeln;1;9.00;Nudeln"))
         IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(folder & "2.xml", "VIP")
-        Assert.Equal({5D, 20D, 5D}, OpenRecordsetInMemory("select MWSTSatz from [buchVorgang-Artikel] order by ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+        Assert.Equal({10D, 20D, 5D, 5D}, OpenRecordsetInMemory("select MWSTSatz from [buchVorgang-Artikel] order by ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
         Assert.Null(IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(folder & "2.xml", "VIP"))
     End Sub
 
@@ -81,11 +82,41 @@ Public Class ImportTests
             Dim achtung As Form = Application.OpenForms.OfType(Of Achtung)().Last()
             Dim button As Button = CType(achtung.Controls.Find("ButtonAktion", True)(0), Button)
             Assert.Equal("Noch einmal versuchen", button.Text)
+            Application.DoEvents()
             button.PerformClick()
             Assert.True(File.Exists(folder & "4713.xml"))
             f.FileImportChecks()
             Assert.Equal("bradavik:orderid:4713", FirstRow("select Woher from buchVorgang"))
             Assert.True(File.Exists(Ok("4713.xml")))
+            achtung.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BrokenFileGoesToNokItsErrorIsShownOnceAndMailed()
+        Server.Start()
+        Dim mjam As String = Programm.InFolder("mjam")
+        Programm.Setting("mjam_aktiv", "True")
+        Programm.Setting("mjam_in", mjam)
+        File.WriteAllText(mjam & "99.xml", "<order><customer>kaputt</order>")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            f.FileImportChecks()
+            Assert.Empty(Directory.GetFiles(mjam))
+            Assert.True(File.Exists(mjam.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "nok" & Path.DirectorySeparatorChar) & "99.xml"))
+            Dim fehler As String = Assert.Single(f.ListErrors)
+            Assert.Contains("99.xml vom System mjam konnte nicht verarbeitet werden", fehler)
+
+            f.CheckImportErrors()
+            f.CheckImportErrors()
+            Dim achtung As Form = Application.OpenForms.OfType(Of Achtung)().Last()
+            Assert.Equal(fehler, CType(achtung.Controls.Find("TextBoxNachricht", True)(0), TextBox).Text)
+            achtung.Close()
+            Dim mails = Server.Calls("servicesms").Select(Function(c) c("notification")).ToList()
+            Assert.Equal(2, mails.Count)
+            Assert.All(mails, Sub(m) Assert.Equal("true", CStr(m("SendEmail"))))
+            Assert.Contains("99.xml", CStr(mails(0)("EmailBetreff")))
+            Assert.Equal(fehler, CStr(mails(1)("Nachricht")))
         End Using
     End Sub
 End Class
