@@ -14,15 +14,15 @@ Public Class BradavikPOSAPIClient
         Dim settings As IntraSell_DLL.ClassSettings = New IntraSell_DLL.ClassSettings
         Dim takeawaySettings = New TakeawaySettings
         If sandbox Then
-            takeawaySettings.OrdersUrl = "https://sandbox-pull-posapi.takeaway.com/1.0/orders/1234567"
-            takeawaySettings.StatusUrl = "https://sandbox-pull-posapi.takeaway.com/1.0/status"
+            takeawaySettings.OrdersUrl = If(settings.Read("bradavik_POSAPI_sandbox_orders_url"), "https://sandbox-pull-posapi.takeaway.com/1.0/orders/1234567")
+            takeawaySettings.StatusUrl = If(settings.Read("bradavik_POSAPI_sandbox_status_url"), "https://sandbox-pull-posapi.takeaway.com/1.0/status")
             takeawaySettings.API_KEY = "abc123"
             takeawaySettings.restaurantid = "test-username-123"
             takeawaySettings.username = "test-username-123"
             takeawaySettings.password = "test-password-123"
         Else
             takeawaySettings.OrdersUrl = settings.Read("bradavik_POSAPI_api_url" & InstanzNr)
-            takeawaySettings.StatusUrl = "https://posapi.takeaway.com/1.0/status"
+            takeawaySettings.StatusUrl = If(settings.Read("bradavik_POSAPI_status_url" & InstanzNr), "https://posapi.takeaway.com/1.0/status")
             takeawaySettings.API_KEY = settings.Read("bradavik_POSAPI_api_key" & InstanzNr)
             takeawaySettings.restaurantid = settings.Read("bradavik_POSAPI_restaurant_id" & InstanzNr)
             takeawaySettings.username = settings.Read("bradavik_POSAPI_restaurant_username" & InstanzNr)
