@@ -16,6 +16,20 @@ Public Module Programm
         Return CType(forms.GetType().GetProperty("FormStart").GetValue(forms), FormStart)
     End Function
 
+    ''' <summary>
+    ''' Runs the program's message loop (its timers, the continuations of its downloads) until the
+    ''' condition holds; False after the given seconds.
+    ''' </summary>
+    Public Function WarteBis(bedingung As Func(Of Boolean), Optional sekunden As Integer = 30) As Boolean
+        Dim ende As Date = Now.AddSeconds(sekunden)
+        Do
+            System.Windows.Forms.Application.DoEvents()
+            If bedingung() Then Return True
+            Threading.Thread.Sleep(50)
+        Loop While Now < ende
+        Return False
+    End Function
+
     Public Sub Setting(key As String, value As String)
         Using settings As New ClassSettings
             settings.Write(key, value)
