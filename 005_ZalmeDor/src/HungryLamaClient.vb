@@ -75,6 +75,7 @@ Public Class HungryLamaClient
 
         template = template.Replace("@id", orderStatus.id)
         template = template.Replace("@status", orderStatus.status)
+        template = template.Replace("@key", orderStatus.key)
         template = template.Replace("@text", orderStatus.text)
         template = template.Replace("@changedDeliveryTime", orderStatus.changedDeliveryTime)
 
@@ -152,6 +153,7 @@ End Class
 Public Class HungryLamaOrderStatusMessage
     Public Property id As String
     Public Property status As String
+    Public Property key As String
     Public Property changedDeliveryTime As String 'for confirmed_change_delivery_time
     Public Property text As String
 

@@ -11,18 +11,19 @@ Public Class HungryLamaConfirm
     Private client As New HungryLamaClient
 
     ''' <summary>
-    ''' Whole minutes move the delivery time from now; other text is passed on as it is. Returns
-    ''' the client's reply, or an error text.
+    ''' The order reference has the form "id_key", as the converter names the order file. Whole
+    ''' minutes move the delivery time from now; other text is passed on as it is. Returns the
+    ''' client's reply, or an error text.
     ''' </summary>
-    Function SendOrderZustellzeit(orderID As String, info As String) As String
+    Function SendOrderZustellzeit(orderID_orderKey As String, info As String) As String
         Try
-            WriteLog($"HungryLama SendOrderZustellzeit orderID: {orderID} Info: {info}")
+            WriteLog($"HungryLama SendOrderZustellzeit orderID: {orderID_orderKey} Info: {info}")
             Dim Minuten As Integer = 0
             If IsNumeric(info) Then
                 Minuten = CInt(info)
             End If
             Dim changedDeliveryTime = Format(Now.AddMinutes(Minuten).ToUniversalTime, "yyyy-MM-ddTHH:mm:ss+00:00")
-            Dim msg As New HungryLamaOrderStatusMessage With {.id = orderID, .status = HungryLamaOrderStatus.confirmed_change_delivery_time, .changedDeliveryTime = changedDeliveryTime, .text = "Zustellzeit bestätigt " & changedDeliveryTime}
+            Dim msg As New HungryLamaOrderStatusMessage With {.id = Split(orderID_orderKey, "_")(0), .key = Split(orderID_orderKey, "_")(1), .status = HungryLamaOrderStatus.confirmed_change_delivery_time, .changedDeliveryTime = changedDeliveryTime, .text = "Zustellzeit bestätigt " & changedDeliveryTime}
             If Not IsNumeric(info) Then
                 msg.text = "Zustellung " & info
             End If
@@ -38,10 +39,10 @@ Public Class HungryLamaConfirm
     ''' Maps the IntraSell status to the platform's; a status without counterpart is not sent and
     ''' gives Nothing.
     ''' </summary>
-    Function SendOrderStatus(vorgang As VorgangInBearbeitung, orderID As String, intraSellStatus As String) As String
+    Function SendOrderStatus(vorgang As VorgangInBearbeitung, orderID_orderKey As String, intraSellStatus As String) As String
         Try
-            WriteLog($"HungryLama SendOrderStatus orderID: {orderID} Status: {intraSellStatus}")
-            Dim msg As New HungryLamaOrderStatusMessage With {.id = orderID, .changedDeliveryTime = "", .text = "Order Status " & intraSellStatus}
+            WriteLog($"HungryLama SendOrderStatus orderID: {orderID_orderKey} Status: {intraSellStatus}")
+            Dim msg As New HungryLamaOrderStatusMessage With {.id = Split(orderID_orderKey, "_")(0), .key = Split(orderID_orderKey, "_")(1), .changedDeliveryTime = "", .text = "Order Status " & intraSellStatus}
             If intraSellStatus = VorgangStatus.NEU Or intraSellStatus = VorgangStatus.AUSGEDRUCKT Or intraSellStatus = VorgangStatus.ABGESCHLOSSEN Then
                 msg.status = HungryLamaOrderStatus.printed
             ElseIf intraSellStatus = VorgangStatus.ANGENOMMEN Then

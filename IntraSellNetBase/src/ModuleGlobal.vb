@@ -7,6 +7,14 @@ Public Module ModuleGlobal
     Public Event CommandRequestEvent(ByVal cmd As IntraSell_Net_Web_Data_DLL.IntraSellCommand)
 
     ''' <summary>
+    ''' Hands a command to ZalmeDor: raises CommandRequestEvent, which its IntraSellCommandListener
+    ''' handles (a delivery time for the platform, a new status).
+    ''' </summary>
+    Public Sub CommandRequest(ByVal cmd As IntraSell_Net_Web_Data_DLL.IntraSellCommand)
+        RaiseEvent CommandRequestEvent(cmd)
+    End Sub
+
+    ''' <summary>
     ''' Sets the connection string the program uses (IntraSell_DLL.FunctionsDB.GetConnString and, while
     ''' it is closed, the shared connection CurrentDB).
     ''' </summary>

@@ -24,7 +24,10 @@ Partial Class PopUp
         Me.LabelVorgang = New System.Windows.Forms.Label()
         Me.LabelText = New System.Windows.Forms.Label()
         Me.ButtonOK = New System.Windows.Forms.Button()
+        Me.NumericUpDownMinuten = New System.Windows.Forms.NumericUpDown()
+        Me.ButtonBestaetigen = New System.Windows.Forms.Button()
         CType(Me.PictureBoxIcon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownMinuten, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PictureBoxIcon
@@ -67,11 +70,32 @@ Partial Class PopUp
         Me.ButtonOK.Text = "OK"
         Me.ButtonOK.UseVisualStyleBackColor = True
         '
+        'NumericUpDownMinuten
+        '
+        Me.NumericUpDownMinuten.Increment = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.NumericUpDownMinuten.Location = New System.Drawing.Point(12, 114)
+        Me.NumericUpDownMinuten.Maximum = New Decimal(New Integer() {240, 0, 0, 0})
+        Me.NumericUpDownMinuten.Name = "NumericUpDownMinuten"
+        Me.NumericUpDownMinuten.Size = New System.Drawing.Size(64, 20)
+        Me.NumericUpDownMinuten.TabIndex = 5
+        Me.NumericUpDownMinuten.Value = New Decimal(New Integer() {30, 0, 0, 0})
+        '
+        'ButtonBestaetigen
+        '
+        Me.ButtonBestaetigen.Location = New System.Drawing.Point(88, 110)
+        Me.ButtonBestaetigen.Name = "ButtonBestaetigen"
+        Me.ButtonBestaetigen.Size = New System.Drawing.Size(190, 30)
+        Me.ButtonBestaetigen.TabIndex = 6
+        Me.ButtonBestaetigen.Text = "Bestätigen (Minuten)"
+        Me.ButtonBestaetigen.UseVisualStyleBackColor = True
+        '
         'PopUp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(380, 150)
+        Me.Controls.Add(Me.ButtonBestaetigen)
+        Me.Controls.Add(Me.NumericUpDownMinuten)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.LabelText)
         Me.Controls.Add(Me.LabelVorgang)
@@ -81,6 +105,7 @@ Partial Class PopUp
         Me.Name = "PopUp"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         CType(Me.PictureBoxIcon, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDownMinuten, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -90,4 +115,6 @@ Partial Class PopUp
     Friend WithEvents LabelVorgang As System.Windows.Forms.Label
     Friend WithEvents LabelText As System.Windows.Forms.Label
     Friend WithEvents ButtonOK As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDownMinuten As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ButtonBestaetigen As System.Windows.Forms.Button
 End Class
