@@ -7,6 +7,6 @@ Public Class OrderOpenWorker
         Call WriteLog("Got " & inputJSONFilename)
         Dim portalConverter As New ZalmeDor.ClassFoodoraPortalToLieferservice
         ' Always converts into c:\mjam\in with errors thrown, using the portal converter.
-        portalConverter.Convert("c:\mjam\in", inputJSONFilename, True)
+        portalConverter.Convert(ZalmeDor.FolderUtil.Pfad("c:\mjam\in"), inputJSONFilename, True)
     End Sub
 End Class

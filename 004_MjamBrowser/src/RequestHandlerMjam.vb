@@ -77,7 +77,7 @@ Public Class MjamResourceRequestHandler
                 Call WriteLog("Convert file " & filename)
                 ' Errors are not thrown by the converter, and anything thrown anyway is caught
                 ' below and reported.
-                Converter.Convert("c:\mjam\in", filename, throwErros:=False)
+                Converter.Convert(ZalmeDor.FolderUtil.Pfad("c:\mjam\in"), filename, throwErros:=False)
             End If
         Catch ex As Exception
             Call HandleAppError(ex, NameOf(OnResourceLoadComplete), True)

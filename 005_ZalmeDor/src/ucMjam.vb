@@ -49,7 +49,7 @@ Public Class ucMjam
             ' it.
             KillMjamBrowser()
 
-            Dim exe As String = FunctionsVars.VarValue_Default("MJAM_BROWSER_EXE", "MjamBrowser\MjamBrowser.exe")
+            Dim exe As String = FolderUtil.Pfad(FunctionsVars.VarValue_Default("MJAM_BROWSER_EXE", "MjamBrowser\MjamBrowser.exe"))
             If Not File.Exists(exe) Then
                 Dim o As OpenFileDialog = New OpenFileDialog()
 
@@ -66,7 +66,7 @@ Public Class ucMjam
             End If
 
             If File.Exists(exe) Then
-                Shell(exe, AppWinStyle.NormalFocus)
+                Shell(Path.GetFullPath(exe) & " configfile=" & Path.GetFullPath(ClassSettings.GetFileName()), AppWinStyle.NormalFocus)
             End If
         Else
             KillMjamBrowser()

@@ -104,6 +104,11 @@ Module Server
                 Return New JObject From {{"details", New JObject From {{"ids", ids}}}}.ToString()
             Case "essenservice"
                 Return "{""orders"":[" & String.Join(",", bodies) & "]}"
+            Case "mjam"
+                ' MjamBrowser's pages: /mjam/deliveries lists the orders (restaurant partner),
+                ' /mjam/query/{id} answers one order (portal).
+                If segments.Length >= 3 AndAlso segments(1) = "query" Then Return Find(liste, segments(2), status)
+                Return "[" & String.Join(",", bodies) & "]"
             Case Else
                 ' Lieferservice POSAPI (posapi1, posapi2), HungryLama and any other: a JSON array.
                 Return "[" & String.Join(",", bodies) & "]"
@@ -144,7 +149,7 @@ Module Server
         Return "{""error"":""unknown admin call""}"
     End Function
 
-    ' The id each client or converter takes from an order: AppSmart <id>, DeliveryHero token,
+    ' The id each client or converter takes from an order: AppSmart <id>, DeliveryHero (and Mjam) token,
     ' Essenservice orderKey, the others id.
     Private Function OrderId(platform As String, body As String) As String
         If platform = "appsmart" Then
@@ -155,7 +160,7 @@ Module Server
         End If
         Dim order As JObject = JObject.Parse(body)
         Select Case platform
-            Case "deliveryhero"
+            Case "deliveryhero", "mjam"
                 Return CStr(order("token"))
             Case "essenservice"
                 Return CStr(order("orderKey"))
