@@ -66,7 +66,7 @@ Public Class ucMjam
             End If
 
             If File.Exists(exe) Then
-                Shell(Path.GetFullPath(exe) & " configfile=" & Path.GetFullPath(ClassSettings.GetFileName()), AppWinStyle.NormalFocus)
+                Shell(Path.GetFullPath(exe) & " ""configfile=" & Path.GetFullPath(ClassSettings.GetFileName()) & """", AppWinStyle.NormalFocus)
             End If
         Else
             KillMjamBrowser()
