@@ -40,6 +40,7 @@ Public Class ClassEssenserviceToLieferservice
                     xmlLW = xmlLW.Replace("@firstname", "")
                     xmlLW = xmlLW.Replace("@lastname", "")
                     xmlLW = xmlLW.Replace("@customertelephone", CStr(orderItem("customer")("phoneNumber")))
+                    xmlLW = xmlLW.Replace("@email", "")
                     xmlLW = xmlLW.Replace("@deliveryarea", CStr(orderItem("customer")("extraAddressInfo")))
                     xmlLW = xmlLW.Replace("@postcode", CStr(orderItem("customer")("postalCode")))
                     xmlLW = xmlLW.Replace("@city", CStr(orderItem("customer")("city")))

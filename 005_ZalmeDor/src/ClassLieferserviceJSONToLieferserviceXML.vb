@@ -100,7 +100,7 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
                 XMLContent = XMLContent.Replace("@source", CStr(order("platform")))
                 XMLContent = XMLContent.Replace("@paymentmethod", MapPaymentMethod(order("paymentMethod")))
                 XMLContent = XMLContent.Replace("@alternativeamount", "0")
-                XMLContent = XMLContent.Replace("@electronicallypaid", (CType(order("isPaid"), String)) = "true")
+                XMLContent = XMLContent.Replace("@electronicallypaid", LCase(CType(order("isPaid"), String)) = "true")
 
                 XMLContent = XMLContent.Replace("@customerbusinessname", CStr(order("customer")("companyName")))
                 XMLContent = XMLContent.Replace("@customername", CStr(order("customer")("name")))
@@ -301,7 +301,7 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
                 Try
                     Dim JSONContent As String = File.ReadAllText(filePath)
                     Dim order As JObject = CType(JsonConvert.DeserializeObject(JSONContent), JObject)
-                    Dim convertedFile As String = ConvertOrder(sourceFolder, order, CType(system, Systems))
+                    Dim convertedFile As String = ConvertOrder(sourceFolder, order, CType([Enum].Parse(GetType(Systems), system, True), Systems))
                     If convertedFile IsNot Nothing Then
                         extractVorgangBradaVik.LoadFile(convertedFile, system, interfaceSchnittstelle, True)
                     End If

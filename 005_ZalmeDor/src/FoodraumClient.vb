@@ -21,7 +21,8 @@ Public Module FoodraumClient
         'erzwingt security mode tls12
         System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
         Dim xClient As WebClient = New WebClient()
-        xClient.Headers.Add("x-api-key:" & settings.Read("talnorio_restaurant_id"))
+        xClient.Encoding = System.Text.Encoding.UTF8
+        xClient.Headers.Add("x-api-key:" & settings.Read("Talnorio_restaurant_id"))
 
         Return xClient
     End Function

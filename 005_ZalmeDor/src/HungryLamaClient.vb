@@ -18,8 +18,8 @@ Public Class HungryLamaClient
 
         Dim settings As New HungryLamaClientSettings
         If sandbox Then
-            settings.OrdersUrl = "https://sandbox-api.example/api/v1/order/49"
-            settings.StatusUrl = "https://sandbox-api.example/api/v1/order/status"
+            settings.OrdersUrl = If(mySettings.Read("hungrylama_sandbox_orders_url"), "https://sandbox-api.example/api/v1/order/49")
+            settings.StatusUrl = If(mySettings.Read("hungrylama_sandbox_status_url"), "https://sandbox-api.example/api/v1/order/status")
             settings.username = "<SANDBOX_USERNAME>"
             settings.password = "<SANDBOX_PASSWORD>"
         Else

@@ -158,6 +158,7 @@ Public Class ucEssenservice
                 Dim strAPI = TextBoxAPIURL.Text & TextBoxRestaurantId.Text
                 IntraSell_DLL.ModuleLog.WriteLog("Call URL " & strAPI)
                 Dim client As WebClient = New WebClient()
+                client.Encoding = System.Text.Encoding.UTF8
                 client.Headers.Add("username", "<username>")
                 client.Headers.Add("password", "<password>")
                 Dim order As String = client.DownloadString(strAPI)
