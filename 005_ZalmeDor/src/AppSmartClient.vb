@@ -25,7 +25,7 @@ Public Class AppSmartClient
             .Benutzer = clsSettings.Read("appsmart_benutzer"),
             .Passwort = clsSettings.Read("appsmart_passwort"),
             .ApiUrl = clsSettings.Read("appsmart_api_url"),
-            .BranchID_Optional = clsSettings.Read("appsmart_branch")
+            .BranchID_Optional = clsSettings.Read("appsmart_branch_id")
         }
         Return settings
     End Function

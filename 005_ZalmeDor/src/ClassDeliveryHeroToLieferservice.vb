@@ -222,8 +222,8 @@ Public Class ClassDeliveryHeroToLieferservice
                 Dim delivery As Boolean = CType(jsonObject("expeditionType"), String) <> "pickup"
                 ' Must stay after @deliverytime, @deliverycosts and @deliveryarea have been
                 ' replaced. "@delivery" is a prefix of those placeholders and would corrupt them.
-                ' The value written is True when expeditionType is "pickup".
-                xmlString = xmlString.Replace("@delivery", CType(Not delivery, String))
+                ' The value written is False when expeditionType is "pickup".
+                xmlString = xmlString.Replace("@delivery", CType(delivery, String))
             End With
             ' An existing file is never overwritten, even by a fresh instance.
             If Not System.IO.File.Exists(xmlfileName) Then
