@@ -100,7 +100,7 @@ Public Class BradavikPOSAPIClient
 
             ' Send post and get the posted text
             Dim outstream As IO.Stream = webClient.OpenWrite(settings.StatusUrl)
-            Dim data = Encoding.ASCII.GetBytes(statusMsg)
+            Dim data = Encoding.UTF8.GetBytes(statusMsg)
             outstream.Write(data, 0, data.Length)
             outstream.Close()
 

@@ -82,6 +82,7 @@ Public Class ClassAppSmartToLieferservice
                 big_template = big_template.Replace("@firstname", ordernode_customer.Item("firstname").InnerText)
                 big_template = big_template.Replace("@lastname", ordernode_customer.Item("lastname").InnerText)
                 big_template = big_template.Replace("@customertelephone", ordernode_customer.Item("phone").InnerText)
+                big_template = big_template.Replace("@email", "")
                 big_template = big_template.Replace("@deliveryarea", ordernode_customer.Item("department").InnerText)
                 big_template = big_template.Replace("@postcode", ordernode_customer.Item("zip").InnerText)
                 big_template = big_template.Replace("@city", ordernode_customer.Item("location").InnerText)

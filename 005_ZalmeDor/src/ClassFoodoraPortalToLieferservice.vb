@@ -63,6 +63,7 @@ Public Class ClassFoodoraPortalToLieferservice
                 xmlString = xmlString.Replace("@firstname", "-")
                 xmlString = xmlString.Replace("@lastname", "-")
                 xmlString = xmlString.Replace("@customertelephone", "-")
+                xmlString = xmlString.Replace("@email", "")
 
                 xmlString = xmlString.Replace("@street", CType(location("AddressText"), String))
                 xmlString = xmlString.Replace("@housenumber", "")

@@ -209,7 +209,7 @@ Public Class FormStart
                     KillZalmeDor()
                 End If
                 ' Click&Collect Order Handling, starte einen zusätzlichen "Workhorse"
-                Shell("ZalmeDor.exe mjam", AppWinStyle.NormalFocus)
+                Shell(Reflection.Assembly.GetExecutingAssembly().Location & " ""configfile=" & IO.Path.GetFullPath(ClassSettings.GetFileName()) & """ mjam", AppWinStyle.NormalFocus)
             End If
         End If
     End Sub
@@ -302,7 +302,7 @@ Public Class FormStart
     End Sub
 
     Private Sub ButtonZweiteMjamInstanz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonZweiteMjamInstanz.Click
-        Shell("ZalmeDor.exe mjam", AppWinStyle.NormalFocus)
+        Shell(Reflection.Assembly.GetExecutingAssembly().Location & " ""configfile=" & IO.Path.GetFullPath(ClassSettings.GetFileName()) & """ mjam", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub TimerFileImport_Tick(sender As Object, e As EventArgs) Handles TimerFileImport.Tick

@@ -12,6 +12,8 @@ Public Class ucMjam
     ''' </summary>
     Dim settings As ClassSettings = New ClassSettings
     Dim ExtractVorgangBradaVik As ExtractVorgangBradaVik = New ExtractVorgangBradaVik()
+    ' The MjamBrowser this control started; under Mono its process carries the runtime's name.
+    Dim mjamBrowserProzessId As Integer
 
 
     Public Property InstanzNr As String
@@ -66,7 +68,7 @@ Public Class ucMjam
             End If
 
             If File.Exists(exe) Then
-                Shell(Path.GetFullPath(exe) & " ""configfile=" & Path.GetFullPath(ClassSettings.GetFileName()) & """", AppWinStyle.NormalFocus)
+                mjamBrowserProzessId = Shell(Path.GetFullPath(exe) & " ""configfile=" & Path.GetFullPath(ClassSettings.GetFileName()) & """", AppWinStyle.NormalFocus)
             End If
         Else
             KillMjamBrowser()
@@ -77,6 +79,14 @@ Public Class ucMjam
 
     Public Sub KillMjamBrowser()
         Dim s As Process() = Process.GetProcessesByName("MjamBrowser")
+        If mjamBrowserProzessId <> 0 AndAlso Not s.Any(Function(x) x.Id = mjamBrowserProzessId) Then
+            Try
+                s = s.Append(Process.GetProcessById(mjamBrowserProzessId)).ToArray()
+            Catch ex As ArgumentException
+                ' It has exited already.
+            End Try
+        End If
+        mjamBrowserProzessId = 0
         For Each p As Process In s
             Try
 

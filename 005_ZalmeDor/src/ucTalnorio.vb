@@ -181,13 +181,13 @@ Public Class ucTalnorio
         Dim importFilename As String = fileDialog.FileName
 
         If File.Exists(importFilename) Then
-
+            Dim row = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(importFilename, "Foodraum")
         End If
 
     End Sub
 
     Private Sub ButtonConfirm_Click(sender As Object, e As EventArgs) Handles ButtonConfirm.Click
-
+        FoodraumClient.TestSendOrderStatus()
     End Sub
 
     Private Sub ButtonArtikelExport_Click(sender As Object, e As EventArgs) Handles ButtonArtikelExport.Click

@@ -70,6 +70,7 @@ Public Class ListenerTests
             CType(popUp.Controls.Find("ButtonBestaetigen", True)(0), Button).PerformClick()
 
             Assert.Matches("""id"":""101"".*""status"":""confirmed_change_delivery_time"".*""key"":""k1""", Body("posapi1"))
+            Assert.Contains("""text"":""Zustellzeit bestätigt ", Body("posapi1"))
             Assert.Contains("""id"":""102""", Body("posapi2"))
             Assert.Matches("""id"":""103"".*""status"":""confirmed_change_delivery_time"".*""key"":""k3""", Body("hungrylama"))
             Assert.EndsWith("remote1/username/dh/password/geheim/remoteOrder/t104/status/ACCEPTED/deliveryTime/25", CStr(Server.Calls("deliveryhero").Last()("path")))

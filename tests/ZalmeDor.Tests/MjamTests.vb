@@ -27,9 +27,27 @@ Public Class MjamTests
 
         Dim xml As String = File.ReadAllText(folder & "P-7.xml")
         For Each teil In {"<restaurant restaurantid=""v1"" />", "<street><![CDATA[Hauptstraße 5]]></street>", "<electronicallypaid>True</electronicallypaid>",
-                          "<name><![CDATA[Salami]]></name>", "<categoryname><![CDATA[Pizza]]></categoryname>", "<name><![CDATA[Oliven]]></name>",
+                          "<name><![CDATA[Salami]]></name>", "<email><![CDATA[]]></email>", "<categoryname><![CDATA[Pizza]]></categoryname>", "<name><![CDATA[Oliven]]></name>",
                           "<categoryname><![CDATA[Getränke]]></categoryname>", "<total>14.40</total>", "<delivery>True</delivery>"}
             Assert.Contains(teil, xml)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub MjamBrowserStartedHereIsEndedBeforeARestartAndWhenSwitchedOff()
+        TestDatabase.Reset()
+        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "005_ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
+        IntraSell_DLL.FunctionsVars.SetVarValue("MJAM_BROWSER_EXE", exe)
+        Programm.Setting("mjambrowser_aktiv", "True")
+        Using mjam As New ucMjam
+            mjam.StartEndRestaurantPartner()
+            Assert.True(Programm.WarteBis(Function() Programm.Prozesse(exe).Length = 1))
+            Dim erster As Process = Programm.Prozesse(exe)(0)
+            mjam.StartEndRestaurantPartner()
+            Assert.True(Programm.WarteBis(Function() Programm.Prozesse(exe).Length = 1 AndAlso Programm.Prozesse(exe)(0).Id <> erster.Id))
+            ' Switching off ends it.
+            mjam.KillMjamBrowser()
+            Assert.Empty(Programm.Prozesse(exe))
+        End Using
     End Sub
 End Class

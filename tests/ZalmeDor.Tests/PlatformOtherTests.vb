@@ -107,8 +107,25 @@ Public Class PlatformOtherTests
             Assert.Equal({"appsmart:orderid:5001|Zustellung|EC Karte (vor Ort)|24,1|Wagner|Favoritenstraße 22",
                           "Burger 2 9,5 10", "mit 1x Käse 2 0,8 10", "Wasser 1 2,5 10", "Rabatt 1 -1 10", "Zustellgebühr 1 2 10"}, Dokument(1))
             Assert.Contains("Adressenbemerkung: Hinterhof", CStr(FirstRow("select Notiz from buchVorgang")))
+            Assert.Equal("", FirstRow("select Email from ofAdressen").ToString())
             Assert.StartsWith("Zustellung ", PopUpText("AU 1"))
             Assert.EndsWith("/get-orders?branch_id=7", CStr(Server.Calls("appsmart")(0)("path")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TalnorioImportsTheChosenFileAndSendsTheTestConfirm()
+        Server.Start()
+        Programm.Setting("VIP_api_url", Server.Basis & "vip/")
+        Dim datei As String = Programm.InFolder("talnorio") & "9001_T9.xml"
+        File.WriteAllText(datei, Programm.OrderXml("Wolf", "01 2345678", Nothing, "0", "9.00", "Gulasch;1;9.00;Hauptspeisen"))
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Programm.DateiWaehlen(datei)
+            Klick(f, "UcTalnorio1", "ButtonImportfile")
+            Assert.Equal({"Foodraum:orderid:9001_T9|Zustellung|Bar|9|Wolf|Hauptstraße 5, Stock: 2, Tür: 7", "Gulasch 1 9 10"}, Dokument(1))
+            Klick(f, "UcTalnorio1", "ButtonConfirm")
+            Assert.Equal("{""order_id"": ""3"",""status"": ""3""}", CStr(Server.Calls("vip").Last()("body")))
         End Using
     End Sub
 

@@ -46,6 +46,35 @@ Public Module Programm
     End Function
 
     ''' <summary>
+    ''' The running processes whose command line names this program file.
+    ''' </summary>
+    Public Function Prozesse(exe As String) As Process()
+        Return Process.GetProcesses().Where(Function(p)
+                                                Try
+                                                    Return IO.File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(exe)
+                                                Catch ex As Exception
+                                                    Return False
+                                                End Try
+                                            End Function).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Answers the next file dialog the program opens with this file, as the user would: types
+    ''' it into "File name" and presses "Open".
+    ''' </summary>
+    Public Sub DateiWaehlen(datei As String)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().FirstOrDefault(Function(x) x.Text = "Open")
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   dialog.Controls.OfType(Of System.Windows.Forms.ComboBox)().ElementAt(1).Text = datei
+                                   dialog.Controls.OfType(Of System.Windows.Forms.Button)().First(Function(b) b.Text = "Open").PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>
     ''' An order file in the shape of the template the converters fill. Each product is
     ''' "name;count;price;category" with optional side dishes appended as "|name;price".
     ''' </summary>

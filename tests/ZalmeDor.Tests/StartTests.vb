@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Windows.Forms
 Imports ZalmeDor
 
@@ -26,6 +27,35 @@ Public Class StartTests
             Assert.Contains("SQL Files loaded", log)
             Assert.Equal(12, Find(Of TabControl)(f, "TabControlPlugins").TabPages.Count)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SecondMjamInstanceStartsWithTheSameSettingsFile()
+        ' A test run's settings file is "c:\IntraSell_Net\..." in the working folder, which the started
+        ' program cannot read by its full path on Linux; here it is a plain file, as with localconfig.
+        Dim dateiname As Reflection.FieldInfo = GetType(IntraSell_DLL.ClassSettings).GetField("DEFAULT_FILENAME", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim vorher As Object = dateiname.GetValue(Nothing)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "zalmedor_" & Guid.NewGuid().ToString("N"))
+        dateiname.SetValue(Nothing, Path.Combine(folder, "IntraSell_Net_Settings.xml"))
+        Try
+            TestDatabase.Reset()
+            Programm.Setting("mjam_in2", Path.Combine(folder, "mjam2", "in"))
+            Using f As New FormStart
+                f.Show()
+                Find(Of TabControl)(f, "TabControlPlugins").SelectedTab = Find(Of TabPage)(f, "TabPageSettings")
+                Application.DoEvents()
+                Find(Of Button)(f, "ButtonZweiteMjamInstanz").PerformClick()
+                ' The second instance loads its Mjam tab as instance 2, which creates the folder of mjam_in2.
+                Dim gestartet As Boolean = Programm.WarteBis(Function() Directory.Exists(Path.Combine(folder, "mjam2", "in")), 60)
+                For Each p In Programm.Prozesse(GetType(FormStart).Assembly.Location)
+                    p.Kill()
+                Next
+                Assert.True(gestartet)
+                Assert.True(f.Visible)
+            End Using
+        Finally
+            dateiname.SetValue(Nothing, vorher)
+        End Try
     End Sub
 
     <Fact>
