@@ -115,7 +115,7 @@ Public Class PlatformOtherTests
 
     <Fact>
     Public Sub TalnorioImportsTheChosenFileAndSendsTheTestConfirm()
-        ' The confirm goes through VIPClient, which keeps the settings it reads first for the whole run.
+        Server.Start()
         Programm.Setting("VIP_api_url", Server.Basis & "vip/")
         Dim datei As String = Programm.InFolder("talnorio") & "9001_T9.xml"
         File.WriteAllText(datei, Programm.OrderXml("Wolf", "01 2345678", Nothing, "0", "9.00", "Gulasch;1;9.00;Hauptspeisen"))
@@ -125,8 +125,7 @@ Public Class PlatformOtherTests
             Klick(f, "UcTalnorio1", "ButtonImportfile")
             Assert.Equal({"Foodraum:orderid:9001_T9|Zustellung|Bar|9|Wolf|Hauptstraße 5, Stock: 2, Tür: 7", "Gulasch 1 9 10"}, Dokument(1))
             Klick(f, "UcTalnorio1", "ButtonConfirm")
-            ' So does FoodraumClient, read by an earlier test; its log shows the call.
-            Assert.Contains("SendOrderStatus orderID :3_20190906_205325.xml Info: 15 Status: ZUGESTELLT", f.Controls.Find("txtLog", True)(0).Text)
+            Assert.Equal("{""order_id"": ""3"",""status"": ""3""}", CStr(Server.Calls("vip").Last()("body")))
         End Using
     End Sub
 

@@ -11,6 +11,11 @@ Public Module Programm
     ''' import queues its orders in.
     ''' </summary>
     Public Function MainForm() As FormStart
+        ' FoodraumClient and VIPClient keep the settings they read first for the whole run; here they
+        ' read the file as it is now, as at a start of the program.
+        For Each modul In {"ZalmeDor.FoodraumClient", "ZalmeDor.VIPClient"}
+            GetType(FormStart).Assembly.GetType(modul).GetField("settings", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, New ClassSettings)
+        Next
         Dim myProject As Type = GetType(FormStart).Assembly.GetType("ZalmeDor.My.MyProject")
         Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Return CType(forms.GetType().GetProperty("FormStart").GetValue(forms), FormStart)
