@@ -17,7 +17,7 @@ Public Module MQTT
         Try
             If client IsNot Nothing Then
                 Dim m = New MqttApplicationMessageBuilder().WithTopic(topic).WithPayload(message).Build()
-                client.PublishAsync(m)
+                client.PublishAsync(m).GetAwaiter().GetResult()
             End If
         Catch ex As Exception
             HandleAppError(ex, Nothing, True)
@@ -25,6 +25,7 @@ Public Module MQTT
     End Sub
 
     Public Async Function CreateClient(ByVal appName As String, ByVal mandant As String, ByVal topic As String) As Task(Of IMqttClient)
+        Dim client As IMqttClient = Nothing
         Try
             Dim read As String
             read = settings.Read("MQTT_BROKER_ADDRESS")
@@ -44,7 +45,7 @@ Public Module MQTT
             If mandant Is Nothing Then Return Nothing
             If topic Is Nothing Then Return Nothing
             Dim factory = New MqttFactory
-            Dim client As IMqttClient = factory.CreateMqttClient
+            client = factory.CreateMqttClient
             mandant = CleanForFilename(mandant)
             ' The GUID suffix gives every call a distinct id, so two instances of one app and
             ' mandant do not displace each other on the broker.
@@ -54,8 +55,8 @@ Public Module MQTT
                 .WithCredentials(MQTT_BROKER_USERNAME, MQTT_BROKER_PASSWORD) _
                 .WithClientId(clientId) _
                 .Build
-            ' Connect and subscribe failures end in the Catch, which logs and returns Nothing
-            ' instead of throwing.
+            ' Connect and subscribe failures end in the Catch, which logs, disposes the client and
+            ' returns Nothing instead of throwing.
             Await client.ConnectAsync(options, CancellationToken.None)
             Dim subscribeOptions As MqttClientSubscribeOptions = New MqttClientSubscribeOptionsBuilder() _
                 .WithTopicFilter(topic) _
@@ -65,6 +66,7 @@ Public Module MQTT
         Catch ex As Exception
             Debug.WriteLine("Error in CreateClient " & ex.ToString)
             WriteLog(ex)
+            If client IsNot Nothing Then client.Dispose()
         End Try
         Return Nothing
     End Function

@@ -53,7 +53,9 @@ Public Class Browser
             WriteLog("Error in SetWorker " + ex.Message)
         End Try
 
+        If c IsNot Nothing Then c.Dispose()
         c = New ChromiumWebBrowser(MjamWorker.GetLoginURL) With {.Dock = DockStyle.Fill}
+        AddHandler c.FrameLoadEnd, AddressOf Browser_FrameLoadEnd
 
         PanelBrowser.Controls.Clear()
         PanelBrowser.Controls.Add(c)
@@ -137,9 +139,11 @@ Public Class Browser
     End Sub
     Private Sub DeleteAndLoad()
         Try
-            ' The pattern matches every instance's orders file in the working directory, not only
-            ' this InstanzNr's.
-            DeleteAllFiles("*.json")
+            ' Only this InstanzNr's orders file and the captured responses, which were converted
+            ' when they arrived; other instances' orders files and other json files stay.
+            DeleteAllFiles("orders" + InstanzNr + ".json")
+            DeleteAllFiles("deliveries_*.json")
+            DeleteAllFiles("orders_*.json")
             c.Load(MjamWorker.GetLoginURL)
         Catch ex As Exception
             HandleAppError(ex, "Error in Method DeleteAndLoad")

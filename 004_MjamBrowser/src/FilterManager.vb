@@ -2,8 +2,8 @@ Imports CefSharp
 
 Public Class FilterManager
     ''' <summary>
-    ''' Shared across all handlers and keyed by request identifier. Entries are kept after the load
-    ''' completes.
+    ''' Shared across all handlers and keyed by request identifier. GetFilter takes an entry out when
+    ''' its load completes.
     ''' </summary>
     Private Shared dataList As New Dictionary(Of String, IResponseFilter)
 
@@ -15,7 +15,11 @@ Public Class FilterManager
     End Function
 
     Public Shared Function GetFilter(guid As String) As IResponseFilter
-        If dataList.ContainsKey(guid) Then Return dataList(guid)
+        If dataList.ContainsKey(guid) Then
+            Dim filter = dataList(guid)
+            dataList.Remove(guid)
+            Return filter
+        End If
         ' Requests that never got a filter, such as unmatched URLs, return Nothing here.
         Return Nothing
     End Function

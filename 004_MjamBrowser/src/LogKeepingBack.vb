@@ -65,7 +65,6 @@ Public Class MjamPortalResourceRequestHandler
             End If
             ' Bodies of 5 bytes or fewer are ignored.
             If filter.DataAll.Count > 5 Then
-#If DEBUG Then
                 ' Relative name, so the file lands in the working directory.
                 Dim filename As String = "orders_" & request.Identifier.ToString & ".json"
                 Dim content = System.Text.Encoding.UTF8.GetString(filter.DataAll.ToArray)
@@ -77,7 +76,6 @@ Public Class MjamPortalResourceRequestHandler
                     ' CefSharp callback.
                     Converter.Convert("c:\mjam\in", filename, False)
                 End If
-#End If
             End If
         Catch ex As Exception
             Call HandleAppError(ex, NameOf(OnResourceLoadComplete), True)

@@ -2,7 +2,8 @@
 ' 4.x versions), which cannot be had for .NET Framework 4.8 here. It holds only what IntraSell_MQTT
 ' uses: an MQTT 3.1.1 client over TCP that connects with a client id and credentials
 ' (CONNECT/CONNACK), subscribes to a topic filter (SUBSCRIBE/SUBACK), publishes with QoS 0 and
-' keeps the connection alive (PINGREQ). Messages the broker sends to it are read and dropped.
+' keeps the connection alive (PINGREQ) until it is disposed. Messages the broker sends to it are read
+' and dropped.
 Imports System.Net.Sockets
 Imports System.Text
 Imports MQTTnet.Client
@@ -43,6 +44,7 @@ End Namespace
 Namespace MQTTnet.Client
 
     Public Interface IMqttClient
+        Inherits IDisposable
         Function ConnectAsync(ByVal options As MqttClientOptions, ByVal cancellationToken As CancellationToken) As Task
         Function SubscribeAsync(ByVal options As MqttClientSubscribeOptions) As Task
         Function PublishAsync(ByVal applicationMessage As MqttApplicationMessage) As Task
@@ -158,6 +160,13 @@ Namespace MQTTnet.Client
             Senden(&H30, body)
             Return Task.CompletedTask
         End Function
+
+        ''' <summary>
+        ''' Closes the connection; the reading thread then ends and stops the pings.
+        ''' </summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If tcp IsNot Nothing Then tcp.Close()
+        End Sub
 
         Private Sub Ping(ByVal state As Object)
             Try

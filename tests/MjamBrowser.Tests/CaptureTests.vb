@@ -77,6 +77,8 @@ Public Class CaptureTests
         Assert.Contains("<street><![CDATA[Hauptstraße 5]]></street>", xml)
         Assert.Contains("<categoryname><![CDATA[Salate]]></categoryname>", xml)
         Assert.Contains("<total>9.90</total>", xml)
+        Dim filter = GetType(FilterManager).GetField("dataList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Assert.Empty(CType(filter.GetValue(Nothing), IDictionary(Of String, CefSharp.IResponseFilter)))
     End Sub
 
     <Fact>
@@ -86,5 +88,30 @@ Public Class CaptureTests
         Dim converter As New ClassMjamRestaurantPartnerToLieferservice With {.FilterTage = 2}
         converter.Convert(folder, datei, True)
         Assert.Equal({"B-2.xml"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' MjamBrowser's window saves each loaded page as orders.json; its reload deletes that file, not
+    ''' another instance's orders2.json.
+    ''' </summary>
+    <Fact>
+    Public Sub BrowserSavesThePageAndReloadKeepsOtherInstancesFiles()
+        Programm.Setting("mjam_aktiv_restaurant_partner", "True")
+        Programm.Setting("mjam_tage", "1")
+        File.WriteAllText("orders2.json", "[]")
+        File.Delete("orders.json")
+        Using form As New Browser
+            form.Show()
+            Try
+                Dim browser = CType(GetType(Browser).GetField("c", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), ChromiumWebBrowser)
+                browser.Load(Server.Basis & "mjam/deliveries")
+                Assert.True(Programm.WarteBis(Function() File.Exists("orders.json")))
+                CType(form.Controls.Find("ButtonNavigate", True)(0), Button).PerformClick()
+                Assert.False(File.Exists("orders.json"))
+                Assert.True(File.Exists("orders2.json"))
+            Finally
+                RemoveHandler ModuleLog.LogEvent, AddressOf form.PushLog
+            End Try
+        End Using
     End Sub
 End Class
