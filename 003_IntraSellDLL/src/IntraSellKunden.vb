@@ -79,10 +79,12 @@ Public Class IntraSellKunden
     End Sub
     ''' <summary>
     ''' Ort is cleaned and PLZ cut to 16 characters just as in GetPLZCreateIfNeeded, so lookups
-    ''' match the entries it stores.
+    ''' match the entries it stores. With ValidePLZ False the PLZ is not checked.
     ''' </summary>
-    Public Shared Function GetPLZ(ByVal Land As Integer, ByVal Ort As String, ByVal PLZ As String)
-        ValidierePLZ(Land, PLZ)
+    Public Shared Function GetPLZ(ByVal Land As Integer, ByVal Ort As String, ByVal PLZ As String, Optional ValidePLZ As Boolean = True)
+        If ValidePLZ = True Then
+            ValidierePLZ(Land, PLZ)
+        End If
         Ort = Replace(Ort, "'", "")
         Ort = Replace(Ort, """", "")
         Dim SearchOrt As String = Ort
@@ -108,18 +110,15 @@ Public Class IntraSellKunden
             End If
         End If
     End Sub
-    Public Shared Function GetPLZCreateIfNeeded(ByVal Land As Integer, ByVal Ort As String, ByVal PLZ As String, Optional ValidePLZ As Boolean = True) As String
-        If ValidePLZ = True Then
-            ValidierePLZ(Land, PLZ)
-        End If
-        Return GetPLZCreateIfNeeded(Land, Ort, PLZ)
-    End Function
     Public Shared Function GetPLZCreateIfNeeded(ByVal Land As Integer, ByVal Ort As String, ByVal PLZ As String) As String
+        Return GetPLZCreateIfNeeded(Land, Ort, PLZ, True)
+    End Function
+    Public Shared Function GetPLZCreateIfNeeded(ByVal Land As Integer, ByVal Ort As String, ByVal PLZ As String, ByVal ValidePLZ As Boolean) As String
         Ort = Replace(Ort, "'", "")
         Ort = Replace(Ort, """", "")
         PLZ = Left(PLZ, 16)
         Dim SQL As String
-        Dim Res = GetPLZ(Land, Ort, PLZ)
+        Dim Res = GetPLZ(Land, Ort, PLZ, ValidePLZ)
         Dim res2 As String
         If Res Is Nothing Then
             ' With the autonumber setting the database assigns IDNR; otherwise IDNR is built from
@@ -158,7 +157,7 @@ Public Class IntraSellKunden
             End If
             RunSQL(SQL)
             ' Reads the entry back so both numbering modes return the stored IDNR.
-            res2 = GetPLZ(Land, Ort, PLZ)
+            res2 = GetPLZ(Land, Ort, PLZ, ValidePLZ)
         Else
             Return Res
         End If

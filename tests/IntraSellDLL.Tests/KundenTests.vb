@@ -33,6 +33,7 @@ Public Class KundenTests
         Assert.Throws(Of Exception)(Sub() IntraSellKunden.ValidierePLZ(43, "10a0"))
         Assert.Throws(Of Exception)(Sub() IntraSellKunden.ValidierePLZ(49, "1011"))
         Assert.Throws(Of Exception)(Sub() IntraSellKunden.GetPLZCreateIfNeeded(43, "Wien", "10100", True))
+        Assert.Equal("A 10100", IntraSellKunden.GetPLZCreateIfNeeded(43, "Wien", "10100", False))
         Assert.Null(IntraSellKunden.GetPLZ(43, "Wien", "1010"))
     End Sub
 
