@@ -167,10 +167,15 @@ Public Module ModuleArtikel
                 If Not System.IO.Directory.Exists(GetARTIKEL_BILDER_VERZEICHNIS()) Then
                     System.IO.Directory.CreateDirectory(GetARTIKEL_BILDER_VERZEICHNIS())
                 End If
-                ' The file is named after ArtNr plus the source extension. The old file with that
-                ' name is deleted first because File.Copy without overwrite fails on an existing
-                ' target.
+                ' The file is named after ArtNr plus the source extension. The old files of the
+                ' product, with this name or another picture extension that ArtikelBild would find
+                ' first, are deleted first because File.Copy without overwrite fails on an existing
+                ' target. Its cached bitmap is dropped, so ArtikelBild loads the new one.
                 Dim bildPath As String = GetARTIKEL_BILDER_VERZEICHNIS() & ArtNr & System.IO.Path.GetExtension(photo)
+                ArtikelBilderCache.Remove(ArtNr)
+                For Each endung In {".jpg", ".jpeg", ".png", ".gif"}
+                    System.IO.File.Delete(GetARTIKEL_BILDER_VERZEICHNIS() & ArtNr & endung)
+                Next
                 System.IO.File.Delete(bildPath)
                 System.IO.File.Copy(photo, bildPath)
                 Dim cmd As New MySqlCommand("update grArtikel set picture = @Picture where artnr = @ArtNr")
@@ -192,9 +197,8 @@ Public Module ModuleArtikel
             Dim ofd As New OpenFileDialog With {
                 .Filter = "all files (*.*)|*.*|jpg files (*.jpg)|*.jpg|png files (*.png)|*.png",
                 .Title = "Bitte Produkt Bild wählen"}
-            ' A cancelled dialog gives an empty FileName. BildLaden then returns Nothing, and that
-            ' value is written to Picture.
-            ofd.ShowDialog()
+            ' A cancelled dialog leaves the product and its Picture as they are.
+            If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim photo = ofd.FileName.ToString()
             Dim ArtNr = 0
             Try
@@ -225,15 +229,16 @@ Public Module ModuleArtikel
             Dim jpeg As String = GetARTIKEL_BILDER_VERZEICHNIS() & ArtNr & ".jpeg"
             Dim png As String = GetARTIKEL_BILDER_VERZEICHNIS() & ArtNr & ".png"
             Dim gif As String = GetARTIKEL_BILDER_VERZEICHNIS() & ArtNr & ".gif"
-            ' The first file found in the order jpg, jpeg, png, gif wins.
+            ' The first file found in the order jpg, jpeg, png, gif wins. It is read into memory,
+            ' so the cached bitmap keeps no file open and BildLaden can replace the file.
             If IO.File.Exists(jpg) Then
-                PictureBoxProduktBild.BackgroundImage = New Bitmap(jpg)
+                PictureBoxProduktBild.BackgroundImage = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(jpg)))
             ElseIf IO.File.Exists(jpeg) Then
-                PictureBoxProduktBild.BackgroundImage = New Bitmap(jpeg)
+                PictureBoxProduktBild.BackgroundImage = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(jpeg)))
             ElseIf IO.File.Exists(png) Then
-                PictureBoxProduktBild.BackgroundImage = New Bitmap(png)
+                PictureBoxProduktBild.BackgroundImage = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(png)))
             ElseIf IO.File.Exists(gif) Then
-                PictureBoxProduktBild.BackgroundImage = New Bitmap(gif)
+                PictureBoxProduktBild.BackgroundImage = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(gif)))
             Else
                 PictureBoxProduktBild.BackgroundImage = Nothing
             End If
@@ -376,8 +381,8 @@ Public Module ModuleArtikel
                     Return False
                 End If
             End If
-            Dim anz = AnzahlVerwendung(ArtNr)
-            ' The count comes from a per-ArtNr cache that ResetCache does not clear.
+            ' The count is read afresh, not from the cache of AnzahlVerwendung.
+            Dim anz = AnzahlVerwendungNoCache(ArtNr)
             If IsNumeric(anz) And CInt(anz) > 0 Then
                 MsgBox("Artikel bereits in einem Vorgang verwendet. Löschung nicht möglich! Artikel bitte als nicht 'aktiv' setzen.", MsgBoxStyle.Exclamation)
                 Return False
@@ -404,9 +409,9 @@ Public Module ModuleArtikel
     End Function
 
     Function AnzahlVerwendungNoCache(ArtNr As Integer) As Integer
-        ' Sums quantities rather than counting lines, so lines whose quantities add up to 0 or
-        ' less count as unused.
-        Dim cmd As New MySqlCommand("select sum(Stk) from `buchVorgang-Artikel` where ArtNr=@ArtNr")
+        ' Counts the lines, so a product sold and returned (quantities adding up to 0) still
+        ' counts as used.
+        Dim cmd As New MySqlCommand("select count(*) from `buchVorgang-Artikel` where ArtNr=@ArtNr")
         cmd.Parameters.AddWithValue("ArtNr", ArtNr)
         Dim val = FirstRow(cmd)
         If IsNumeric(val) Then

@@ -96,6 +96,17 @@ Public Class ArtikelTests
         Assert.Equal(2, gefunden.BackgroundImage.Width)
         ArtikelBild(102, gefunden)
         Assert.Null(gefunden.BackgroundImage)
+
+        ' A new picture, first a jpg and then a png, replaces the shown one.
+        For Each neu In {New With {.Breite = 3, .Format = Imaging.ImageFormat.Jpeg, .Endung = ".jpg"}, New With {.Breite = 4, .Format = Imaging.ImageFormat.Png, .Endung = ".png"}}
+            foto = IO.Path.GetTempFileName() & neu.Endung
+            Using bmp As New Bitmap(neu.Breite, 2)
+                bmp.Save(foto, neu.Format)
+            End Using
+            BildLaden(101, foto, box)
+            ArtikelBild(101, gefunden)
+            Assert.Equal(neu.Breite, gefunden.BackgroundImage.Width)
+        Next
     End Sub
 
     <Fact>
@@ -130,6 +141,10 @@ Public Class ArtikelTests
     <Fact>
     Public Sub UnusedArticleIsDeletedAndUsedOneRefused()
         Zeilen(1, 101)
+        Assert.Equal(0, AnzahlVerwendung(102))
+        Zeilen(2, 102)
+        RunSQL("insert into `buchVorgang-Artikel` (Nummer, Typ, ArtNr, Stk) values (3, 'AU', 104, 1), (4, 'AU', 104, -1)")
+        RunSQL("insert into grArtikel (ArtNr, Bezeichnung) values (104, 'Fanta')")
         Assert.True(DeleteArtikel(103, True))
         Assert.Null(TestDatabase.Scalar("select ArtNr from grArtikel where ArtNr = 103"))
 
@@ -138,7 +153,10 @@ Public Class ArtikelTests
         AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Close())
         timer.Start()
         Assert.False(DeleteArtikel(101, True))
+        ' Sold after its count was read, and sold and returned: both stay.
+        Assert.False(DeleteArtikel(102, True))
+        Assert.False(DeleteArtikel(104, True))
         timer.Dispose()
-        Assert.Equal(101, TestDatabase.Scalar("select ArtNr from grArtikel where ArtNr = 101"))
+        Assert.Equal(3L, CLng(TestDatabase.Scalar("select count(*) from grArtikel where ArtNr in (101, 102, 104)")))
     End Sub
 End Class
