@@ -32,10 +32,10 @@ Public Class IntraSellVorgang
 
     End Sub
     ''' <summary>
-    ''' Also an INSERT, so each call adds a row rather than replacing one.
+    ''' Replaces the rows of that name with one new row, so the getter returns the value last set.
     ''' </summary>
     Public Sub SetVorgangEigenschaft(Vorgangtyp As String, VorgangNummer As String, Name As String, Value As String)
-        Dim sqlInsert = "INSERT INTO buchVorgaengeEigenschaften ( VorgangTyp, Nummer, Name, [Value] ) VALUES(@Vorgangtyp, @VorgangNummer, @Name, @Value) "
+        Dim sqlInsert = "DELETE FROM buchVorgaengeEigenschaften WHERE VorgangTyp = @Vorgangtyp and Nummer = @VorgangNummer and Name = @Name; INSERT INTO buchVorgaengeEigenschaften ( VorgangTyp, Nummer, Name, [Value] ) VALUES(@Vorgangtyp, @VorgangNummer, @Name, @Value) "
         Dim MyCommand As New MySql.Data.MySqlClient.MySqlCommand(sqlInsert)
         MyCommand.Parameters.AddWithValue("Vorgangtyp", Vorgangtyp)
         MyCommand.Parameters.AddWithValue("VorgangNummer", VorgangNummer)
@@ -147,6 +147,9 @@ Public Class IntraSellVorgang
             If rec.Rows.Count > 0 Then
                 KundNr = rec.Rows(0)!Kundnr
             Else
+                If benutzeTransaktion Then
+                    tr.Rollback()
+                End If
                 Return 0
             End If
 
@@ -187,12 +190,12 @@ Public Class IntraSellVorgang
 
 
             If VorgangTypNach = "LAU" And VorgangTypVon <> "LAU" Then
-                ' In this branch Stk, Preis_Brutto, MWST and EKpreis are all negated, and
-                ' Preis_Netto is copied from EKpreis.
+                ' In this branch only Stk is negated, as below, and Preis_Netto is copied from
+                ' EKpreis.
                 sqlStr = "INSERT INTO [" & VorgangArtikelTableNach & "] ( Nummer, Typ, ArtNR, Preis_Netto, Stk, Preis_Brutto, MWST, MWSTSatz, " _
               & "ArtikelIdentifikation, EKpreis, LieferantNr, Bezeichnung, Packung, Herkunft, Incoterm,  Spezifikation ) " _
-              & " SELECT " & NewNummer & ", '" & SqlText(VorgangTypNach) & "', ArtNR, EKpreis, " & StornoNegativ & "Stk, " & StornoNegativ & "Preis_Brutto, " & StornoNegativ & "MWST, MWSTSatz, " _
-                & "ArtikelIdentifikation, " & StornoNegativ & "EKpreis, LieferantNr, Bezeichnung, Packung, herkunft, Incoterm,  Spezifikation " _
+              & " SELECT " & NewNummer & ", '" & SqlText(VorgangTypNach) & "', ArtNR, EKpreis, " & StornoNegativ & "Stk, Preis_Brutto, MWST, MWSTSatz, " _
+                & "ArtikelIdentifikation, EKpreis, LieferantNr, Bezeichnung, Packung, herkunft, Incoterm,  Spezifikation " _
               & "  FROM [" & VorgangArtikelTableVon & "] WHERE  Nummer=" & VorgangNummerVon & " and Typ='" & SqlText(VorgangTypVon) & "'"
             Else
                 ' Here only Stk is negated. The prices are copied unchanged, so the line total
@@ -247,7 +250,7 @@ Public Class IntraSellVorgang
             If Not silent Then
                 MsgBox("Die Transaktion wurde storniert!" & Err.Description, vbCritical)
             End If
-            If benutzeTransaktion Then
+            If benutzeTransaktion AndAlso tr IsNot Nothing Then
                 tr.Rollback()
             End If
             Throw
@@ -303,7 +306,7 @@ Public Class IntraSellVorgang
     ''' lower bound if none exists. For example, range 5000–5999 with 5123 as the highest gives
     ''' 5124. Without a range, the stored counter (default 1) is advanced and the call recurses
     ''' until a free number is found. The counter is left on that free number, so it is reserved
-    ''' only once a row with it exists.
+    ''' only once a row with it exists. A range whose upper bound is already used throws.
     ''' </summary>
     Public Function GetNewVorgangNummer(Typ As String, IdNr As Integer) As Integer
         Dim VorgangTable As String
@@ -322,6 +325,9 @@ Public Class IntraSellVorgang
             & " order by nummer desc")
 
             If rec.Rows.Count > 0 Then
+                If CInt(rec.Rows(0)!Nummer) >= uprBond Then
+                    Throw New Exception("Der Nummernkreis " & lwrBond & "-" & uprBond & " hat keine freie Nummern mehr.")
+                End If
                 Return CInt(rec.Rows(0)!Nummer) + 1
             End If
             Return lwrBond
@@ -387,8 +393,9 @@ Public Class IntraSellVorgang
     End Sub
     ''' <summary>
     ''' Only runs when the variable WAEHRUNG_UMRECHNUNG is not "false". On the first call it asks
-    ''' for a rate and inserts a row with EUR and no totals. Totals are written on later calls, as
-    ''' the rate times the value, for example 1.1 * 100 = 110.
+    ''' for a rate and inserts a row with EUR, the rate and the totals; a cancelled or non-numeric
+    ''' entry stores nothing, so the next call asks again. Totals are the rate times the value, for
+    ''' example 1.1 * 100 = 110, and later calls update them.
     ''' </summary>
     Private Sub SetSummeVorgangWaehrung(VorgangTyp As String, VorgangNummer As Integer, ByVal Summe As Decimal, ByVal SummeBrutto As Decimal, ByVal SummeMWST As Decimal)
         If VarValue_Default("WAEHRUNG_UMRECHNUNG", "false") = "false" Then
@@ -401,14 +408,18 @@ Public Class IntraSellVorgang
         Dim Wahrungsdaten As DataTable = OpenRecordsetInMemory(MyCommand)
 
         If Wahrungsdaten.Rows.Count() = 0 Then
-            ' The entered text is passed on unchecked as the rate.
+            ' The entered text is read in the current culture, for example "1,1" as 1.1.
             Dim Kurs = InputBox("Wechselkurs eingeben:", "Kurs", "1")
+            If Not IsNumeric(Kurs) Then Return
 
-            MyCommand = New MySql.Data.MySqlClient.MySqlCommand("Insert into buchVorgaengeWaehrung (VorgangTyp, Nummer, Wechselkurs, Waehrung) " _
-                                                                & " values ( @VorgangTyp, @VorgangNummer, @Kurs, 'EUR')")
+            MyCommand = New MySql.Data.MySqlClient.MySqlCommand("Insert into buchVorgaengeWaehrung (VorgangTyp, Nummer, Wechselkurs, Waehrung, Summe, SummeMWST, SummeBrutto) " _
+                                                                & " values ( @VorgangTyp, @VorgangNummer, @Kurs, 'EUR', @Kurs * @Summe, @Kurs * @SummeMWST, @Kurs * @SummeBrutto)")
             MyCommand.Parameters.AddWithValue("VorgangTyp", VorgangTyp)
             MyCommand.Parameters.AddWithValue("VorgangNummer", VorgangNummer)
-            MyCommand.Parameters.AddWithValue("Kurs", Kurs)
+            MyCommand.Parameters.AddWithValue("Kurs", CDec(Kurs))
+            MyCommand.Parameters.AddWithValue("Summe", Summe)
+            MyCommand.Parameters.AddWithValue("SummeMWST", SummeMWST)
+            MyCommand.Parameters.AddWithValue("SummeBrutto", SummeBrutto)
 
         Else
             MyCommand = New MySql.Data.MySqlClient.MySqlCommand("Update buchVorgaengeWaehrung a set " _

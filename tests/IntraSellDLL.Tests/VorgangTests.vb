@@ -24,6 +24,8 @@ Public Class VorgangTests
         intrasell.vorgang.AddVorgangEigenschaft("AU", "7", "Info", "Tür 3")
         Assert.Equal("30", intrasell.vorgang.GetVorgangEigenschaft("AU", "7", "Zustellzeit"))
         Assert.Equal("Tür 3", intrasell.vorgang.GetVorgangEigenschaft("AU", "7", "Info"))
+        intrasell.vorgang.SetVorgangEigenschaft("AU", "7", "Zustellzeit", "45")
+        Assert.Equal("45", intrasell.vorgang.GetVorgangEigenschaft("AU", "7", "Zustellzeit"))
         Assert.Null(intrasell.vorgang.GetVorgangEigenschaft("AR", "7", "Zustellzeit"))
     End Sub
 
@@ -57,6 +59,44 @@ Public Class VorgangTests
         Assert.Equal({0D, 0D, 0D}, {CDec(t.Rows(2)("Summe")), CDec(t.Rows(2)("SummeMWST")), CDec(t.Rows(2)("SummeBrutto"))})
     End Sub
 
+    ''' <summary>
+    ''' Answers the next rate prompt: types the text and presses OK, or with Nothing cancels it.
+    ''' </summary>
+    Private Shared Sub Kurs(eingabe As String)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
+                                       Dim box = Alle(f).OfType(Of Windows.Forms.TextBox).FirstOrDefault()
+                                       If box Is Nothing Then Continue For
+                                       timer.Dispose()
+                                       If eingabe Is Nothing Then
+                                           f.Close()
+                                       Else
+                                           box.Text = eingabe
+                                           Alle(f).OfType(Of Windows.Forms.Button).First(Function(b) b.Text = "OK").PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Shared Function Alle(c As Windows.Forms.Control) As IEnumerable(Of Windows.Forms.Control)
+        Return c.Controls.Cast(Of Windows.Forms.Control).SelectMany(Function(k) {k}.Concat(Alle(k)))
+    End Function
+
+    <Fact>
+    Public Sub CurrencyTotalsTakeTheEnteredRateAndACancelStoresNone()
+        SetVarValue("WAEHRUNG_UMRECHNUNG", "true")
+        AddVorgang("AU", 1, 5, 1D, 119D, 19D)
+        Kurs(Nothing)
+        intrasell.vorgang.SetSummeVorgang("AU", 1)
+        Assert.Equal(0L, CLng(FirstRow("select count(*) from buchVorgaengeWaehrung")))
+        Kurs("1,5")
+        intrasell.vorgang.SetSummeVorgang("AU", 1)
+        Dim w As DataRow = OpenRecordsetInMemory("select * from buchVorgaengeWaehrung").Rows(0)
+        Assert.Equal({1.5D, 150D, 178.5D}, {CDec(w("Wechselkurs")), CDec(w("Summe")), CDec(w("SummeBrutto"))})
+    End Sub
+
     <Fact>
     Public Sub ConvertCopiesNegatesLinksAndRefusesASecondConversion()
         RunSQL("insert into ofAdressen (IDNR, Name, Mandant) values (5, 'Huber', 2)")
@@ -82,6 +122,11 @@ Public Class VorgangTests
         Assert.Contains("GU-" & nummer, ex.Message)
         intrasell.vorgang.ConvertFromToCheck("AU", "AR", 10)
         Assert.Equal(0, intrasell.vorgang.ConvertFromTo("AU", "AR", 99, 5, silent:=True))
+        CurrentDB.BeginTransaction().Rollback()
+
+        ' Into the supplier order only the quantity changes sign, as the header totals do.
+        Dim lau As Integer = intrasell.vorgang.ConvertFromTo("AU", "LAU", 10, 5, silent:=True)
+        Assert.Equal(-22D, CDec(FirstRow("select sum(Stk*Preis_Brutto) from [buchVorgang-Artikel] where Typ = 'LAU' and Nummer = " & lau)))
     End Sub
 
     <Fact>
