@@ -9,8 +9,8 @@ Public Class Ziffernblock
     Public Property Mask As String = Nothing
     Public Property MinusAktiv As Boolean = False
     ''' <summary>
-    ''' Set after Enter triggers OK. The focused button also raises Click for Enter, so the next
-    ''' digit click is swallowed once instead of appending to the cleared amount.
+    ''' Set after Enter triggers OK while a digit button has focus. That button also raises Click
+    ''' for Enter, and this click is swallowed once instead of appending to the cleared amount.
     ''' </summary>
     Private EnterKeyPressed As Boolean = False
     ''' <summary>
@@ -118,7 +118,8 @@ Public Class Ziffernblock
         Try
             Dim BTN As Button
 
-            BTN = sender
+            ' The user control itself can have focus too; each key below chooses its button.
+            BTN = TryCast(sender, Button)
             If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D0 Or e.KeyCode = CType(Keys.NumPad0, System.Windows.Forms.Keys) Then BTN = Button0 : GoTo Weiter
             If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D1 Or e.KeyCode = CType(Keys.NumPad1, System.Windows.Forms.Keys) Then BTN = Button1 : GoTo Weiter
             If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D2 Or e.KeyCode = CType(Keys.NumPad2, System.Windows.Forms.Keys) Then BTN = Button2 : GoTo Weiter
@@ -132,7 +133,8 @@ Public Class Ziffernblock
             If CType(e.KeyCode, Keys) = Keys.Oemcomma Or e.KeyCode = Keys.Decimal Or e.KeyCode.ToString = "," Then BTN = ButtonKomma : GoTo Weiter
             ' The minus key only toggles the sign and appends nothing.
             If e.KeyCode = Keys.OemMinus Or e.KeyCode.ToString = "-" Then BTN = ButtonMinus : ButtonMinus_Click(BTN, Nothing) : Exit Sub
-            If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Return Then BTN = ButtonOK : ButtonOk_Click(BTN, Nothing) : EnterKeyPressed = True : Exit Sub
+            ' Only a focused digit button's Click for Enter reaches Button1_Click and resets the flag.
+            If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Return Then BTN = ButtonOK : ButtonOk_Click(BTN, Nothing) : EnterKeyPressed = TypeOf sender Is Button AndAlso sender IsNot ButtonOK AndAlso sender IsNot ButtonCL AndAlso sender IsNot ButtonMinus : Exit Sub
             ' Back and Escape both clear the whole entry, not one character.
             If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Escape Then BTN = ButtonCL : ButtonCL_Click(BTN, Nothing) : Exit Sub
             Exit Sub

@@ -137,9 +137,8 @@ Public Class ClassTickets
         a = a & t("Nr. Tip      Quote    Stake     Win Amt.  ", 0) & LF
         a = a & "------------------------------------------" & vbCrLf
 
-        a = a & SqlToText("select right(' ' & TIDTip,2) &  '  ' & Dog1 & '-' & Dog2 & ' ' & right('     ' & format(Quote,'0.0') ,7) & ' ' & right('     ' & format(Stake,'0.00') ,7)  & ' ' & right('     ' & format(AmountIfWins,'0.00') ,7) from locWinningTip where TID='" & SqlText(TID) & "'", 50)
-        ' The replacement runs over all text built so far, not only the tip rows.
-        a = a.Replace("-0", "  ")
+        ' The replacement runs over the tip rows only, as in printTicket.
+        a = a & SqlToText("select right(' ' & TIDTip,2) &  '  ' & Dog1 & '-' & Dog2 & ' ' & right('     ' & format(Quote,'0.0') ,7) & ' ' & right('     ' & format(Stake,'0.00') ,7)  & ' ' & right('     ' & format(AmountIfWins,'0.00') ,7) from locWinningTip where TID='" & SqlText(TID) & "'", 50).Replace("-0", "  ")
 
         a = a & "------------------------------------------" & vbCrLf
         a = a & t("Total payment: ", 0) & " " & SqlToText("select format(sum(AmountIfWins),'0.00')  from locWinningTicket where TID='" & SqlText(TID) & "'", 50)
@@ -239,8 +238,8 @@ Public Class ClassTickets
             ' countOfRows goes where other calls pass 1 or 50.
             a = a & SqlToText("select GID & ' '  &  Hour(GameStart) & ':' & right('0' & Minute(GameStart),2) & '  ' & result & ' ' & right('         ' & DogBonus,13) from locGameHistory where GameStart>=date() order by GameStart desc", countOfRows)
         Else
-            ' Otherwise the list looks back 1000 days.
-            a = a & SqlToText("select GID & ' '  &  Hour(GameStart) & ':' & right('0' & Minute(GameStart),2) & '  ' & result & ' ' & right('         ' & DogBonus,13) from locGameHistory where GameStart>=date()-1000 and GameStart<=date() order by GameStart desc", countOfRows)
+            ' Otherwise the list looks back 1000 days, up to the end of today.
+            a = a & SqlToText("select GID & ' '  &  Hour(GameStart) & ':' & right('0' & Minute(GameStart),2) & '  ' & result & ' ' & right('         ' & DogBonus,13) from locGameHistory where GameStart>=date()-1000 and GameStart<date()+1 order by GameStart desc", countOfRows)
         End If
 
         a = a & "------------------------------------------" & vbCrLf
@@ -341,8 +340,9 @@ Public Class ClassTickets
         a = a & t("D) Cancel      :   ", 30) & SqlToText("select right('        ' & format(round(sum(CancelAmount),2),'0.00') ,9) from locWorkingSession " & wh, 50)
         ' E = A - D, e.g. stake 300 minus cancel 20 gives 280.00.
         a = a & t("E) Stake (A-D) :   ", 30) & SqlToText("select right('        ' & format(round(sum(StakeAmount)-sum(CancelAmount),2),'0.00') ,9) from locWorkingSession " & wh, 50)
-        ' Shows the bonus share of stake as a whole percent, e.g. DB 15 of stake 300 gives 5.
-        a = a & t("F) Dog Bonus%  :   ", 30) & SqlToText("select right('        ' & round(100*sum(DBAmount)/sum(StakeAmount),0),9) from locWorkingSession " & wh, 50)
+        ' Shows the bonus share of stake as a whole percent, e.g. DB 15 of stake 300 gives 5. A
+        ' period without stake gives 0.
+        a = a & t("F) Dog Bonus%  :   ", 30) & SqlToText("select right('        ' & iif(sum(StakeAmount)=0,0,round(100*sum(DBAmount)/sum(StakeAmount),0)),9) from locWorkingSession " & wh, 50)
         a = a & t("G) DB Contrib. :   ", 30) & SqlToText("select right('        ' & format(round(sum(DBAmount),2),'0.00') ,9) from locWorkingSession " & wh, 50)
         ' H = stake - cancel - DB - tax, e.g. 300 - 20 - 15 - 6 gives 259.00.
         a = a & t("H) Real Stake  :   ", 30) & SqlToText("select right('        ' & format(round(sum(StakeAmount)-sum(CancelAmount)-sum(DBAmount)-sum(TaxAmount),2),'0.00') ,9) from locWorkingSession " & wh, 50)
