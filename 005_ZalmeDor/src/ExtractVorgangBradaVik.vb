@@ -47,8 +47,8 @@ Public Class ExtractVorgangBradaVik
     Public Sub LoadFileNonUIThread(ByVal filename As String, ByVal system As String, ByVal interfaceSchnittstelle As InterfaceSchnittstelle, ByVal rethrowException As Boolean)
         Try
             ModuleLog.WriteLog(system & "-> Lade Datei " & filename)
-            ' The "ok" and "nok" targets are derived by replacing the "\in\" segment, so any other
-            ' path is rejected.
+            ' The "ok" and "nok" targets are derived by replacing the last "\in\" segment, so any
+            ' other path is rejected.
             If Not filename.Contains(FolderUtil.Pfad("\in\")) Then
                 Throw New Exception(String.Format("Die Datei {0} ist nicht im Verzeichnis 'in'!", filename))
             End If
@@ -56,12 +56,12 @@ Public Class ExtractVorgangBradaVik
             ' deleted when a result already exists in "ok" or "nok".
             If geladeneDataien.Contains(filename) Then
                 Dim aktFile As String
-                aktFile = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\ok\"))
+                aktFile = FolderUtil.Nachbar(filename, "ok")
                 If IO.File.Exists(aktFile) Then
                     ModuleLog.WriteLog(system & "-> Lösche Datei " & filename & ", weil bereits in OK.")
                     IO.File.Delete(filename)
                 End If
-                aktFile = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\nok\"))
+                aktFile = FolderUtil.Nachbar(filename, "nok")
                 If IO.File.Exists(aktFile) Then
                     ModuleLog.WriteLog(system & "-> Lösche Datei " & filename & ", weil bereits in NOK.")
                     IO.File.Delete(filename)
@@ -102,7 +102,7 @@ Public Class ExtractVorgangBradaVik
             End If
 
             ModuleLog.WriteLog(system & "-> OK " & filename)
-            Dim nFn As String = filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\ok\"))
+            Dim nFn As String = FolderUtil.Nachbar(filename, "ok")
 
             ' Any earlier result of the same name in "ok" is overwritten.
             If IO.File.Exists(nFn) Then IO.File.Delete(nFn)
@@ -115,7 +115,11 @@ Public Class ExtractVorgangBradaVik
             fullMsg &= system & "-> ERROR:" & errMsg
             fullMsg &= system & "-> ERROR:" & ex.Message
             fullMsg &= system & "-> ERROR:" & ex.StackTrace
-            fullMsg &= system & "-> ERROR:" & File.ReadAllText(filename)
+            ' A missing or unreadable file leaves its content out of the message.
+            Try
+                fullMsg &= system & "-> ERROR:" & File.ReadAllText(filename)
+            Catch ex4 As Exception
+            End Try
             If ex.InnerException IsNot Nothing Then
                 fullMsg &= system & "-> ERROR:" & ex.InnerException.Message
                 fullMsg &= system & "-> ERROR:" & ex.InnerException.StackTrace
@@ -131,7 +135,10 @@ Public Class ExtractVorgangBradaVik
             End Try
             Try
                 ModuleLog.WriteLog(system & "-> NOK " & filename)
-                IO.File.Move(filename, filename.Replace(FolderUtil.Pfad("\in\"), FolderUtil.Pfad("\nok\")))
+                ' Any earlier result of the same name in "nok" is overwritten.
+                Dim nokFn As String = FolderUtil.Nachbar(filename, "nok")
+                If IO.File.Exists(nokFn) Then IO.File.Delete(nokFn)
+                IO.File.Move(filename, nokFn)
                 IO.File.Delete(filename)
             Catch ex3 As Exception
                 ModuleLog.WriteLog(system & "-> ERROR:" & ex3.Message)
@@ -147,9 +154,9 @@ Public Class ExtractVorgangBradaVik
     Private Sub CreateSourceMoveDirectories(ByVal path As String)
         Dim sourceDirectory As String = IO.Path.GetDirectoryName(path)
         ' The "ok" and "nok" folders are siblings of the "in" folder.
-        Dim directoryOK As String = sourceDirectory.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\ok"))
+        Dim directoryOK As String = FolderUtil.Nachbar(sourceDirectory, "ok")
         If Not Directory.Exists(directoryOK) Then Directory.CreateDirectory(directoryOK)
-        Dim directoryNOK As String = sourceDirectory.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
+        Dim directoryNOK As String = FolderUtil.Nachbar(sourceDirectory, "nok")
         If Not Directory.Exists(directoryNOK) Then Directory.CreateDirectory(directoryNOK)
     End Sub
 

@@ -12,9 +12,9 @@ Public Class NOKHandler
 
         Dim NOKFolder As String
         NOKFolder = inFolder
-        ' Derives the failed-files folder by text, so C:\sync\in becomes C:\sync\nok; every "\in"
-        ' in the path is replaced.
-        NOKFolder = NOKFolder.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
+        ' Derives the failed-files folder by text, so C:\sync\in becomes C:\sync\nok; only the last
+        ' folder "in" of the path is replaced.
+        NOKFolder = FolderUtil.Nachbar(NOKFolder, "nok")
 
         If Not Directory.Exists(NOKFolder) Then Exit Sub
 
@@ -36,16 +36,17 @@ Public Class NOKHandler
     Private Function NOKFilesReprocess() As Object
         Dim NOKFolder As String
         NOKFolder = inFolder
-        NOKFolder = NOKFolder.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\nok"))
+        NOKFolder = FolderUtil.Nachbar(NOKFolder, "nok")
 
         ' Listed again on confirmation, so the count may differ from the message.
         Dim FileList = ModuleDOS.ListFilesInFolder(NOKFolder, False, "xml")
         If FileList IsNot Nothing Then
             For Each File In FileList
                 Dim newFile As String
-                ' File.Move throws if the incoming folder already holds that name, which ends the
-                ' loop.
-                newFile = File.Replace(FolderUtil.Pfad("\nok"), FolderUtil.Pfad("\in"))
+                ' A file whose name the incoming folder already holds stays in "nok" for a later
+                ' try; the loop goes on with the next.
+                newFile = FolderUtil.Nachbar(File, "in", "nok")
+                If IO.File.Exists(newFile) Then Continue For
                 IO.File.Move(File, newFile)
             Next
         End If

@@ -65,14 +65,13 @@ Public Class ucEssenservice
                 If Not IO.Directory.Exists(FolderIn) Then
                     IO.Directory.CreateDirectory(FolderIn)
                 End If
-                ' Replace swaps every "in" in the path, not just the last folder. With the default
-                ' c:\essenservice\in\ this gives c:\essenservice\ok\ and c:\essenservice\nok\, but
-                ' any other "in" in the path changes too.
-                If Not IO.Directory.Exists(FolderIn.Replace("in", "ok")) Then
-                    IO.Directory.CreateDirectory(FolderIn.Replace("in", "ok"))
+                ' Only the last folder "in" is swapped. With the default c:\essenservice\in\ this
+                ' gives c:\essenservice\ok\ and c:\essenservice\nok\; the rest of the path stays.
+                If Not IO.Directory.Exists(FolderUtil.Nachbar(FolderIn, "ok")) Then
+                    IO.Directory.CreateDirectory(FolderUtil.Nachbar(FolderIn, "ok"))
                 End If
-                If Not IO.Directory.Exists(FolderIn.Replace("in", "nok")) Then
-                    IO.Directory.CreateDirectory(FolderIn.Replace("in", "nok"))
+                If Not IO.Directory.Exists(FolderUtil.Nachbar(FolderIn, "nok")) Then
+                    IO.Directory.CreateDirectory(FolderUtil.Nachbar(FolderIn, "nok"))
                 End If
             End If
             ' The timer fires every 50 seconds while active.

@@ -74,10 +74,10 @@ Public Class ucTalnorio
 
             If CheckBoxAktiv.Checked Then
                 If Not Directory.Exists(folderin) Then Directory.CreateDirectory(folderin)
-                ' Replace swaps every "in" in the path, e.g. "c:\talnorio\in\" gives "c:\talnorio\ok\"
+                ' Only the last folder "in" is swapped, e.g. "c:\talnorio\in\" gives "c:\talnorio\ok\"
                 ' here and "c:\talnorio\nok\" below.
-                If Not Directory.Exists(folderin.Replace("in", "ok")) Then Directory.CreateDirectory(folderin.Replace("in", "ok"))
-                If Not Directory.Exists(folderin.Replace("in", "nok")) Then Directory.CreateDirectory(folderin.Replace("in", "nok"))
+                If Not Directory.Exists(FolderUtil.Nachbar(folderin, "ok")) Then Directory.CreateDirectory(FolderUtil.Nachbar(folderin, "ok"))
+                If Not Directory.Exists(FolderUtil.Nachbar(folderin, "nok")) Then Directory.CreateDirectory(FolderUtil.Nachbar(folderin, "nok"))
             End If
 
             ' The timer runs only while active, ticking every 30000 ms (30 s).

@@ -75,17 +75,17 @@ Public Class ucVIP
 
 
             If CheckBoxAktiv.Checked Then
-                ' The ok and nok folders come from this path by replacing every "in" in it, so the
+                ' The ok and nok folders come from this path by replacing its last folder "in", so the
                 ' default "c:\vip\in\" gives "c:\vip\ok\" and "c:\vip\nok\".
                 If Not IO.Directory.Exists(VerzeichnisIn) Then
                     Directory.CreateDirectory(VerzeichnisIn)
                 End If
                 ' create incoming ok and nok folders
-                If Not IO.Directory.Exists(VerzeichnisIn.Replace("in", "ok")) Then
-                    Directory.CreateDirectory(VerzeichnisIn.Replace("in", "ok"))
+                If Not IO.Directory.Exists(FolderUtil.Nachbar(VerzeichnisIn, "ok")) Then
+                    Directory.CreateDirectory(FolderUtil.Nachbar(VerzeichnisIn, "ok"))
                 End If
-                If Not IO.Directory.Exists(VerzeichnisIn.Replace("in", "nok")) Then
-                    Directory.CreateDirectory(VerzeichnisIn.Replace("in", "nok"))
+                If Not IO.Directory.Exists(FolderUtil.Nachbar(VerzeichnisIn, "nok")) Then
+                    Directory.CreateDirectory(FolderUtil.Nachbar(VerzeichnisIn, "nok"))
                 End If
             End If
 

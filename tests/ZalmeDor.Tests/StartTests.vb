@@ -81,4 +81,16 @@ Public Class StartTests
             achtung.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PluginStartCreatesTheOkAndNokFoldersBesideIn()
+        Dim folder As String = Programm.InFolder("mjam")
+        Programm.Setting("mjam_in", folder)
+        Using f As New FormStart
+            f.Show()
+            For Each name In {"ok", "nok"}
+                Assert.True(Directory.Exists(folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & name & Path.DirectorySeparatorChar)))
+            Next
+        End Using
+    End Sub
 End Class
