@@ -216,6 +216,8 @@ Public Class FormStart
 
     Public Sub KillZalmeDor()
         For Each p As Process In Process.GetProcessesByName("ZalmeDor")
+            ' The running instance itself is spared: it goes on to start the second instance.
+            If p.Id = Process.GetCurrentProcess().Id Then Continue For
             ' Win32Exception and InvalidOperationException are ignored so one process that cannot
             ' be killed or has already exited does not stop the loop.
             Try

@@ -132,8 +132,9 @@ Public Class ImportVorgang
 
             bvheader.Zustellzeit = orderXML("deliverytime")
 
-            ' ASCII encoding turns every non-ASCII character into "?", so "Grüße" becomes "Gr??e".
-            bvheader.Notiz = CleanNotiz(orderXML("customerremarks"))
+            ' ASCII encoding turns every non-ASCII character into "?", so "Grüße" becomes "Gr??e". An
+            ' order without remarks gets an empty note.
+            bvheader.Notiz = CleanNotiz(If(orderXML.Table.Columns.Contains("customerremarks"), orderXML("customerremarks"), ""))
             bvheader.Summe = 0
             bvheader.SummeMWST = 0
             ' Parsing relies on the thread culture using a comma as decimal separator. "12.50"
@@ -286,6 +287,7 @@ Public Class ImportVorgang
                                         SideDishMWSTSatz = rDA("MWST")
                                         sideDishPriceNetto = rDA("PreisATS")
                                         bvpos.Preis_Brutto -= sideDishPrice
+                                        BruttoPrice -= sideDishPrice
                                         bvpos.Preis_Netto = Math.Round(bvpos.Preis_Brutto * 100 / (100 + MWSTSatz), 2, MidpointRounding.AwayFromZero)
                                         bvpos.MWST = bvpos.Preis_Brutto - bvpos.Preis_Netto
                                         bvpos.MWSTSatz = MWSTSatz
@@ -313,8 +315,8 @@ Public Class ImportVorgang
                 ' prices as adjusted there.
                 bvheader.Summe += bvpos.Preis_Netto * bvpos.Stk
                 bvheader.SummeMWST += bvpos.MWST * bvpos.Stk
-                ' This adds the gross price as received, BruttoPrice, not bvpos.Preis_Brutto after
-                ' side dish adjustment.
+                ' This adds the gross price as received, BruttoPrice, less any side dish gross moved
+                ' out above, which AddPosition has added already.
                 TotalBrutto += BruttoPrice * bvpos.Stk
             Next
 
@@ -387,7 +389,7 @@ Public Class ImportVorgang
                     MWSTSatz = 5
                 End If
                 Dim deliverycostsNetto As Decimal = deliverycosts * 100 / (100 + MWSTSatz)
-                Call AddPosition(ExtSystem, dsV(0), bvheader, V_Pos, "Rabatt", "deliverycosts", "Zustellgebühr", 1, deliverycostsNetto, MWSTSatz, deliverycosts, TotalBrutto)
+                Call AddPosition(ExtSystem, dsV(0), bvheader, V_Pos, "Zustellgebühr", "deliverycosts", "Zustellgebühr", 1, deliverycostsNetto, MWSTSatz, deliverycosts, TotalBrutto)
             End If
 
             ' Any difference, even 0.01, is only logged, and the order is still imported.
@@ -500,7 +502,7 @@ Public Class ImportVorgang
 
     Private Function CleanNotiz(kundenNotizMitUTF As Object) As String
         Dim x As New System.Text.ASCIIEncoding
-        Dim bytes As Byte() = x.GetBytes(kundenNotizMitUTF)
+        Dim bytes As Byte() = x.GetBytes(If(IsDBNull(kundenNotizMitUTF), "", kundenNotizMitUTF))
         Return x.GetString(bytes)
     End Function
 

@@ -20,8 +20,8 @@ Module LieferserviceConfirm
             WriteLog("SendOrderStatus orderID :" & orderID & " Info: " & info)
             Dim Minuten As Integer = 0
             Try
-                ' Non-numeric info throws here and is ignored, leaving Minuten at 0, so the
-                ' delivery time becomes the current time.
+                ' Non-numeric info throws here and is ignored, leaving Minuten at 0; a clock time
+                ' such as "19:30" is taken below, other text gives the current time.
                 Minuten = CInt(info)
             Catch ex As Exception
             End Try
@@ -30,6 +30,8 @@ Module LieferserviceConfirm
             ' Holds only the time of day. At 23:50 with info "20" this gives "00:10", with no
             ' date.
             Dim MinTxt As String = Format(Now.AddMinutes(Minuten), "HH:mm")
+            Dim zeit As Date
+            If Not IsNumeric(info) AndAlso Date.TryParse(info, zeit) Then MinTxt = Format(zeit, "HH:mm")
 
             '              < pos_order_ext_state>
             '<order>
@@ -99,8 +101,8 @@ Module LieferserviceConfirm
             ' The setting must end with a separator because the order ID is appended directly.
             ' "C:\tc\in\" with order 4711 gives "C:\tc\out\4711.xml".
             Dim fileName = settings.Read("bradavik_in")
-            ' Every "\in" in the path is replaced, not just the last folder.
-            fileName = fileName.Replace(FolderUtil.Pfad("\in"), FolderUtil.Pfad("\out"))
+            ' Only the last folder "in" of the path is replaced.
+            fileName = FolderUtil.Nachbar(fileName, "out")
             fileName = fileName & orderID & ".xml"
             File.WriteAllText(fileName, content)
             ' This second copy sits in the current directory, so a failure in the first write
@@ -155,9 +157,11 @@ Public Class LieferservicePOSAPIConfirm
             Dim msg As New BradaVikOrderStatusMessage With {.id = bradavikID, .key = bradavikOrderKey, .status = "confirmed_change_delivery_time", .changedDeliveryTime = changedDeliveryTime, .text = "Zustellzeit bestätigt " & changedDeliveryTime}
 
 
-            ' For non-numeric info the time stays "now" and the caller's text is passed on
-            ' verbatim, e.g. "Zustellung 19:30".
+            ' For non-numeric info a clock time such as "19:30" is sent as today's time, other text
+            ' leaves it at "now"; the caller's text is passed on verbatim, e.g. "Zustellung 19:30".
             If Not IsNumeric(info) Then 'Wenn Minuten dann Zustellzeit ausrechnen, sonst Zeit einfach übergeben
+                Dim zeit As Date
+                If Date.TryParse(info, zeit) Then changedDeliveryTime = Format(zeit.ToUniversalTime, "yyyy-MM-ddTHH:mm:ss+00:00")
                 msg.changedDeliveryTime = changedDeliveryTime
                 msg.text = "Zustellung " & info
             End If

@@ -119,4 +119,28 @@ Public Class ImportTests
             Assert.Equal(fehler, CStr(mails(1)("Nachricht")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FileBelowAnInboxIsFiledBesideItsInFolderAndAMissingFileOnlyListsItsError()
+        Server.Start()
+        Dim inbox As String = Programm.InFolder("inbox")
+        File.WriteAllText(inbox & "4714.xml", Programm.OrderXml("Berger", "2", Nothing, "0", "9.90", "Pizza;1;9.90;Pizza"))
+        Using f As FormStart = Programm.MainForm()
+            Dim extract As New ExtractVorgangBradaVik
+            extract.LoadFile(inbox & "4714.xml", "bradavik", f.UcVIP1, False)
+            Assert.True(File.Exists(inbox.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "ok" & Path.DirectorySeparatorChar) & "4714.xml"))
+            Assert.Empty(f.ListErrors)
+
+            extract.LoadFile(inbox & "4715.xml", "bradavik", f.UcVIP1, False)
+            Assert.Contains("4715.xml vom System bradavik konnte nicht verarbeitet werden", Assert.Single(f.ListErrors))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrderWithoutCustomerRemarksIsImported()
+        File.WriteAllText(folder & "4716.xml", Programm.OrderXml("Huber", "1", Nothing, "0", "9.90", "Pizza;1;9.90;Pizza").Replace("<customerremarks>Bitte läuten</customerremarks>", ""))
+        Dim auftrag = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(folder & "4716.xml", "VIP")
+        Assert.Equal("", auftrag.Notiz)
+        Assert.Equal("VIP:orderid:4716", FirstRow("select Woher from buchVorgang"))
+    End Sub
 End Class

@@ -111,4 +111,21 @@ Public Class ListenerTests
             Assert.Contains("CommandRequestHandler Fehler", f.Controls.Find("txtLog", True)(0).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AClockTimeAsInfoIsSentAsThatTime()
+        ' The reply file module keeps the settings it read first; here it reads this test's folder.
+        GetType(FormStart).Assembly.GetType("ZalmeDor.LieferserviceConfirm").GetField("settings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New ClassSettings)
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim posapi = Importiere("bradavikposapi", "301_k")
+            Dim datei = Importiere("bradavik", "302")
+            Dim out As String = folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "out" & Path.DirectorySeparatorChar)
+            Directory.CreateDirectory(out)
+            Sende(posapi, info:="19:30")
+            Sende(datei, info:="19:30")
+            Assert.Contains(Format(Date.Today.AddHours(19.5).ToUniversalTime, "yyyy-MM-ddTHH:mm:ss+00:00"), Body("posapi1"))
+            Assert.Contains("<estimateddeliverytime>19:30</estimateddeliverytime>", File.ReadAllText(out & "302.xml"))
+        End Using
+    End Sub
 End Class
