@@ -196,7 +196,7 @@ Public Class ClassAppSmartToLieferservice
                 big_template = big_template.Replace("@deliverycosts", order.Item("deliverycosts").InnerText)
                 ' @totalDiscount must be replaced before @total. Otherwise "@total" inside it
                 ' would be replaced first and leave a stray "Discount".
-                big_template = big_template.Replace("@totalDiscount", order.Item("orderdiscount").InnerText)
+                big_template = big_template.Replace("@totalDiscount", orderdiscount?.InnerText)
 
                 Dim total = order.Item("orderprice").InnerText
 
@@ -204,7 +204,7 @@ Public Class ClassAppSmartToLieferservice
                     ' ToDecimal yields 0 for unparsable parts. For example, 20.50, 2.00 and -3.00
                     ' give 19.50. The sum is assigned to a String, so it is formatted in the
                     ' current culture. If it fails, the raw orderprice stays.
-                    total = CDec(ToDecimal(order.Item("orderprice").InnerText) + ToDecimal(order.Item("deliverycosts").InnerText) + ToDecimal(order.Item("orderdiscount").InnerText))
+                    total = CDec(ToDecimal(order.Item("orderprice").InnerText) + ToDecimal(order.Item("deliverycosts").InnerText) + ToDecimal(orderdiscount?.InnerText))
                 Catch ex As Exception
                     ' nix
                 End Try
@@ -225,10 +225,11 @@ Public Class ClassAppSmartToLieferservice
                 End If
             Next
         Catch e As Exception
-            ' Any exception ends processing of the remaining orders in the file. It is only
-            ' logged.
+            ' Any exception ends processing of the remaining orders in the file. It is
+            ' logged, and thrown on when the caller asks for it.
             WriteLog("AppSmart Fehler beim lesen der Datei " & e.Message)
             WriteLog("AppSmart " & e.StackTrace)
+            If throwErros Then Throw
         End Try
     End Sub
 

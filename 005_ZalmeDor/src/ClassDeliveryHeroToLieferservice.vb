@@ -9,8 +9,8 @@ Imports Newtonsoft.Json.Linq
 Public Class ClassDeliveryHeroToLieferservice
 
     ''' <summary>
-    ''' Files this instance has already handled. A name is added before the XML is built, so an
-    ''' order that fails part-way is not retried by the same instance.
+    ''' Files this instance has already handled. A name is added once its file is written, so an
+    ''' order that fails part-way is converted again on the next call.
     ''' </summary>
     Dim geladeneDataien As List(Of String) = New List(Of String)
 
@@ -41,7 +41,6 @@ Public Class ClassDeliveryHeroToLieferservice
             If geladeneDataien.Contains(xmlfileName) Then
                 Exit Sub
             End If
-            geladeneDataien.Add(xmlfileName)
 
             With jsonObject
                 ' Replace swaps every occurrence of a placeholder. A missing JSON value converts
@@ -76,7 +75,7 @@ Public Class ClassDeliveryHeroToLieferservice
                 xmlString = xmlString.Replace("@email", CType(jsonObject("customer")("email"), String))
 
                 'Adresse nur uebernehmen wenn es keine Abholung ist
-                Dim addDress = True
+                Dim addDress = False
                 If jsonObject("delivery") IsNot Nothing Then
                     addDress = jsonObject("delivery")("address") IsNot Nothing
                 End If
@@ -211,7 +210,8 @@ Public Class ClassDeliveryHeroToLieferservice
 
                 xmlString = xmlString.Replace("@total", CType(jsonObject("price")("grandTotal"), String))
 
-                Dim deliverytime As DateTime = TimestampToDate(jsonObject("delivery")("expectedDeliveryTime"))
+                ' Without a delivery object, as for a pickup order, the delivery time is now.
+                Dim deliverytime As DateTime = If(jsonObject("delivery") Is Nothing, Now, TimestampToDate(jsonObject("delivery")("expectedDeliveryTime")))
                 ' CStr formats the date with the current culture, so the text depends on the
                 ' machine's regional settings.
                 xmlString = xmlString.Replace("@deliverytime", CStr(deliverytime))
@@ -232,6 +232,7 @@ Public Class ClassDeliveryHeroToLieferservice
             Else
                 ModuleLog.WriteLog("DeliveryHero: File exists " & xmlfileName)
             End If
+            geladeneDataien.Add(xmlfileName)
 
         Catch ex As Exception
             ModuleLog.WriteLog("DeliveryHero: Fehler beim lesen der Datei " & ex.Message)

@@ -23,38 +23,38 @@ Public Class ClassEssenserviceToLieferservice
                 End If
 
                 If Not geladeneDataien.Contains(fileName) Then
-                    geladeneDataien.Add(fileName)
-                    Dim json_order = orderItem
+                    Try
+                        Dim json_order = orderItem
 
-                    xmlLW = xmlLW.Replace("@restaurantid", CStr(orderItem("restaurantId")))
-                    xmlLW = xmlLW.Replace("@newcustomer", "true")
-                    xmlLW = xmlLW.Replace("@source", CStr(orderItem("platform")))
-                    xmlLW = xmlLW.Replace("@paymentreference", "")
-                    xmlLW = xmlLW.Replace("@paymentmethod", CStr(orderItem("paymentMethod")))
-                    xmlLW = xmlLW.Replace("@paysexact", "true")
-                    xmlLW = xmlLW.Replace("@alternativeamount", "0")
-                    xmlLW = xmlLW.Replace("@electronicallypaid", CStr(orderItem("paymentMethod")).Contains("Online"))
+                        xmlLW = xmlLW.Replace("@restaurantid", CStr(orderItem("restaurantId")))
+                        xmlLW = xmlLW.Replace("@newcustomer", "true")
+                        xmlLW = xmlLW.Replace("@source", CStr(orderItem("platform")))
+                        xmlLW = xmlLW.Replace("@paymentreference", "")
+                        xmlLW = xmlLW.Replace("@paymentmethod", CStr(orderItem("paymentMethod")))
+                        xmlLW = xmlLW.Replace("@paysexact", "true")
+                        xmlLW = xmlLW.Replace("@alternativeamount", "0")
+                        xmlLW = xmlLW.Replace("@electronicallypaid", CStr(orderItem("paymentMethod")).Contains("Online"))
 
-                    xmlLW = xmlLW.Replace("@customerbusinessname", CStr(orderItem("customer")("company")))
-                    xmlLW = xmlLW.Replace("@customername", CStr(orderItem("customer")("name")))
-                    xmlLW = xmlLW.Replace("@firstname", "")
-                    xmlLW = xmlLW.Replace("@lastname", "")
-                    xmlLW = xmlLW.Replace("@customertelephone", CStr(orderItem("customer")("phoneNumber")))
-                    xmlLW = xmlLW.Replace("@email", "")
-                    xmlLW = xmlLW.Replace("@deliveryarea", CStr(orderItem("customer")("extraAddressInfo")))
-                    xmlLW = xmlLW.Replace("@postcode", CStr(orderItem("customer")("postalCode")))
-                    xmlLW = xmlLW.Replace("@city", CStr(orderItem("customer")("city")))
-                    xmlLW = xmlLW.Replace("@street", CStr(orderItem("customer")("street")))
-                    xmlLW = xmlLW.Replace("@housenumber", CStr(orderItem("customer")("streetNumber")))
-                    xmlLW = xmlLW.Replace("@entrance", CStr(orderItem("customer")("building")))
-                    xmlLW = xmlLW.Replace("@stock", CStr(orderItem("customer")("floor")))
-                    xmlLW = xmlLW.Replace("@door", CStr(orderItem("customer")("door")))
-                    xmlLW = xmlLW.Replace("@customerremarks", CStr(orderItem("remark")))
+                        xmlLW = xmlLW.Replace("@customerbusinessname", CStr(orderItem("customer")("company")))
+                        xmlLW = xmlLW.Replace("@customername", CStr(orderItem("customer")("name")))
+                        xmlLW = xmlLW.Replace("@firstname", "")
+                        xmlLW = xmlLW.Replace("@lastname", "")
+                        xmlLW = xmlLW.Replace("@customertelephone", CStr(orderItem("customer")("phoneNumber")))
+                        xmlLW = xmlLW.Replace("@email", "")
+                        xmlLW = xmlLW.Replace("@deliveryarea", CStr(orderItem("customer")("extraAddressInfo")))
+                        xmlLW = xmlLW.Replace("@postcode", CStr(orderItem("customer")("postalCode")))
+                        xmlLW = xmlLW.Replace("@city", CStr(orderItem("customer")("city")))
+                        xmlLW = xmlLW.Replace("@street", CStr(orderItem("customer")("street")))
+                        xmlLW = xmlLW.Replace("@housenumber", CStr(orderItem("customer")("streetNumber")))
+                        xmlLW = xmlLW.Replace("@entrance", CStr(orderItem("customer")("building")))
+                        xmlLW = xmlLW.Replace("@stock", CStr(orderItem("customer")("floor")))
+                        xmlLW = xmlLW.Replace("@door", CStr(orderItem("customer")("door")))
+                        xmlLW = xmlLW.Replace("@customerremarks", CStr(orderItem("remark")))
 
-                    Dim xmlProducts As String = ""
+                        Dim xmlProducts As String = ""
 
-                    For Each prodItem In orderItem("products")
-                        Dim xmlProduct As String = "<product>
+                        For Each prodItem In orderItem("products")
+                            Dim xmlProduct As String = "<product>
 <productid>@product_productid</productid>
 <number>@product_number</number>
 <name><![CDATA[@product_name]]></name>
@@ -65,38 +65,62 @@ Public Class ClassEssenserviceToLieferservice
 </sidedishesinfo>
 </product>
 "
-                        xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
-                        xmlProduct = xmlProduct.Replace("@product_number", CStr(prodItem("count")))
-                        xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
-                        xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("price")))
-                        xmlProduct = xmlProduct.Replace("@product_categoryname", CStr(prodItem("category")))
+                            xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
+                            xmlProduct = xmlProduct.Replace("@product_number", CStr(prodItem("count")))
+                            xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                            xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("price")))
+                            xmlProduct = xmlProduct.Replace("@product_categoryname", CStr(prodItem("category")))
 
-                        Dim xmlModifier As String = ""
-                        If prodItem("modifiers") IsNot Nothing Then
-                            For Each modifierItem In prodItem("sideDishes")
-                                Dim xmlModifierItem As String = "  <sidedish>
+                            Dim xmlModifier As String = ""
+                            If prodItem("sideDishes") IsNot Nothing Then
+                                For Each modifierItem In prodItem("sideDishes")
+                                    Dim xmlModifierItem As String = "  <sidedish>
     <id></id>
     <name><![CDATA[@sidedish_name]]></name>
     <price>@sidedish_price</price>
   </sidedish>"
-                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_name", CStr(modifierItem("name")))
-                                xmlModifierItem = xmlModifierItem.Replace("@sidedish_price", CStr(modifierItem("price")))
-                                xmlModifier &= xmlModifierItem
+                                    xmlModifierItem = xmlModifierItem.Replace("@sidedish_name", CStr(modifierItem("name")))
+                                    xmlModifierItem = xmlModifierItem.Replace("@sidedish_price", CStr(modifierItem("price")))
+                                    xmlModifier &= xmlModifierItem
+                                Next
+                            End If
+                            xmlProduct = xmlProduct.Replace("@sidedishes", xmlModifier)
+                            xmlProducts &= xmlProduct
+                        Next
+
+
+                        Dim fees As JToken = orderItem("fees")
+
+
+                        'Steht nur bei essend
+                        If fees IsNot Nothing Then
+                            For Each prodItem In orderItem("fees")
+                                'Steht nur bei essend
+                                Dim xmlProduct As String = "<product>
+<productid>@product_productid</productid>
+<number>@product_number</number>
+<name><![CDATA[@product_name]]></name>
+<price>@product_price</price>
+<categoryname><![CDATA[@product_categoryname]]></categoryname>
+</product>
+"
+                                xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
+                                xmlProduct = xmlProduct.Replace("@product_number", 1)
+                                xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                                xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
+                                xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
+                                xmlProducts &= xmlProduct
                             Next
                         End If
-                        xmlProduct = xmlProduct.Replace("@sidedishes", xmlModifier)
-                        xmlProducts &= xmlProduct
-                    Next
 
 
-                    Dim fees As JToken = orderItem("fees")
+                        Dim discounts As JToken = orderItem("discounts")
 
-
-                    'Steht nur bei essend
-                    If fees IsNot Nothing Then
-                        For Each prodItem In orderItem("fees")
-                            'Steht nur bei essend
-                            Dim xmlProduct As String = "<product>
+                        'Steht nur bei essend
+                        If discounts IsNot Nothing Then
+                            For Each prodItem In orderItem("discounts")
+                                'Steht nur bei essend
+                                Dim xmlProduct As String = "<product>
 <productid>@product_productid</productid>
 <number>@product_number</number>
 <name><![CDATA[@product_name]]></name>
@@ -104,68 +128,50 @@ Public Class ClassEssenserviceToLieferservice
 <categoryname><![CDATA[@product_categoryname]]></categoryname>
 </product>
 "
-                            xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
-                            xmlProduct = xmlProduct.Replace("@product_number", 1)
-                            xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
-                            xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
-                            xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
-                            xmlProducts &= xmlProduct
-                        Next
-                    End If
+                                xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
+                                xmlProduct = xmlProduct.Replace("@product_number", 1)
+                                xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
+                                xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
+                                xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
+                                xmlProducts &= xmlProduct
+                            Next
+                        End If
+
+                        xmlLW = xmlLW.Replace("@products", xmlProducts)
 
 
-                    Dim discounts As JToken = orderItem("discounts")
-
-                    'Steht nur bei essend
-                    If discounts IsNot Nothing Then
-                        For Each prodItem In orderItem("discounts")
-                            'Steht nur bei essend
-                            Dim xmlProduct As String = "<product>
-<productid>@product_productid</productid>
-<number>@product_number</number>
-<name><![CDATA[@product_name]]></name>
-<price>@product_price</price>
-<categoryname><![CDATA[@product_categoryname]]></categoryname>
-</product>
-"
-                            xmlProduct = xmlProduct.Replace("@product_productid", CStr(prodItem("name")))
-                            xmlProduct = xmlProduct.Replace("@product_number", 1)
-                            xmlProduct = xmlProduct.Replace("@product_name", CStr(prodItem("name")))
-                            xmlProduct = xmlProduct.Replace("@product_price", CStr(prodItem("value")))
-                            xmlProduct = xmlProduct.Replace("@product_categoryname", Systems.mjam.ToString)
-                            xmlProducts &= xmlProduct
-                        Next
-                    End If
-
-                    xmlLW = xmlLW.Replace("@products", xmlProducts)
+                        xmlLW = xmlLW.Replace("@subtotal", CStr(orderItem("totalPrice")))
+                        xmlLW = xmlLW.Replace("@deliverycosts", 0)
 
 
-                    xmlLW = xmlLW.Replace("@subtotal", CStr(orderItem("totalPrice")))
-                    xmlLW = xmlLW.Replace("@deliverycosts", 0)
+                        xmlLW = xmlLW.Replace("@totalDiscount", CStr(orderItem("totalDiscount")))
+                        xmlLW = xmlLW.Replace("@total", CStr(orderItem("totalPrice")))
+
+                        Dim requestedDeliveryTimeIsAsap As JToken = orderItem("requestedDeliveryTime")
 
 
-                    xmlLW = xmlLW.Replace("@totalDiscount", CStr(orderItem("totalDiscount")))
-                    xmlLW = xmlLW.Replace("@total", CStr(orderItem("totalPrice")))
-
-                    Dim requestedDeliveryTimeIsAsap As JToken = orderItem("requestedDeliveryTime")
+                        Dim deliveryTime As DateTime = TimestampToDate(orderItem("requestedDeliveryTime"))
+                        xmlLW = xmlLW.Replace("@deliverytime", deliveryTime)
 
 
-                    Dim deliveryTime As DateTime = TimestampToDate(orderItem("requestedDeliveryTime"))
-                    xmlLW = xmlLW.Replace("@deliverytime", deliveryTime)
+                        Dim orderDate As DateTime = TimestampToDate(orderItem("orderDate"))
+                        xmlLW = xmlLW.Replace("@orderdate", orderDate)
+
+                        xmlLW = xmlLW.Replace("@delivery", orderItem("orderType") = "lieferung")
 
 
-                    Dim orderDate As DateTime = TimestampToDate(orderItem("orderDate"))
-                    xmlLW = xmlLW.Replace("@orderdate", orderDate)
-
-                    xmlLW = xmlLW.Replace("@delivery", orderItem("orderType") = "lieferung")
-
-
-                    If Not IO.File.Exists(fileName) Then
-                        WriteLog("Mjam Create File " & fileName)
-                        IO.File.WriteAllText(fileName, xmlLW)
-                    Else
-                        WriteLog("File exists " & fileName)
-                    End If
+                        If Not IO.File.Exists(fileName) Then
+                            WriteLog("Mjam Create File " & fileName)
+                            IO.File.WriteAllText(fileName, xmlLW)
+                        Else
+                            WriteLog("File exists " & fileName)
+                        End If
+                        ' Marked only once its file is written, so an order that failed is tried again.
+                        geladeneDataien.Add(fileName)
+                    Catch ex As Exception
+                        ' A failed order is logged; the later orders of the file are still converted.
+                        WriteLog("Mjam Fehler bei Bestellung " & auftragsNr & " " & ex.Message)
+                    End Try
 
 
                 End If

@@ -38,7 +38,6 @@ Public Class ClassFoodoraPortalToLieferservice
             If geladeneDataien.Contains(xmlfileName) Then
                 Exit Sub
             End If
-            geladeneDataien.Add(xmlfileName)
 
             With jsonObject
                 xmlString = xmlString.Replace("@restaurantid", CType(jsonObject("vendorId"), String))
@@ -168,10 +167,13 @@ Public Class ClassFoodoraPortalToLieferservice
             Else
                 ModuleLog.WriteLog("File exists " & xmlfileName)
             End If
+            ' Marked only once its file is written, so an order that failed is converted again.
+            geladeneDataien.Add(xmlfileName)
 
         Catch ex As Exception
             ModuleLog.WriteLog("Mjam Fehler beim lesen der Datei " & ex.Message)
             ModuleLog.WriteLog("Mjam " & ex.StackTrace)
+            If throwErros Then Throw
         End Try
 
     End Sub

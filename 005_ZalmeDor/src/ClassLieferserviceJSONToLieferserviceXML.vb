@@ -39,7 +39,7 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
                 WriteLog($"{system} Fehler beim lesen der HungryLama Datei: {ex.Message}")
             End Try
 
-            If JSONRead.Contains("orders") Then
+            If TypeOf files Is JObject AndAlso CType(files, JObject)("orders") IsNot Nothing Then
                 Dim jsonorders As JObject = CType(JsonConvert.DeserializeObject(JSONRead), JObject)
                 Dim orders As JToken = jsonorders("orders")
                 For Each order As JObject In orders
@@ -88,7 +88,6 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
             If geladeneDataien.Contains(targetFilename) Then
 
             Else
-                geladeneDataien.Add(targetFilename)
 
                 Dim jobj As JObject
                 jobj = order
@@ -246,6 +245,8 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
                 Else
                     WriteLog("File exists " & targetFilename)
                 End If
+                ' Marked only once its file is written, so an order that failed is converted again.
+                geladeneDataien.Add(targetFilename)
 
                 Return targetFilename
             End If
@@ -261,7 +262,7 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
     'By request from hungrylama we want to send "cash" instead of cash as Hungrylama might expand to other payment methods.
     'We therefore map any other technical name to the slang [cash, Bar or Barzahlung etc.]
     Private Function MapPaymentMethod(ByVal paymentMethod As String) As Object
-        If paymentMethod.ToLower = "cash" Then
+        If LCase(paymentMethod) = "cash" Then
             Return "Bar"
         Else
             Return paymentMethod
@@ -298,10 +299,11 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
         Dim listOfFiles() As String = IntraSell_DLL.ModuleDOS.ListFilesInFolder(sourceFolder, False, "json")
         For Each filePath In listOfFiles
             If File.Exists(filePath) Then
+                Dim convertedFile As String = ""
                 Try
                     Dim JSONContent As String = File.ReadAllText(filePath)
                     Dim order As JObject = CType(JsonConvert.DeserializeObject(JSONContent), JObject)
-                    Dim convertedFile As String = ConvertOrder(sourceFolder, order, CType([Enum].Parse(GetType(Systems), system, True), Systems))
+                    convertedFile = ConvertOrder(sourceFolder, order, CType([Enum].Parse(GetType(Systems), system, True), Systems))
                     If convertedFile IsNot Nothing Then
                         extractVorgangBradaVik.LoadFile(convertedFile, system, interfaceSchnittstelle, True)
                     End If
@@ -310,9 +312,12 @@ Public Class ClassLieferserviceJSONToLieferserviceXML
                     IntraSell_DLL.ModuleMessages.HandleAppError(ex)
                 End Try
 
-                File.Delete(filePath & ".converted")
+                ' Nothing when ConvertOrder wrote no file: the order file stays for the next check.
+                If convertedFile IsNot Nothing Then
+                    File.Delete(filePath & ".converted")
 
-                File.Move(filePath, filePath & ".converted")
+                    File.Move(filePath, filePath & ".converted")
+                End If
             End If
         Next
     End Sub

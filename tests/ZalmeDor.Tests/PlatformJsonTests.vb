@@ -179,4 +179,60 @@ Public Class PlatformJsonTests
             Assert.Equal("/essenservice/Order/Get?Id=essen1", CStr(Server.Calls("essenservice")(0)("path")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LieferservicePosApiAsksWithTheRestaurantIdAndConvertsAnOrderAgainThatCouldNotBeWritten()
+        Server.Senden("admin/orders/posapi1", Json("{id:'5003', orderKey:'K3', paymentMethod:'cash', isPaid:false, deliveryCosts:'0', totalPrice:'9.90', orderType:'delivery',
+            customer:{name:'Otto Lang', phoneNumber:'1', street:'Ring', streetNumber:'1', postalCode:'1010', city:'Wien'}, products:[{id:'p3', count:1, name:'Salat', price:'9.90', category:'Salate'}]}"))
+        Dim folder As String = Programm.InFolder("posapi1")
+        ' A folder of the order file's name makes the first writing fail.
+        IO.Directory.CreateDirectory(folder & "5003_K3.xml")
+        Programm.Setting("bradavik_POSAPI_aktiv", "True")
+        Programm.Setting("bradavik_POSAPI_in", folder)
+        Programm.Setting("bradavik_POSAPI_api_url", Server.Basis & "posapi1/orders/<RestaurantId>")
+        Programm.Setting("bradavik_POSAPI_restaurant_id", "r1")
+        Programm.Setting("bradavik_POSAPI_restaurant_username", "benutzer1")
+        Programm.Setting("bradavik_POSAPI_restaurant_password", "pw1")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Takt(f, "UcLieferservice_POSAPI1")
+            Assert.True(Programm.WarteBis(Function() IO.File.Exists(folder & "5003_K3.json.debug")))
+            Dim abruf As JToken = Server.Calls("posapi1")(0)
+            Assert.Equal({"/posapi1/orders/r1", "Basic " & Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("benutzer1:pw1"))},
+                         {CStr(abruf("path")), CStr(abruf("headers")("Authorization"))})
+
+            IO.Directory.Delete(folder & "5003_K3.xml")
+            Assert.Equal({"Salat 1 9,9 10"}, Zeilen(Dokumente(1)("bradavikposapi:orderid:5003_K3")))
+            PopUp(f, "bradavikposapi:orderid:5003_K3")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EssenserviceOrderThatCouldNotBeWrittenLetsTheNextThroughAndIsConvertedAgain()
+        Dim folder As String = Programm.InFolder("essenservice")
+        ' A folder of the first order's file name makes its writing fail.
+        IO.Directory.CreateDirectory(folder & "E2.xml")
+        Dim kunde As String = "customer:{company:'', name:'Karl Berger', phoneNumber:'0664 1234567', extraAddressInfo:'', postalCode:'1020', city:'Wien', street:'Praterstraße', streetNumber:'12'},
+            requestedDeliveryTime:'1797357600000', orderDate:'1797355800000', orderType:'lieferung'"
+        Server.Senden("admin/orders/essenservice", Json("{orderKey:'E2', restaurantId:'essen1', platform:'essenservice', paymentMethod:'Bar', " & kunde & ",
+            products:[{name:'Almdudler', count:1, price:'3.00', category:'Getränke'}], totalPrice:'3.00'}"))
+        ' Modifiers without side dishes, side dishes without modifiers.
+        Server.Senden("admin/orders/essenservice", Json("{orderKey:'E3', restaurantId:'essen1', platform:'essenservice', paymentMethod:'Bar', " & kunde & ",
+            products:[{name:'Pizza', count:1, price:'9.00', category:'Pizza', modifiers:[]}, {name:'Schnitzel', count:1, price:'12.50', category:'Hauptspeisen', sideDishes:[{name:'Pommes', price:'2.00'}]}],
+            totalPrice:'23.50'}"))
+        Programm.Setting("essenservice_aktiv", "True")
+        Programm.Setting("essenservice_in", folder)
+        Programm.Setting("essenservice_api_url", Server.Basis & "essenservice/Order/Get?Id=")
+        Programm.Setting("essenservice_restaurant_id", "essen1")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Takt(f, "UcEssenservice1")
+            Assert.Equal({"Pizza 1 9 10", "Schnitzel 1 12,5 10", "extra Pommes 1 2 10"}, Zeilen(Dokumente(1)("essenservice:orderid:E3")))
+
+            IO.Directory.Delete(folder & "E2.xml")
+            Assert.Equal({"Almdudler 1 3 20"}, Zeilen(Dokumente(2)("essenservice:orderid:E2")))
+            PopUp(f, "essenservice:orderid:E3")
+            PopUp(f, "essenservice:orderid:E2")
+        End Using
+    End Sub
 End Class

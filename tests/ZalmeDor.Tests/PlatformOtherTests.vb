@@ -144,4 +144,63 @@ Public Class PlatformOtherTests
             Assert.True(File.Exists(folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "ok" & Path.DirectorySeparatorChar) & "3_20261215_181000.xml"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AppSmartOrderWithoutDiscountKeepsItsTotalAndAFailedConvertIsThrownWhenAsked()
+        Server.Start()
+        Dim folder As String = Programm.InFolder("appsmart")
+        Einstellungen("appsmart_", "aktiv", "True", "in", folder, "api_url", Server.Basis & "appsmart", "token", "token",
+                      "benutzer", "restaurant", "passwort", "passwort", "branch_id", "7")
+        Server.Senden("admin/orders/appsmart", "<order><id>5002</id><broker>appsmart</broker><payment><type>0</type></payment><customer><companyname></companyname>" &
+            "<firstname>Lisa</firstname><lastname>Wagner</lastname><phone>0664 1112223</phone><department>Wieden</department><zip>1040</zip><location>Wien</location>" &
+            "<street>Favoritenstraße</street><house>22</house></customer><itemlist><item><articleno>205</articleno><count>1</count><name>Wasser</name><price>2.50</price></item>" &
+            "</itemlist><orderprice>2.50</orderprice><deliverycosts>2.00</deliverycosts><deliverytime>ASAP</deliverytime><ordertime>2026-12-15 18:05:00</ordertime><notification>0</notification></order>")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Klick(f, "UcAppSmart1", "ButtonConvert")
+            Assert.True(Programm.WarteBis(Function() Auftraege() = 1))
+            Assert.Equal({"appsmart:orderid:5002|Zustellung|Barzahlung|4,5|Wagner|Favoritenstraße 22", "Wasser 1 2,5 10", "Zustellgebühr 1 2 10"}, Dokument(1))
+            Assert.StartsWith("Zustellung ", PopUpText("AU 1"))
+        End Using
+        ' An order without its payment, for a caller that asks for errors.
+        Dim datei As String = folder & "ohne_zahlung.xml.debug"
+        File.WriteAllText(datei, "<orders><order><id>5003</id><broker>appsmart</broker></order></orders>")
+        Assert.ThrowsAny(Of Exception)(Sub() Call New ClassAppSmartToLieferservice().Convert(folder, datei, True))
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryHeroPickupOrderWithoutDeliveryIsImportedAsPickup()
+        Server.Start()
+        Einstellungen("DeliveryHero_POSPLUGIN_", "aktiv", "True", "in", Programm.InFolder("deliveryhero"), "api_url", Server.Basis & "deliveryhero/", "api_key", "key",
+                      "restaurant_id", "remote1", "restaurant_username", "restaurant", "restaurant_password", "passwort")
+        Server.Senden("admin/orders/deliveryhero", ("{'token':'dh-2001','platformRestaurant':{'id':'remote1'},'localInfo':{'platform':'Mjam'}," &
+            "'payment':{'type':'pending','status':'Barzahlung','requiredMoneyChange':''},'customer':{'firstName':'Karl','lastName':'Bauer','mobilePhone':'0664 7654321'}," &
+            "'comments':{'customerComment':''},'products':[{'id':'p3','quantity':'1','name':'Lasagne','unitPrice':'11.90','categoryName':'Nudeln'}]," &
+            "'price':{'subTotal':'11.90','deliveryFees':[],'grandTotal':'11.90'},'createdAt':'2026-12-15T18:50:00Z','expeditionType':'pickup'}").Replace("'", """"))
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Klick(f, "UcDeliveryHeroPOSPlugin1", "ButtonTestDownload")
+            Assert.True(Programm.WarteBis(Function() Auftraege() = 1))
+            Assert.Equal({"mjam:orderid:dh-2001|Abholung|Barzahlung|11,9|Bauer| ", "Lasagne 1 11,9 10"}, Dokument(1))
+            Assert.StartsWith("Abholung ", PopUpText("AU 1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PortalOrderThatCouldNotBeWrittenIsThrownAndConvertedAgain()
+        Dim folder As String = Programm.InFolder("mjam")
+        Dim datei As String = Path.GetTempFileName()
+        File.WriteAllText(datei, ("{'data':{'orders':{'order':{'orderStatuses':[],'billing':{'billingStatus':'PAID'},'order':{'orderId':'P-8','vendorId':'v1'," &
+            "'globalEntityId':'MJM_AT','paymentMethod':'online','orderValue':'3.40','placedTimestamp':'2026-12-15T18:00:00Z','delivery':{'provider':'platform_delivery'," &
+            "'location':{'AddressText':'Hauptstraße 5','postCode':'1010','city':'Wien'}},'items':[{'id':'i2','name':'Cola','parentName':'Getränke','shortName':'Cola'," &
+            "'quantity':1,'unitPrice':'3.40'}]}}}}}").Replace("'", """"))
+        ' A folder of the order file's name makes the first writing fail.
+        Directory.CreateDirectory(folder & "P-8.xml")
+        Dim converter As New ClassFoodoraPortalToLieferservice
+        Assert.ThrowsAny(Of Exception)(Sub() converter.Convert(folder, datei, True))
+
+        Directory.Delete(folder & "P-8.xml")
+        converter.Convert(folder, datei, True)
+        Assert.Contains("<name><![CDATA[Cola]]></name>", File.ReadAllText(folder & "P-8.xml"))
+    End Sub
 End Class
