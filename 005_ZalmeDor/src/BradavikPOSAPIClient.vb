@@ -61,16 +61,17 @@ Public Class BradavikPOSAPIClient
 
     Private Function BuildStatusMsg(orderStatus As BradaVikOrderStatusMessage)
         Dim statusMsg =
-            "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text""}"
+            "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text}"
         If orderStatus.status = "confirmed_change_delivery_time" Then
             statusMsg =
-                "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text"", ""changedDeliveryTime"":""@changedDeliveryTime""}"
+                "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text, ""changedDeliveryTime"":@changedDeliveryTime}"
         End If
-        statusMsg = statusMsg.Replace("@id", orderStatus.id)
-        statusMsg = statusMsg.Replace("@status", orderStatus.status)
-        statusMsg = statusMsg.Replace("@key", orderStatus.key)
-        statusMsg = statusMsg.Replace("@text", orderStatus.text)
-        statusMsg = statusMsg.Replace("@changedDeliveryTime", orderStatus.changedDeliveryTime)
+        ' Each value goes in as a JSON string, quotes and backslashes escaped.
+        statusMsg = statusMsg.Replace("@id", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.id, "")))
+        statusMsg = statusMsg.Replace("@status", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.status, "")))
+        statusMsg = statusMsg.Replace("@key", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.key, "")))
+        statusMsg = statusMsg.Replace("@text", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.text, "")))
+        statusMsg = statusMsg.Replace("@changedDeliveryTime", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.changedDeliveryTime, "")))
 
         Return statusMsg
     End Function
@@ -91,18 +92,19 @@ Public Class BradavikPOSAPIClient
             Debug.Print("Send status ")
             Debug.Print(statusMsg)
             ' Create web client
-            Dim webClient As WebClient = GetWebClient(settings)
+            Using webClient As WebClient = GetWebClient(settings)
 
-            ' Send request along with authentication & API key headers
-            webClient.Headers.Add(HttpRequestHeader.ContentType, "application/json;charset=UTF-8")
+                ' Send request along with authentication & API key headers
+                webClient.Headers.Add(HttpRequestHeader.ContentType, "application/json;charset=UTF-8")
 
-            WriteLog("Lieferservice POSAPI call " & settings.StatusUrl)
+                WriteLog("Lieferservice POSAPI call " & settings.StatusUrl)
 
-            ' Send post and get the posted text
-            Dim outstream As IO.Stream = webClient.OpenWrite(settings.StatusUrl)
-            Dim data = Encoding.UTF8.GetBytes(statusMsg)
-            outstream.Write(data, 0, data.Length)
-            outstream.Close()
+                ' Send post and get the posted text
+                Using outstream As IO.Stream = webClient.OpenWrite(settings.StatusUrl)
+                    Dim data = Encoding.UTF8.GetBytes(statusMsg)
+                    outstream.Write(data, 0, data.Length)
+                End Using
+            End Using
 
             Return "Lieferservice POSAPI SetOrderStatus OK"
 
@@ -115,14 +117,15 @@ Public Class BradavikPOSAPIClient
 
     Private Async Function GetOrdersAsync(ByVal settings As TakeawaySettings) As Task(Of String)
         ' Create web client
-        Dim webClient As WebClient = GetWebClient(settings)
+        Using webClient As WebClient = GetWebClient(settings)
 
-        Dim orderUrl As String = settings.OrdersUrl
-        orderUrl = orderUrl.Replace("<RestaurantId>", settings.username)
+            Dim orderUrl As String = settings.OrdersUrl
+            orderUrl = orderUrl.Replace("<RestaurantId>", settings.restaurantid)
 
-        WriteLog("Lieferservice POSAPI call " & orderUrl)
+            WriteLog("Lieferservice POSAPI call " & orderUrl)
 
-        Return Await webClient.DownloadStringTaskAsync(orderUrl)
+            Return Await webClient.DownloadStringTaskAsync(orderUrl)
+        End Using
 
     End Function
 
@@ -130,7 +133,7 @@ Public Class BradavikPOSAPIClient
 
         Dim settings As TakeawaySettings = GebradaVikionSettings(sandbox, instanzNr)
         Dim JSON As String = Await GetOrdersAsync(settings)
-        If JSON.Contains("") Then
+        If JSON <> "" Then
 
             File.WriteAllText("bradavik_tmp.json", JSON)
 

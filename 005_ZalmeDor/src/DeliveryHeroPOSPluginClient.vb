@@ -92,17 +92,18 @@ Public Class DeliveryHeroPOSPluginClient
 
             Dim uri As String = settings.StatusUrl & urlPath
 
-            Dim xClient As WebClient = Me.GetWebClient(settings)
+            Using xClient As WebClient = Me.GetWebClient(settings)
 
-            ' Empty passwords are skipped because Replace with an empty search string throws.
-            Dim logUri As String = uri
-            If Not String.IsNullOrEmpty(settings.password) Then
-                logUri = uri.Replace(settings.password, "***")
-            End If
-            ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & logUri)
-            ' The response body is not checked. An HTTP error raises a WebException, which is
-            ' returned as FAILED text instead of being thrown.
-            Dim response As String = xClient.UploadString(uri, "")
+                ' Empty passwords are skipped because Replace with an empty search string throws.
+                Dim logUri As String = uri
+                If Not String.IsNullOrEmpty(settings.password) Then
+                    logUri = uri.Replace(settings.password, "***")
+                End If
+                ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & logUri)
+                ' The response body is not checked. An HTTP error raises a WebException, which is
+                ' returned as FAILED text instead of being thrown.
+                Dim response As String = xClient.UploadString(uri, "")
+            End Using
 
             result = "DeliveryHeroPOSPluginClient POSAPI SetOrderStatus OK"
         Catch ex As Exception
@@ -159,18 +160,20 @@ Public Class DeliveryHeroPOSPluginClient
 
     'GET /order : download active orders
     Private Async Function DownloadOrdersAsync(settings As DeliverHeroPOSPluginSettings) As Task(Of String)
-        Dim NvvClient As WebClient = Me.GetWebClient(settings)
-        Dim url = settings.OrdersUrl() & settings.remoteId
-        ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
-        Return Await NvvClient.DownloadStringTaskAsync(url)
+        Using NvvClient As WebClient = Me.GetWebClient(settings)
+            Dim url = settings.OrdersUrl() & settings.remoteId
+            ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
+            Return Await NvvClient.DownloadStringTaskAsync(url)
+        End Using
     End Function
 
     'GET /order/[remoteId]/[orderId] : download a particular order
     Private Async Function DownloadOrderAsync(settings As DeliverHeroPOSPluginSettings, orderfilename As String) As Task(Of String)
-        Dim NvvClient As WebClient = Me.GetWebClient(settings)
-        Dim url = settings.OrdersUrl() & settings.remoteId & "/" & orderfilename
-        ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
-        Return Await NvvClient.DownloadStringTaskAsync(url)
+        Using NvvClient As WebClient = Me.GetWebClient(settings)
+            Dim url = settings.OrdersUrl() & settings.remoteId & "/" & orderfilename
+            ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
+            Return Await NvvClient.DownloadStringTaskAsync(url)
+        End Using
     End Function
 End Class
 

@@ -66,18 +66,19 @@ Public Class HungryLamaClient
 
     Private Function BuildStatusMsg(orderStatus As HungryLamaOrderStatusMessage)
 
-        Dim template = "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text""}"
+        Dim template = "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text}"
 
         If orderStatus.status = HungryLamaOrderStatus.confirmed_change_delivery_time Then
-            template = "{""id"":""@id"", ""status"":""@status"", ""key"":""@key"", ""text"":""@text"", ""changedDeliveryTime"":""@changedDeliveryTime""}"
+            template = "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text, ""changedDeliveryTime"":@changedDeliveryTime}"
         End If
 
 
-        template = template.Replace("@id", orderStatus.id)
-        template = template.Replace("@status", orderStatus.status)
-        template = template.Replace("@key", orderStatus.key)
-        template = template.Replace("@text", orderStatus.text)
-        template = template.Replace("@changedDeliveryTime", orderStatus.changedDeliveryTime)
+        ' Each value goes in as a JSON string, quotes, backslashes and line breaks escaped.
+        template = template.Replace("@id", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.id, "")))
+        template = template.Replace("@status", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.status, "")))
+        template = template.Replace("@key", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.key, "")))
+        template = template.Replace("@text", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.text, "")))
+        template = template.Replace("@changedDeliveryTime", Newtonsoft.Json.JsonConvert.ToString(If(orderStatus.changedDeliveryTime, "")))
 
         Return template
     End Function
@@ -98,17 +99,18 @@ Public Class HungryLamaClient
             Debug.Print("Send status ")
             Debug.Print(msg)
 
-            Dim req As WebClient = GetWebClient(settings)
+            Using req As WebClient = GetWebClient(settings)
 
-            req.Headers.Add(HttpRequestHeader.ContentType, "application/json;charset=UTF-8")
+                req.Headers.Add(HttpRequestHeader.ContentType, "application/json;charset=UTF-8")
 
 
-            WriteLog("HungryLama POSAPI call " & settings.StatusUrl)
+                WriteLog("HungryLama POSAPI call " & settings.StatusUrl)
 
-            Dim stream As Stream = req.OpenWrite(settings.StatusUrl)
-            Dim data = Encoding.UTF8.GetBytes(msg)
-            stream.Write(data, 0, data.Length)
-            stream.Close()
+                Using stream As Stream = req.OpenWrite(settings.StatusUrl)
+                    Dim data = Encoding.UTF8.GetBytes(msg)
+                    stream.Write(data, 0, data.Length)
+                End Using
+            End Using
 
             WriteLog("HungryLama POSAPI SetOrderStatus OK")
 
@@ -127,7 +129,7 @@ Public Class HungryLamaClient
         Dim response As String = Await GetOrdersAsync(settings)
 
 
-        If response.Contains("") Then
+        If response <> "" Then
             IO.File.WriteAllText("hungrylama_tmp.json", response)
             Return "hungrylama_tmp.json"
         End If

@@ -5,10 +5,11 @@ Public Class ReadRessource
     Function GetEmbeddedResource(ByVal name As String) As String
         ' Looks up the runtime type's assembly, so a subclass elsewhere reads its own resources.
         Dim mycurrentAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetAssembly(Me.GetType)
-        Dim myfile As New StreamReader(mycurrentAssembly.GetManifestResourceStream(name))
-        Dim myStr As String
-        myStr = myfile.ReadToEnd
-        Return myStr
+        Using myfile As New StreamReader(mycurrentAssembly.GetManifestResourceStream(name))
+            Dim myStr As String
+            myStr = myfile.ReadToEnd
+            Return myStr
+        End Using
     End Function
 
     Function GetEmbeddedResource2(ByVal name As String) As String

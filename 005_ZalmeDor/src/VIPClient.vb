@@ -45,15 +45,16 @@ Module VIPClient
                 statuscode = "4"
             End If
 
-            Dim xClient As WebClient = GetVIPClient()
-            Dim uri As String = settings.Read("VIP_api_url") & "confirmorder"
-            ' JSON is built by concatenation, so the order number must not contain quotes or
-            ' backslashes. Example: "3_x.xml" with code "3" gives {"order_id": "3","status": "3"}.
-            Dim PostData As String = "{""order_id"": """ & GetVIPOrderNr(orderID) & """,""status"": """ & statuscode & """}"
-            xClient.Headers("content-type") = "application/json"
-            ModuleLog.WriteLog("Call " & uri & " , " & PostData)
-            Dim response = xClient.UploadString(uri, "post", PostData)
-            ModuleLog.WriteLog("SendOrderStatus OK. Response: " & response)
+            Using xClient As WebClient = GetVIPClient()
+                Dim uri As String = settings.Read("VIP_api_url") & "confirmorder"
+                ' JSON is built by concatenation, so the order number must not contain quotes or
+                ' backslashes. Example: "3_x.xml" with code "3" gives {"order_id": "3","status": "3"}.
+                Dim PostData As String = "{""order_id"": """ & GetVIPOrderNr(orderID) & """,""status"": """ & statuscode & """}"
+                xClient.Headers("content-type") = "application/json"
+                ModuleLog.WriteLog("Call " & uri & " , " & PostData)
+                Dim response = xClient.UploadString(uri, "post", PostData)
+                ModuleLog.WriteLog("SendOrderStatus OK. Response: " & response)
+            End Using
         Catch ex As Exception
             ModuleLog.WriteLog("SendOrderStatus Fehler :" & ex.Message)
         End Try
