@@ -160,6 +160,7 @@ Public Class PlatformOtherTests
             Klick(f, "UcAppSmart1", "ButtonConvert")
             Assert.True(Programm.WarteBis(Function() Auftraege() = 1))
             Assert.Equal({"appsmart:orderid:5002|Zustellung|Barzahlung|4,5|Wagner|Favoritenstraße 22", "Wasser 1 2,5 10", "Zustellgebühr 1 2 10"}, Dokument(1))
+            Assert.Contains("<total>4,5</total>", File.ReadAllText(folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "ok" & Path.DirectorySeparatorChar) & "5002.xml"))
             Assert.StartsWith("Zustellung ", PopUpText("AU 1"))
         End Using
         ' An order without its payment, for a caller that asks for errors.
