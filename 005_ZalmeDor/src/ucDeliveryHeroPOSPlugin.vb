@@ -70,9 +70,10 @@ Public Class ucDeliveryHeroPOSPlugin
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            ' This local instance shadows the settings field. Aktiv, Sandbox and the API URL are
+            ' This local name stands for the settings field, whose cached values GetInFolder
+            ' reads; writing through it reads them afresh. Aktiv, Sandbox and the API URL are
             ' not written here; their click handlers write them.
-            Dim settings As New ClassSettings
+            Dim settings As ClassSettings = Me.settings
 
             settings.Write("DeliveryHero_POSPLUGIN_in" & InstanzNr, TextBoxFolderIn.Text)
 
@@ -218,6 +219,8 @@ Public Class ucDeliveryHeroPOSPlugin
 
     Private converter As New ClassDeliveryHeroToLieferservice
     Private client As New DeliveryHeroPOSPluginClient
+    Private laufendeDownloads As Integer
+    Private toggleEnabled As Boolean
 
     Public Sub OrderImportiert(letzteNeueBestellung As dsVorgang.buchvorgangRow) Implements InterfaceSchnittstelle.OrderImportiert
         Try
@@ -231,9 +234,11 @@ Public Class ucDeliveryHeroPOSPlugin
     ''' only by the Try below.
     ''' </summary>
     Private Async Sub DownloadAndConvertJSONOrders()
-        ' The timer state is captured before it is disabled. The Finally then restores it, so a
-        ' manual download while the timer is off leaves it off.
-        Dim toggleEnabled As Boolean = TimerOnlineCheck.Enabled
+        ' The timer state is captured before it is disabled, by the first of downloads that
+        ' overlap. The Finally of the last one then restores it, so a manual download while the
+        ' timer is off leaves it off, and one started while a tick's download awaits leaves it on.
+        If laufendeDownloads = 0 Then toggleEnabled = TimerOnlineCheck.Enabled
+        laufendeDownloads += 1
 
         Try
             If CheckBoxAktiv.Checked Then
@@ -261,7 +266,8 @@ Public Class ucDeliveryHeroPOSPlugin
         Catch ex As Exception
             HandleError(ex)
         Finally
-            TimerOnlineCheck.Enabled = toggleEnabled
+            laufendeDownloads -= 1
+            If laufendeDownloads = 0 Then TimerOnlineCheck.Enabled = toggleEnabled
         End Try
     End Sub
 

@@ -85,9 +85,11 @@ Public Class ucEssenservice
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            Dim settings As New ClassSettings
+            ' The field's instance writes, so that its cached values, which LoadConfig reads, are
+            ' read afresh.
+            Dim settings As ClassSettings = Me.settings
             settings.Write("essenservice_in", TextBoxFolderIn.Text)
-            settings.Write("essenservice_restaurant_id", TextBoxRestaurantId.Text)
+            If TextBoxRestaurantId.Text <> "Ihre EssenService Restaurant ID hier ..." Then settings.Write("essenservice_restaurant_id", TextBoxRestaurantId.Text)
             settings.Write("essenservice_api_url", TextBoxAPIURL.Text)
             ' This reloads from the stored settings, so folders and timer state follow the new
             ' values.
@@ -157,14 +159,15 @@ Public Class ucEssenservice
                 ' default does.
                 Dim strAPI = TextBoxAPIURL.Text & TextBoxRestaurantId.Text
                 IntraSell_DLL.ModuleLog.WriteLog("Call URL " & strAPI)
-                Dim client As WebClient = New WebClient()
-                client.Encoding = System.Text.Encoding.UTF8
-                client.Headers.Add("username", "<username>")
-                client.Headers.Add("password", "<password>")
-                Dim order As String = client.DownloadString(strAPI)
-                If order IsNot Nothing Then
-                    WriteOrderJSONToFile(order)
-                End If
+                Using client As WebClient = New WebClient()
+                    client.Encoding = System.Text.Encoding.UTF8
+                    client.Headers.Add("username", "<username>")
+                    client.Headers.Add("password", "<password>")
+                    Dim order As String = client.DownloadString(strAPI)
+                    If order IsNot Nothing Then
+                        WriteOrderJSONToFile(order)
+                    End If
+                End Using
             End If
         Catch ex As Exception
             IntraSell_DLL.ModuleLog.WriteLog(ex)
@@ -176,20 +179,30 @@ Public Class ucEssenservice
     End Sub
 
     Private Sub ButtonImportfile_Click(sender As Object, e As EventArgs) Handles ButtonImportfile.Click
-        Dim openFileDlg As OpenFileDialog = New OpenFileDialog()
-        ' On cancel FileName is empty, File.Exists is false, and nothing is imported.
-        openFileDlg.ShowDialog()
-        Dim myFile = openFileDlg.FileName
-        If System.IO.File.Exists(myFile) Then
-            Dim dvRow As WebOrderData.buchvorgangRow = ModuleImportVorgang.ImportFile(myFile, "Essenservice")
-        End If
+        Try
+            Dim openFileDlg As OpenFileDialog = New OpenFileDialog()
+            ' On cancel FileName is empty, File.Exists is false, and nothing is imported.
+            openFileDlg.ShowDialog()
+            Dim myFile = openFileDlg.FileName
+            If System.IO.File.Exists(myFile) Then
+                Dim dvRow As WebOrderData.buchvorgangRow = ModuleImportVorgang.ImportFile(myFile, "Essenservice")
+            End If
+        Catch ex As Exception
+            IntraSell_DLL.ModuleLog.WriteLog(ex)
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub ButtonConvert_Click(sender As Object, e As EventArgs) Handles ButtonConvert.Click
-        Dim converter As New ClassEssenserviceToLieferservice
-        Dim Path As String = "D:\tmp\ZalmeDor\Data\essenservice\in\order.json"
-        Dim text As String = IO.File.ReadAllText(Path)
-        WriteOrderJSONToFile(text)
+        Try
+            Dim converter As New ClassEssenserviceToLieferservice
+            Dim Path As String = "D:\tmp\ZalmeDor\Data\essenservice\in\order.json"
+            Dim text As String = IO.File.ReadAllText(Path)
+            WriteOrderJSONToFile(text)
+        Catch ex As Exception
+            IntraSell_DLL.ModuleLog.WriteLog(ex)
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>

@@ -14,6 +14,8 @@ Public Class ucHungryLama
     Private extractVorgangBradaVik As New ExtractVorgangBradaVik
     Private converter As New ClassLieferserviceJSONToLieferserviceXML
     Private client As New HungryLamaClient
+    Private laufendeDownloads As Integer
+    Private timerEnabled As Boolean
 
 
     Public Function PopUpIcon() As Bitmap Implements InterfaceSchnittstelle.PopUpIcon
@@ -121,14 +123,16 @@ Public Class ucHungryLama
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            Dim nSettings As New ClassSettings
-            nSettings.Write("hungrylama_restaurant_id", TextBoxRestaurantId.Text)
+            ' The field's instance writes, so that its cached values, which LoadConfig reads, are
+            ' read afresh. The hint texts LoadConfig shows for missing values are not stored.
+            Dim nSettings As ClassSettings = settings
+            If TextBoxRestaurantId.Text <> "Hungry Lama Restaurant Id hier ..." Then nSettings.Write("hungrylama_restaurant_id", TextBoxRestaurantId.Text)
             'Eingangsverzeichnis
             nSettings.Write("hungrylama_in", TextBoxFolderIn.Text)
 
             nSettings.Write("hungrylama_api_url", TextBoxAPIURL.Text)
-            nSettings.Write("hungrylama_restaurant_username", TextBoxUsername.Text)
-            nSettings.Write("hungrylama_restaurant_password", TextBoxPassword.Text)
+            If TextBoxUsername.Text <> "Hungry Lama Benutzername hier ..." Then nSettings.Write("hungrylama_restaurant_username", TextBoxUsername.Text)
+            If TextBoxPassword.Text <> "Hungy Lama Passwort hier ..." Then nSettings.Write("hungrylama_restaurant_password", TextBoxPassword.Text)
             ' Reloading re-reads every value, so the red markers, working folders and timer follow
             ' the saved values.
             Lade()
@@ -265,15 +269,15 @@ Public Class ucHungryLama
     ''' first Await, and all errors are handled inside.
     ''' </summary>
     Private Async Sub DownloadAndConvertJSONOrdersAsync()
-        Dim timerEnabled As Boolean
         Dim jsonOrderFile As String
         Dim converterTarget As List(Of String)
         Dim ex As Exception
 
-        ' The timer state is saved before the Try so the Finally restores it. The timer stays off
-        ' during the download so a 30-second tick cannot start a second download while one is
-        ' still pending.
-        timerEnabled = TimerOnlineCheck.Enabled
+        ' The timer state is saved before the Try, by the first of downloads that overlap, so the
+        ' Finally of the last one restores it. The timer stays off during the download so a
+        ' 30-second tick cannot start a second download while one is still pending.
+        If laufendeDownloads = 0 Then timerEnabled = TimerOnlineCheck.Enabled
+        laufendeDownloads += 1
         Try
             If CheckBoxAktiv.Checked Then
                 TimerOnlineCheck.Enabled = False
@@ -296,7 +300,8 @@ Public Class ucHungryLama
             ex = ex0
             HandleError(ex)
         Finally
-            TimerOnlineCheck.Enabled = timerEnabled
+            laufendeDownloads -= 1
+            If laufendeDownloads = 0 Then TimerOnlineCheck.Enabled = timerEnabled
         End Try
     End Sub
 End Class

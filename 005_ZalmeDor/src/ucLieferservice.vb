@@ -9,6 +9,7 @@ Public Class ucLieferservice
     Dim geladeneDataien As New List(Of String)
     Dim settings As New ClassSettings
     Dim extractVorgangBradaVik As New ExtractVorgangBradaVik
+    Dim geladenerOrdner As String
 
 
     Private Sub ucLieferservice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -42,9 +43,11 @@ Public Class ucLieferservice
             CheckBoxLieferservice.Checked = settings.ReadBoolean("bradavik_aktiv")
 
 
-            ' If "bradavik_in" is unset, the default folder from the designer stays.
-            If Not x Is Nothing Then
+            ' If "bradavik_in" is unset, the default folder from the designer stays. The box is set
+            ' only when the stored folder changed, so a reload by the timer keeps an unsaved edit.
+            If Not x Is Nothing AndAlso Not String.Equals(x, geladenerOrdner) Then
                 TextBoxFolderIn.Text = x
+                geladenerOrdner = x
             End If
 
             TimerOrderImportLieferservice.Enabled = IsAktiv()
@@ -59,7 +62,9 @@ Public Class ucLieferservice
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            Dim o As New ClassSettings
+            ' The field's instance writes, so that its cached values, which LoadConfig reads, are
+            ' read afresh.
+            Dim o As ClassSettings = settings
 
             o.Write("bradavik_in", TextBoxFolderIn.Text)
 
@@ -113,7 +118,8 @@ Public Class ucLieferservice
                 LabelLastCheck.ForeColor = Color.Green
 
                 '### BESTELLUNGEN ANSTOSSEN ###
-                Dim appVCFolder As String = settings.Read("bradavik_in")
+                ' Unset, the folder shown in the box (the designer's default) is used.
+                Dim appVCFolder As String = If(settings.Read("bradavik_in"), TextBoxFolderIn.Text)
 
                 Dim datein As String() = ModuleDOS.ListFilesInFolder(appVCFolder, False, "xml")
 
@@ -211,7 +217,7 @@ Public Class ucLieferservice
 
     Public Sub FileNOKCheck() Implements InterfaceSchnittstelle.FileNOKCheck
         ' Failed files are checked in the same folder that is imported from.
-        Dim nok As New NOKHandler(settings.Read("bradavik_in"))
+        Dim nok As New NOKHandler(If(settings.Read("bradavik_in"), TextBoxFolderIn.Text))
         nok.FileNOKCheck()
     End Sub
 

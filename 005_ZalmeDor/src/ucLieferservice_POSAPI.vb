@@ -13,6 +13,8 @@ Public Class ucLieferservice_POSAPI
     Private extractVorgangBradaVik As New ExtractVorgangBradaVik
     Private converter As New ClassLieferserviceJSONToLieferserviceXML
     Private client As New BradavikPOSAPIClient
+    Private laufendeDownloads As Integer
+    Private wasEnabled As Boolean
 
     Public Property InstanzNr As String = ""
 
@@ -66,11 +68,12 @@ Public Class ucLieferservice_POSAPI
             End If
             Dim sUsername = settings.Read("bradavik_POSAPI_restaurant_username" & InstanzNr)
             TextBoxUsername.Text = sUsername
-            ' The username defaults to the restaurant ID and is written back on first load, so
-            ' later loads read it directly.
+            ' The username defaults to the restaurant ID and is written back and shown on first
+            ' load, so later loads read it directly.
             If sUsername Is Nothing And sId IsNot Nothing Then
                 settings.Write("bradavik_POSAPI_restaurant_username" & InstanzNr, sId)
                 sUsername = sId
+                TextBoxUsername.Text = sId
             End If
             If sUsername Is Nothing Then
                 TextBoxUsername.BackColor = Color.Red
@@ -115,9 +118,10 @@ Public Class ucLieferservice_POSAPI
             settings.Write("bradavik_POSAPI_in" & InstanzNr, TextBoxFolderIn.Text)
             settings.Write("bradavik_POSAPI_api_key" & InstanzNr, TextBoxAPIKEY.Text)
             settings.Write("bradavik_POSAPI_api_url" & InstanzNr, TextBoxAPIURL.Text)
-            settings.Write("bradavik_POSAPI_restaurant_id" & InstanzNr, TextBoxRestaurantId.Text)
-            settings.Write("bradavik_POSAPI_restaurant_username" & InstanzNr, TextBoxUsername.Text)
-            settings.Write("bradavik_POSAPI_restaurant_password" & InstanzNr, TextBoxPassword.Text)
+            ' The hint texts LoadConfig shows for missing values are not stored.
+            If TextBoxRestaurantId.Text <> "Ihre BradaVik Restaurant ID hier ..." Then settings.Write("bradavik_POSAPI_restaurant_id" & InstanzNr, TextBoxRestaurantId.Text)
+            If TextBoxUsername.Text <> "Ihre BradaVik Username hier ..." Then settings.Write("bradavik_POSAPI_restaurant_username" & InstanzNr, TextBoxUsername.Text)
+            If TextBoxPassword.Text <> "Ihre BradaVik Passwort hier ..." Then settings.Write("bradavik_POSAPI_restaurant_password" & InstanzNr, TextBoxPassword.Text)
             ' Reloading applies the saved values and resets the timer from the stored Aktiv flag.
             Lade()
         Catch ex As Exception
@@ -246,8 +250,10 @@ Public Class ucLieferservice_POSAPI
 
     Private Async Sub DownloadAndConvertJSONOrders()
         ' The timer is switched off while the download is awaited so a tick cannot start a second
-        ' overlapping poll. Finally restores the state it had on entry, not the stored flag.
-        Dim wasEnabled = TimerOnlineCheck.Enabled
+        ' overlapping poll. The Finally of the last of overlapping downloads restores the state it
+        ' had on entry of the first, not the stored flag.
+        If laufendeDownloads = 0 Then wasEnabled = TimerOnlineCheck.Enabled
+        laufendeDownloads += 1
         Try
             If CheckBoxAktiv.Checked Then
                 TimerOnlineCheck.Enabled = False
@@ -270,7 +276,8 @@ Public Class ucLieferservice_POSAPI
         Catch ex As Exception
             HandleError(ex)
         Finally
-            TimerOnlineCheck.Enabled = wasEnabled
+            laufendeDownloads -= 1
+            If laufendeDownloads = 0 Then TimerOnlineCheck.Enabled = wasEnabled
         End Try
     End Sub
 End Class

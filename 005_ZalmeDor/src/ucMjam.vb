@@ -144,7 +144,9 @@ Public Class ucMjam
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
 
-            Dim settings As ClassSettings = New ClassSettings
+            ' The field's instance writes, so that its cached values, which the import and
+            ' IsRestaurantPartnerAktiv read, are read afresh.
+            Dim settings As ClassSettings = Me.settings
             settings.Write("mjam_in" & InstanzNr, TextBoxFolderIn.Text)
             settings.Write("mjam_username" & InstanzNr, MjamUsername.Text)
             settings.Write("mjam_passwort" & InstanzNr, MjamPassword.Text)
@@ -287,12 +289,12 @@ Public Class ucMjam
     End Sub
 
     Private Function IsRestaurantPartnerAktiv() As Boolean
-        ' Reads the saved value, not the checkbox, so a change to cbAktivMjamBrowser is followed
-        ' once it has been saved.
+        ' Reads the saved value, not the checkbox; a click on cbAktivMjamBrowser saves it first.
         Return settings.ReadBoolean("mjambrowser_aktiv" & InstanzNr)
     End Function
 
     Private Sub cbAktivMjamBrowser_Click(sender As Object, e As EventArgs) Handles cbAktivMjamBrowser.Click
+        settings.Write("mjambrowser_aktiv" & InstanzNr, cbAktivMjamBrowser.Checked)
         StartEndRestaurantPartner()
     End Sub
 End Class

@@ -118,8 +118,12 @@ Public Class ucMjamStart
     End Sub
 
     Private Sub ButtonParse_Click(sender As Object, e As EventArgs) Handles ButtonParse.Click
-        ' Uses the default "orders.json", not the per-instance file written in DocumentCompleted.
-        ParseFile(MjamFolderIn())
+        Try
+            ' Uses the per-instance file written in DocumentCompleted.
+            ParseFile(MjamFolderIn(), "orders" & InstanzNr & ".json")
+        Catch ex As Exception
+            HandleAppError(ex, Nothing, False)
+        End Try
     End Sub
 
     Private Sub TimerRecheck_Tick(sender As Object, e As EventArgs) Handles TimerRecheck.Tick

@@ -92,11 +92,14 @@ Public Class ucTalnorio
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            Dim settings As New ClassSettings
+            ' The field's instance writes, so that its cached values, which LoadConfig reads, are
+            ' read afresh.
+            Dim settings As ClassSettings = Me.settings
 
             settings.Write("Talnorio_in", TextBoxFolderIn.Text)
-            settings.Write("Talnorio_api_key", TextBoxAPIKEY.Text)
-            settings.Write("Talnorio_restaurant_id", TextBoxRestaurantId.Text)
+            ' The hint texts LoadConfig shows for missing values are not stored.
+            If TextBoxAPIKEY.Text <> "API KEY hier ..." Then settings.Write("Talnorio_api_key", TextBoxAPIKEY.Text)
+            If TextBoxRestaurantId.Text <> "Restaurant ID hier ..." Then settings.Write("Talnorio_restaurant_id", TextBoxRestaurantId.Text)
             settings.Write("Talnorio_api_url", TextBoxAPIURL.Text)
 
 
@@ -174,15 +177,20 @@ Public Class ucTalnorio
 
     End Sub
     Private Sub ButtonImportfile_Click(sender As Object, e As EventArgs) Handles ButtonImportfile.Click
-        Dim fileDialog As OpenFileDialog = New OpenFileDialog
+        Try
+            Dim fileDialog As OpenFileDialog = New OpenFileDialog
 
-        fileDialog.ShowDialog()
+            fileDialog.ShowDialog()
 
-        Dim importFilename As String = fileDialog.FileName
+            Dim importFilename As String = fileDialog.FileName
 
-        If File.Exists(importFilename) Then
-            Dim row = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(importFilename, "Foodraum")
-        End If
+            If File.Exists(importFilename) Then
+                Dim row = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(importFilename, "Foodraum")
+            End If
+        Catch ex As Exception
+            ModuleLog.WriteLog(ex)
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 

@@ -99,10 +99,12 @@ Public Class ucVIP
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Try
-            Dim settings As New ClassSettings()
+            ' The field's instance writes, so that its cached values, which LoadConfig reads, are
+            ' read afresh.
+            Dim settings As ClassSettings = Me.settings
 
             settings.Write("VIP_in", TextBoxFolderIn.Text)
-            settings.Write("VIP_restaurant_id", TextBoxRestaurantId.Text)
+            If TextBoxRestaurantId.Text <> "Ihre VIP Restaurant ID hier ..." Then settings.Write("VIP_restaurant_id", TextBoxRestaurantId.Text)
             settings.Write("VIP_api_url", TextBoxAPIURL.Text)
 
             ' Reloading creates the folders for the new path and resets the timer.
@@ -179,13 +181,18 @@ Public Class ucVIP
     End Sub
 
     Private Sub ButtonImportfile_Click(sender As Object, e As EventArgs) Handles ButtonImportfile.Click
-        Dim dialog As New OpenFileDialog()
-        dialog.ShowDialog()
-        Dim FileImport As String = dialog.FileName
-        ' A cancelled dialog leaves no existing file, so nothing is imported.
-        If File.Exists(FileImport) Then
-            Dim row = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(FileImport, "VIP")
-        End If
+        Try
+            Dim dialog As New OpenFileDialog()
+            dialog.ShowDialog()
+            Dim FileImport As String = dialog.FileName
+            ' A cancelled dialog leaves no existing file, so nothing is imported.
+            If File.Exists(FileImport) Then
+                Dim row = IntraSell_Net_Web_Data_DLL.ModuleImportVorgang.ImportFile(FileImport, "VIP")
+            End If
+        Catch ex As Exception
+            ModuleLog.WriteLog(ex)
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
