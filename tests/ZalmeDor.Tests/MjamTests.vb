@@ -50,4 +50,19 @@ Public Class MjamTests
             Assert.Empty(Programm.Prozesse(exe))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TickingTheBrowserBoxStartsMjamBrowserAndUntickingEndsIt()
+        TestDatabase.Reset()
+        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "005_ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
+        IntraSell_DLL.FunctionsVars.SetVarValue("MJAM_BROWSER_EXE", exe)
+        Using mjam As New ucMjam
+            Dim box As CheckBox = CType(mjam.Controls.Find("cbAktivMjamBrowser", True)(0), CheckBox)
+            Dim klick As Reflection.MethodInfo = GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            klick.Invoke(box, {EventArgs.Empty})
+            Assert.True(Programm.WarteBis(Function() box.Checked AndAlso Programm.Prozesse(exe).Length = 1))
+            klick.Invoke(box, {EventArgs.Empty})
+            Assert.Empty(Programm.Prozesse(exe))
+        End Using
+    End Sub
 End Class

@@ -179,4 +179,17 @@ Public Class PlatformJsonTests
             Assert.Equal("/essenservice/Order/Get?Id=essen1", CStr(Server.Calls("essenservice")(0)("path")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PosApiSaveKeepsTheUsernameThatDefaultsToTheRestaurantId()
+        Programm.Setting("bradavik_POSAPI_restaurant_id", "r1")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim uc As Control = f.Controls.Find("UcLieferservice_POSAPI1", True)(0)
+            CType(uc.Parent.Parent, TabControl).SelectedTab = CType(uc.Parent, TabPage)
+            Application.DoEvents()
+            CType(uc.Controls.Find("ButtonSave", True)(0), Button).PerformClick()
+            Assert.Equal("r1", New ClassSettings().Read("bradavik_POSAPI_restaurant_username"))
+        End Using
+    End Sub
 End Class

@@ -144,4 +144,52 @@ Public Class PlatformOtherTests
             Assert.True(File.Exists(folder.Replace(Path.DirectorySeparatorChar & "in" & Path.DirectorySeparatorChar, Path.DirectorySeparatorChar & "ok" & Path.DirectorySeparatorChar) & "3_20261215_181000.xml"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DeliveryHeroTestDownloadWhileATickDownloadsLeavesPollingOn()
+        Server.Start()
+        Einstellungen("DeliveryHero_POSPLUGIN_", "aktiv", "True", "in", Programm.InFolder("deliveryhero"), "api_url", Server.Basis & "deliveryhero/", "restaurant_id", "remote1")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim uc As Control = f.Controls.Find("UcDeliveryHeroPOSPlugin1", True)(0)
+            CType(uc.Parent.Parent, TabControl).SelectedTab = CType(uc.Parent, TabPage)
+            Application.DoEvents()
+            Dim timer As Timer = CType(uc.GetType().GetProperty("TimerOnlineCheck", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc), Timer)
+            ' The timer's tick starts a download; the button is pressed while it awaits the answer.
+            GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+            CType(uc.Controls.Find("ButtonTestDownload", True)(0), Button).PerformClick()
+            Programm.WarteBis(Function() False, 3)
+            Assert.True(timer.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EssenserviceShowsTheSavedIdAndTheErrorsOfTestAndImport()
+        Programm.Setting("essenservice_restaurant_id", "essen1")
+        Dim datei As String = Programm.InFolder("essenservice") & "keine_order.xml"
+        File.WriteAllText(datei, "{}")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim id As Control = f.Controls.Find("UcEssenservice1", True)(0).Controls.Find("TextBoxRestaurantId", True)(0)
+            id.Text = "essen2"
+            Klick(f, "UcEssenservice1", "ButtonSave")
+            Assert.Equal("essen2", id.Text)
+
+            ' The developer's test file is missing here and the chosen file is no order: both are shown and closed.
+            Dim meldungen As New List(Of String)
+            Dim timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each meldung In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           meldungen.Add(meldung.Text)
+                                           meldung.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            Klick(f, "UcEssenservice1", "ButtonConvert")
+            Programm.DateiWaehlen(datei)
+            Klick(f, "UcEssenservice1", "ButtonImportfile")
+            timer.Dispose()
+            Assert.Equal(2, meldungen.Count)
+        End Using
+    End Sub
 End Class
