@@ -235,4 +235,17 @@ Public Class PlatformJsonTests
             PopUp(f, "essenservice:orderid:E2")
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PosApiSaveKeepsTheUsernameThatDefaultsToTheRestaurantId()
+        Programm.Setting("bradavik_POSAPI_restaurant_id", "r1")
+        Using f As FormStart = Programm.MainForm()
+            f.Show()
+            Dim uc As Control = f.Controls.Find("UcLieferservice_POSAPI1", True)(0)
+            CType(uc.Parent.Parent, TabControl).SelectedTab = CType(uc.Parent, TabPage)
+            Application.DoEvents()
+            CType(uc.Controls.Find("ButtonSave", True)(0), Button).PerformClick()
+            Assert.Equal("r1", New ClassSettings().Read("bradavik_POSAPI_restaurant_username"))
+        End Using
+    End Sub
 End Class
