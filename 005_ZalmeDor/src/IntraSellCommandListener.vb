@@ -198,7 +198,7 @@ Public Class IntraSellCommandListener
         If IsDBNull(rw) Then Exit Sub
 
         woher = rw
-
+        If woher Is Nothing Then Exit Sub
 
         If IsDBNull(woher) Then Exit Sub
 

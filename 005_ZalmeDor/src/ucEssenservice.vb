@@ -145,6 +145,7 @@ Public Class ucEssenservice
             ' This only switches autostart on. Unchecking leaves it as it was.
             FunctionsVars.SetVarValue("Online Bestellungen Lieferservice.at_autostart", "true")
         End If
+        Lade()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)

@@ -155,7 +155,7 @@ Public Class ucTalnorio
         If CheckBoxAktiv.Checked Then
             FunctionsVars.SetVarValue("Online Bestellungen Lieferservice.at_autostart", "true")
         End If
-
+        Lade()
     End Sub
 
     Private Sub TimerOnlineCheck_Tick(sender As Object, e As EventArgs) Handles TimerOnlineCheck.Tick

@@ -162,6 +162,7 @@ Public Class ucVIP
     Private Sub CheckBoxLieferservice_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxAktiv.Click
         settings.Write("VIP_aktiv", CheckBoxAktiv.Checked)
         If CheckBoxAktiv.Checked Then FunctionsVars.SetVarValue("Online Bestellungen Lieferservice.at_autostart", "true")
+        Lade()
     End Sub
 
 

@@ -108,7 +108,7 @@ Public Class ListenerTests
             Sende(unbekannt, info:="10")
             Assert.Equal(eigenschaften, FirstRow("select count(*) from buchVorgaengeEigenschaften"))
             Assert.Equal(aufrufe, Server.Calls("").Count)
-            Assert.Contains("CommandRequestHandler Fehler", f.Controls.Find("txtLog", True)(0).Text)
+            Assert.DoesNotContain("CommandRequestHandler Fehler", f.Controls.Find("txtLog", True)(0).Text)
         End Using
     End Sub
 
