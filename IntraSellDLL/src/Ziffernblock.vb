@@ -120,17 +120,17 @@ Public Class Ziffernblock
 
             ' The user control itself can have focus too; each key below chooses its button.
             BTN = TryCast(sender, Button)
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D0 Or e.KeyCode = CType(Keys.NumPad0, System.Windows.Forms.Keys) Then BTN = Button0 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D1 Or e.KeyCode = CType(Keys.NumPad1, System.Windows.Forms.Keys) Then BTN = Button1 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D2 Or e.KeyCode = CType(Keys.NumPad2, System.Windows.Forms.Keys) Then BTN = Button2 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D3 Or e.KeyCode = CType(Keys.NumPad3, System.Windows.Forms.Keys) Then BTN = Button3 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D4 Or e.KeyCode = CType(Keys.NumPad4, System.Windows.Forms.Keys) Then BTN = Button4 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D5 Or e.KeyCode = CType(Keys.NumPad5, System.Windows.Forms.Keys) Then BTN = Button5 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D6 Or e.KeyCode = CType(Keys.NumPad6, System.Windows.Forms.Keys) Then BTN = Button6 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D7 Or e.KeyCode = CType(Keys.NumPad7, System.Windows.Forms.Keys) Then BTN = Button7 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D8 Or e.KeyCode = CType(Keys.NumPad8, System.Windows.Forms.Keys) Then BTN = Button8 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = System.Windows.Forms.Keys.D9 Or e.KeyCode = CType(Keys.NumPad9, System.Windows.Forms.Keys) Then BTN = Button9 : GoTo Weiter
-            If CType(e.KeyCode, Keys) = Keys.Oemcomma Or e.KeyCode = Keys.Decimal Or e.KeyCode.ToString = "," Then BTN = ButtonKomma : GoTo Weiter
+            If e.KeyCode = Keys.D0 Or e.KeyCode = Keys.NumPad0 Then BTN = Button0 : GoTo Weiter
+            If e.KeyCode = Keys.D1 Or e.KeyCode = Keys.NumPad1 Then BTN = Button1 : GoTo Weiter
+            If e.KeyCode = Keys.D2 Or e.KeyCode = Keys.NumPad2 Then BTN = Button2 : GoTo Weiter
+            If e.KeyCode = Keys.D3 Or e.KeyCode = Keys.NumPad3 Then BTN = Button3 : GoTo Weiter
+            If e.KeyCode = Keys.D4 Or e.KeyCode = Keys.NumPad4 Then BTN = Button4 : GoTo Weiter
+            If e.KeyCode = Keys.D5 Or e.KeyCode = Keys.NumPad5 Then BTN = Button5 : GoTo Weiter
+            If e.KeyCode = Keys.D6 Or e.KeyCode = Keys.NumPad6 Then BTN = Button6 : GoTo Weiter
+            If e.KeyCode = Keys.D7 Or e.KeyCode = Keys.NumPad7 Then BTN = Button7 : GoTo Weiter
+            If e.KeyCode = Keys.D8 Or e.KeyCode = Keys.NumPad8 Then BTN = Button8 : GoTo Weiter
+            If e.KeyCode = Keys.D9 Or e.KeyCode = Keys.NumPad9 Then BTN = Button9 : GoTo Weiter
+            If e.KeyCode = Keys.Oemcomma Or e.KeyCode = Keys.Decimal Or e.KeyCode.ToString = "," Then BTN = ButtonKomma : GoTo Weiter
             ' The minus key only toggles the sign and appends nothing.
             If e.KeyCode = Keys.OemMinus Or e.KeyCode.ToString = "-" Then BTN = ButtonMinus : ButtonMinus_Click(BTN, Nothing) : Exit Sub
             ' Only a focused digit button's Click for Enter reaches Button1_Click and resets the flag.
