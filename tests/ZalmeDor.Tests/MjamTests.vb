@@ -36,7 +36,7 @@ Public Class MjamTests
     <Fact>
     Public Sub MjamBrowserStartedHereIsEndedBeforeARestartAndWhenSwitchedOff()
         TestDatabase.Reset()
-        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "005_ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
+        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
         IntraSell_DLL.FunctionsVars.SetVarValue("MJAM_BROWSER_EXE", exe)
         Programm.Setting("mjambrowser_aktiv", "True")
         Using mjam As New ucMjam
@@ -54,7 +54,7 @@ Public Class MjamTests
     <Fact>
     Public Sub TickingTheBrowserBoxStartsMjamBrowserAndUntickingEndsIt()
         TestDatabase.Reset()
-        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "005_ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
+        Dim exe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "ZalmeDor", "src", "bin", "Debug", "MjamBrowser", "MjamBrowser.exe"))
         IntraSell_DLL.FunctionsVars.SetVarValue("MJAM_BROWSER_EXE", exe)
         Using mjam As New ucMjam
             Dim box As CheckBox = CType(mjam.Controls.Find("cbAktivMjamBrowser", True)(0), CheckBox)
