@@ -18,7 +18,7 @@ Public Module ModuleGlobal
     ''' Sets the connection string the program uses (IntraSell_DLL.FunctionsDB.GetConnString and, while
     ''' it is closed, the shared connection CurrentDB).
     ''' </summary>
-    Public Sub SebradaVikion(ByVal connString As String)
+    Public Sub SetConnection(ByVal connString As String)
         IntraSell_DLL.FunctionsDB.SetConnString(connString)
     End Sub
 End Module

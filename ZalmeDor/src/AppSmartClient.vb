@@ -14,8 +14,8 @@ Public Class AppSmartClient
         Dim pwd As String = settings.Passwort
         ' Basic authentication expects "user:password" in Base64. Encoding.ASCII turns any
         ' non-ASCII character in the credentials into "?".
-        Dim acache As String = Convert.ToBase64String(Encoding.ASCII.GetBytes(user & ":" & pwd))
-        client.Headers(HttpRequestHeader.Authorization) = "Basic " & acache
+        Dim credentials As String = Convert.ToBase64String(Encoding.ASCII.GetBytes(user & ":" & pwd))
+        client.Headers(HttpRequestHeader.Authorization) = "Basic " & credentials
         Return client
     End Function
     Public Shared Function LoadSettings() As AppSmartSettings

@@ -10,7 +10,7 @@ Public Class BradavikPOSAPIClient
 
     End Sub
 
-    Function GebradaVikionSettings(ByVal sandbox As Boolean, ByVal InstanzNr As String) As TakeawaySettings
+    Function GetConnectionSettings(ByVal sandbox As Boolean, ByVal InstanzNr As String) As TakeawaySettings
         Dim settings As IntraSell_DLL.ClassSettings = New IntraSell_DLL.ClassSettings
         Dim takeawaySettings = New TakeawaySettings
         If sandbox Then
@@ -78,7 +78,7 @@ Public Class BradavikPOSAPIClient
 
 
     Function SetOrderStatus(ByVal sandbox As Boolean, ByVal instanzNr As String, ByVal order As BradaVikOrderStatusMessage) As String
-        Dim settings As TakeawaySettings = GebradaVikionSettings(sandbox, instanzNr)
+        Dim settings As TakeawaySettings = GetConnectionSettings(sandbox, instanzNr)
         Return SetOrderStatus(settings, order)
     End Function
 
@@ -131,7 +131,7 @@ Public Class BradavikPOSAPIClient
 
     Async Function GetOrderAsFileAsync(ByVal sandbox As Boolean, ByVal instanzNr As String) As Task(Of String)
 
-        Dim settings As TakeawaySettings = GebradaVikionSettings(sandbox, instanzNr)
+        Dim settings As TakeawaySettings = GetConnectionSettings(sandbox, instanzNr)
         Dim JSON As String = Await GetOrdersAsync(settings)
         If JSON <> "" Then
 

@@ -16,7 +16,7 @@ Public Class DeliveryHeroPOSPluginClient
     ''' instanzNr is appended to every settings key, so "" reads the base keys; in sandbox mode
     ''' instanzNr is ignored and fixed local values are used.
     ''' </summary>
-    Public Function GebradaVikionSettings(sandbox As Boolean, instanzNr As String) As DeliverHeroPOSPluginSettings
+    Public Function GetConnectionSettings(sandbox As Boolean, instanzNr As String) As DeliverHeroPOSPluginSettings
         Dim e As New DeliverHeroPOSPluginSettings
         If sandbox Then
             e.ApiUrl = "https://localhost:44398/"
@@ -64,7 +64,7 @@ Public Class DeliveryHeroPOSPluginClient
     Public Function SetOrderStatus(sandbox As Boolean, order As DeliverHeroPOSPluginStatusMessage) As String
 
         Dim instanzNr As String = ""
-        Dim settings As DeliverHeroPOSPluginSettings = GebradaVikionSettings(sandbox, instanzNr)
+        Dim settings As DeliverHeroPOSPluginSettings = GetConnectionSettings(sandbox, instanzNr)
         Dim result As String = SetOrderStatus(settings, order)
 
         Return result
@@ -118,7 +118,7 @@ Public Class DeliveryHeroPOSPluginClient
     ''' order as already fetched, so repeated calls work through the list.
     ''' </summary>
     Public Async Function GetOrderAsFileAsync(sandbox As Boolean, instanzNr As String) As Task(Of String)
-        Dim settings As DeliverHeroPOSPluginSettings = GebradaVikionSettings(sandbox, instanzNr)
+        Dim settings As DeliverHeroPOSPluginSettings = GetConnectionSettings(sandbox, instanzNr)
         Dim orders As String = Await DownloadOrdersAsync(settings)
 
         ' A "null" body yields Nothing and takes the Else branch.
@@ -160,19 +160,19 @@ Public Class DeliveryHeroPOSPluginClient
 
     'GET /order : download active orders
     Private Async Function DownloadOrdersAsync(settings As DeliverHeroPOSPluginSettings) As Task(Of String)
-        Using NvvClient As WebClient = Me.GetWebClient(settings)
+        Using xClient As WebClient = Me.GetWebClient(settings)
             Dim url = settings.OrdersUrl() & settings.remoteId
             ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
-            Return Await NvvClient.DownloadStringTaskAsync(url)
+            Return Await xClient.DownloadStringTaskAsync(url)
         End Using
     End Function
 
     'GET /order/[remoteId]/[orderId] : download a particular order
     Private Async Function DownloadOrderAsync(settings As DeliverHeroPOSPluginSettings, orderfilename As String) As Task(Of String)
-        Using NvvClient As WebClient = Me.GetWebClient(settings)
+        Using xClient As WebClient = Me.GetWebClient(settings)
             Dim url = settings.OrdersUrl() & settings.remoteId & "/" & orderfilename
             ModuleLog.WriteLog("DeliveryHeroPOSPluginClient POSAPI call " & url)
-            Return Await NvvClient.DownloadStringTaskAsync(url)
+            Return Await xClient.DownloadStringTaskAsync(url)
         End Using
     End Function
 End Class

@@ -239,12 +239,12 @@ Public Class FormStart
                 Dim ConnString = settings.Read("intrasell_daten_2_ConnectionString")
 
                 ' The value is written to the app config and reloaded so My.Settings holds it
-                ' before SebradaVikion runs.
+                ' before SetConnection runs.
                 AppConfigFileSettings.UpdateAppSettings(
                     "ZalmeDor.My.MySettings.intrasell_daten_2ConnectionString", ConnString)
                 My.Settings.Reload()
                 TextBoxIntraSell.Text = ConnString
-                SebradaVikion(ConnString)
+                SetConnection(ConnString)
             End If
         Catch ex As Exception
             IntraSell_Net_Base.ModuleLog.Log("Cannot load config, because of " & ex.Message)

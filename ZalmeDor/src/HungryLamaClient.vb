@@ -12,7 +12,7 @@ Public Class HungryLamaClient
     Public Sub New()
     End Sub
 
-    Public Function GebradaVikionSettings(sandbox As Boolean) As HungryLamaClientSettings
+    Public Function GetConnectionSettings(sandbox As Boolean) As HungryLamaClientSettings
 
         Dim mySettings As New ClassSettings()
 
@@ -84,7 +84,7 @@ Public Class HungryLamaClient
     End Function
 
     Public Function SendOrderStatus(ByVal sandbox As Boolean, ByVal order As HungryLamaOrderStatusMessage)
-        Dim settings As HungryLamaClientSettings = GebradaVikionSettings(sandbox)
+        Dim settings As HungryLamaClientSettings = GetConnectionSettings(sandbox)
         Return SendOrderStatus(settings, order)
     End Function
 
@@ -124,7 +124,7 @@ Public Class HungryLamaClient
 
     Public Async Function GetOrderAsFileAsync(sandbox As Boolean) As Task(Of String)
 
-        Dim settings As HungryLamaClientSettings = GebradaVikionSettings(sandbox)
+        Dim settings As HungryLamaClientSettings = GetConnectionSettings(sandbox)
 
         Dim response As String = Await GetOrdersAsync(settings)
 

@@ -9,7 +9,7 @@ Public Class ImportVorgang
 
     Public Function buchVorgang_Create_Auftrag(ByRef dsOrder As DataSet, ByRef ExtSystem As String, ByRef ExtSystemOrderId As String) As IntraSell_Net_Base.dsVorgang.buchvorgangRow
         IntraSell_DLL.ModuleLog.WriteLog("buchVorgang_Create_Auftrag ExtSystem:" & ExtSystem & ", ExtSystemOrderId:" & ExtSystemOrderId)
-        Call IntraSell_Net_Base.ModuleGlobal.SebradaVikion(GetConnString())
+        Call IntraSell_Net_Base.ModuleGlobal.SetConnection(GetConnString())
         IntraSell_Net_Base.ModuleGlobal.intrasell.Init(GetConnString())
         Dim tr As MySqlTransaction = Nothing
         Dim r As IntraSell_Net_Base.dsVorgang.buchvorgangRow = Nothing

@@ -107,10 +107,10 @@ Public Class ucEssenservice
                 LabelLastCheck.Text = "Letzte File Prüfung um " & Now()
                 LabelLastCheck.ForeColor = Color.Green
                 Dim FolderIn = settings.Read("essenservice_in")
-                Dim fz4_data() As String = ModuleDOS.ListFilesInFolder(FolderIn, False, "xml")
-                If fz4_data Is Nothing Then
+                Dim filelist() As String = ModuleDOS.ListFilesInFolder(FolderIn, False, "xml")
+                If filelist Is Nothing Then
                 Else
-                    For Each strFilename In fz4_data
+                    For Each strFilename In filelist
                         If File.Exists(strFilename) Then
                             Try
                                 _ExtractVorgangBradaVik.LoadFile(strFilename, Systems.essenservice.ToString, Me, True)

@@ -30,7 +30,7 @@ Partial Class ucTalnorio
         Me.TextBoxAPIKEY = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.CheckBoxAktiv = New System.Windows.Forms.CheckBox()
-        Me.BriroVanstCheck = New System.Windows.Forms.Label()
+        Me.LabelLastCheck = New System.Windows.Forms.Label()
         Me.TimerOnlineCheck = New System.Windows.Forms.Timer(Me.components)
         Me.Label4 = New System.Windows.Forms.Label()
         Me.TextBoxAPIURL = New System.Windows.Forms.TextBox()
@@ -107,16 +107,16 @@ Partial Class ucTalnorio
         Me.CheckBoxAktiv.Text = "Aktiv"
         Me.CheckBoxAktiv.UseVisualStyleBackColor = True
         '
-        'BriroVanstCheck
+        'LabelLastCheck
         '
-        Me.BriroVanstCheck.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BriroVanstCheck.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.BriroVanstCheck.Location = New System.Drawing.Point(3, 3)
-        Me.BriroVanstCheck.Margin = New System.Windows.Forms.Padding(3)
-        Me.BriroVanstCheck.Name = "BriroVanstCheck"
-        Me.BriroVanstCheck.Size = New System.Drawing.Size(194, 34)
-        Me.BriroVanstCheck.TabIndex = 45
-        Me.BriroVanstCheck.Text = "Keine Prüfung"
+        Me.LabelLastCheck.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LabelLastCheck.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.LabelLastCheck.Location = New System.Drawing.Point(3, 3)
+        Me.LabelLastCheck.Margin = New System.Windows.Forms.Padding(3)
+        Me.LabelLastCheck.Name = "LabelLastCheck"
+        Me.LabelLastCheck.Size = New System.Drawing.Size(194, 34)
+        Me.LabelLastCheck.TabIndex = 45
+        Me.LabelLastCheck.Text = "Keine Prüfung"
         '
         'TimerOnlineCheck
         '
@@ -192,7 +192,7 @@ Partial Class ucTalnorio
         Me.TableLayoutPanel1.Controls.Add(Me.Label2, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.CheckBoxAktiv, 1, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.BriroVanstCheck, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.LabelLastCheck, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.ButtonImportfile, 0, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.ButtonConfirm, 0, 7)
         Me.TableLayoutPanel1.Controls.Add(Me.ButtonArtikelExport, 2, 7)
@@ -274,7 +274,7 @@ Partial Class ucTalnorio
     Friend WithEvents Label2 As Label
     Friend WithEvents CheckBoxAktiv As CheckBox
     Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents BriroVanstCheck As Label
+    Friend WithEvents LabelLastCheck As Label
     Friend WithEvents TimerOnlineCheck As Timer
     Friend WithEvents Label4 As Label
     Friend WithEvents TextBoxAPIURL As TextBox

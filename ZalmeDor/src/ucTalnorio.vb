@@ -120,8 +120,8 @@ Public Class ucTalnorio
 
             If CheckBoxAktiv.Checked Then
 
-                BriroVanstCheck.Text = "Letzte File Prüfung um " & Now
-                BriroVanstCheck.ForeColor = Color.Green
+                LabelLastCheck.Text = "Letzte File Prüfung um " & Now
+                LabelLastCheck.ForeColor = Color.Green
 
                 ' The folder comes from the stored setting, so unsaved edits in the text box are
                 ' not used.
@@ -131,16 +131,16 @@ Public Class ucTalnorio
 
             Else
 
-                Me.BriroVanstCheck.Text = "Keine File Prüfungen"
-                Me.BriroVanstCheck.ForeColor = Color.Gray
+                Me.LabelLastCheck.Text = "Keine File Prüfungen"
+                Me.LabelLastCheck.ForeColor = Color.Gray
 
             End If
 
 
         Catch ex As Exception
             ModuleLog.WriteLog(ex)
-            BriroVanstCheck.Text = "Fehler " & ex.Message
-            BriroVanstCheck.ForeColor = Color.Red
+            LabelLastCheck.Text = "Fehler " & ex.Message
+            LabelLastCheck.ForeColor = Color.Red
         End Try
     End Sub
 

@@ -9,7 +9,7 @@ Imports IntraSell_Net_Web_Data_DLL
 Public Class NetBaseTests
     Public Sub New()
         TestDatabase.Reset()
-        SebradaVikion(TestDatabase.ConnectionString)
+        SetConnection(TestDatabase.ConnectionString)
         intrasell.Init(GetConnString())
     End Sub
 
