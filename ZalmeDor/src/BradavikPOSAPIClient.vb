@@ -62,7 +62,7 @@ Public Class BradavikPOSAPIClient
     Private Function BuildStatusMsg(orderStatus As BradaVikOrderStatusMessage)
         Dim statusMsg =
             "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text}"
-        If orderStatus.status = "confirmed_change_delivery_time" Then
+        If orderStatus.status = BradaVikOrderStatus.confirmed_change_delivery_time Then
             statusMsg =
                 "{""id"":@id, ""status"":@status, ""key"":@key, ""text"":@text, ""changedDeliveryTime"":@changedDeliveryTime}"
         End If

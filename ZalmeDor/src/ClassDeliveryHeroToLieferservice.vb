@@ -188,7 +188,7 @@ Public Class ClassDeliveryHeroToLieferservice
 "
 
                         printXML = printXML.Replace("@product_productid", CType(ditem("name"), String))
-                        printXML = printXML.Replace("@product_number", CType(1, String))
+                        printXML = printXML.Replace("@product_number", "1")
                         printXML = printXML.Replace("@product_name", CType(ditem("name"), String))
                         printXML = printXML.Replace("@product_price", CType(ditem("amount"), String))
                         printXML = printXML.Replace("@product_categoryname", Systems.mjam.ToString)

@@ -142,7 +142,7 @@ Public Class ClassFoodoraPortalToLieferservice
                 ' delivery costs are 0.
                 xmlString = xmlString.Replace("@subtotal", CType(jsonObject("orderValue"), String))
 
-                xmlString = xmlString.Replace("@deliverycosts", CType(0, String))
+                xmlString = xmlString.Replace("@deliverycosts", "0")
 
                 xmlString = xmlString.Replace("@total", CType(jsonObject("orderValue"), String))
 

@@ -154,7 +154,7 @@ Public Class LieferservicePOSAPIConfirm
             ' Converted to UTC and labelled +00:00. 20:15 local at UTC+1 plus 0 minutes gives
             ' "…T19:15:00+00:00".
             Dim changedDeliveryTime = Format(dtMin.ToUniversalTime, "yyyy-MM-ddTHH:mm:ss+00:00")
-            Dim msg As New BradaVikOrderStatusMessage With {.id = bradavikID, .key = bradavikOrderKey, .status = "confirmed_change_delivery_time", .changedDeliveryTime = changedDeliveryTime, .text = "Zustellzeit bestätigt " & changedDeliveryTime}
+            Dim msg As New BradaVikOrderStatusMessage With {.id = bradavikID, .key = bradavikOrderKey, .status = BradaVikOrderStatus.confirmed_change_delivery_time, .changedDeliveryTime = changedDeliveryTime, .text = "Zustellzeit bestätigt " & changedDeliveryTime}
 
 
             ' For non-numeric info a clock time such as "19:30" is sent as today's time, other text
@@ -201,20 +201,20 @@ Public Class LieferservicePOSAPIConfirm
             'storniert
             'abgeschlossen
 
-            If intraSellStatus = "NEU" Or intraSellStatus = "ausgedruckt" Then
-                msg.status = "printed"
-            ElseIf intraSellStatus = "abgeschlossen" Then
+            If intraSellStatus = VorgangStatus.NEU Or intraSellStatus = VorgangStatus.AUSGEDRUCKT Then
+                msg.status = BradaVikOrderStatus.printed
+            ElseIf intraSellStatus = VorgangStatus.ABGESCHLOSSEN Then
                 ' Completed orders report "printed", the same as new and printed ones.
-                msg.status = "printed"
-            ElseIf intraSellStatus = "ANGENOMMEN" Then
-                msg.status = "in_delivery"
-            ElseIf intraSellStatus = "KUECHE" Then
-                msg.status = "kitchen"
-            ElseIf intraSellStatus = "ZUGESTELLT" Then
-                msg.status = "delivered"
-            ElseIf intraSellStatus = "storniert" Then
+                msg.status = BradaVikOrderStatus.printed
+            ElseIf intraSellStatus = VorgangStatus.ANGENOMMEN Then
+                msg.status = BradaVikOrderStatus.in_delivery
+            ElseIf intraSellStatus = VorgangStatus.KUECHE Then
+                msg.status = BradaVikOrderStatus.kitchen
+            ElseIf intraSellStatus = VorgangStatus.ZUGESTELLT Then
+                msg.status = BradaVikOrderStatus.delivered
+            ElseIf intraSellStatus = VorgangStatus.STORNIERT Then
                 ' Cancelled orders are reported as "error".
-                msg.status = "error"
+                msg.status = BradaVikOrderStatus.error_
             Else
                 ' Any status not listed is not sent. Nothing is returned, which callers must tell
                 ' apart from an error text.
